@@ -1,0 +1,53 @@
+Partial Class Clc_PIM2400_Freqs
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ud_TX3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ud_TX4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ud_TX5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ud_TX6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ud_TX7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ud_TX8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ud_RX8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ud_RX1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ud_RX7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ud_RX2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ud_RX6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ud_RX3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ud_RX5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ud_RX4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbo_BW8 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_BW7 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_BW6 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_BW5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_BW4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_BW3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_BW2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_BW1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btn_Close As System.Windows.Forms.Button
+    Friend WithEvents Timer_Msg As System.Windows.Forms.Timer
+    Friend WithEvents chk_TX0 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_TX15 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_TX14 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_TX13 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_TX12 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_TX11 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_TX10 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_TX9 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents ud_RW7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk_RW8 As System.Windows.Forms.CheckBox
+    Friend WithEvents ud_RW6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk_RW7 As System.Windows.Forms.CheckBox
+    Friend WithEvents ud_RW5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk_RW6 As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,475 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class Conversion4
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Conversion4))
+        Me.ToolTip = New System.Windows.Forms.ToolTip(Me.components)
+        Me.Check_CoupleToLO1 = New System.Windows.Forms.CheckBox()
+        Me.Chk_RFLO = New System.Windows.Forms.CheckBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Combo_LOisolation = New System.Windows.Forms.ComboBox()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Combo_HarmOrderLO = New System.Windows.Forms.ComboBox()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Txt_RFdbm = New System.Windows.Forms.TextBox()
+        Me.Txt_LOdbm = New System.Windows.Forms.TextBox()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Txt_IFBW = New System.Windows.Forms.TextBox()
+        Me.Combo_HarmOrderRF = New System.Windows.Forms.ComboBox()
+        Me.Lbl_Mousedb = New System.Windows.Forms.Label()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Txt_ActualRF = New System.Windows.Forms.TextBox()
+        Me.Scrl_IF = New System.Windows.Forms.HScrollBar()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Txt_ActualIF = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Txt_ActualLO = New System.Windows.Forms.TextBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Scrl_LO = New System.Windows.Forms.HScrollBar()
+        Me.Txt_LOlow = New System.Windows.Forms.TextBox()
+        Me.Txt_IFHi = New System.Windows.Forms.TextBox()
+        Me.Txt_LOHi = New System.Windows.Forms.TextBox()
+        Me.Txt_IFlow = New System.Windows.Forms.TextBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Lbl_MouseFreq = New System.Windows.Forms.Label()
+        Me.PB = New System.Windows.Forms.PictureBox()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.pict_TopBar = New System.Windows.Forms.PictureBox()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.PB, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pict_TopBar, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Check_CoupleToLO1
+        '
+        Me.Check_CoupleToLO1.AutoSize = True
+        Me.Check_CoupleToLO1.Location = New System.Drawing.Point(61, 56)
+        Me.Check_CoupleToLO1.Name = "Check_CoupleToLO1"
+        Me.Check_CoupleToLO1.Size = New System.Drawing.Size(15, 14)
+        Me.Check_CoupleToLO1.TabIndex = 36
+        Me.ToolTip.SetToolTip(Me.Check_CoupleToLO1, "Couple this LO to the LO in Clc_MixerSpurs [Conversion 1]")
+        Me.Check_CoupleToLO1.UseVisualStyleBackColor = True
+        '
+        'Chk_RFLO
+        '
+        Me.Chk_RFLO.AutoSize = True
+        Me.Chk_RFLO.Location = New System.Drawing.Point(228, 107)
+        Me.Chk_RFLO.Name = "Chk_RFLO"
+        Me.Chk_RFLO.Size = New System.Drawing.Size(96, 17)
+        Me.Chk_RFLO.TabIndex = 35
+        Me.Chk_RFLO.Text = "Couple RF & LO"
+        Me.Chk_RFLO.UseVisualStyleBackColor = True
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Location = New System.Drawing.Point(501, 107)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(20, 13)
+        Me.Label8.TabIndex = 34
+        Me.Label8.Tag = ""
+        Me.Label8.Text = "dB"
+        '
+        'Combo_LOisolation
+        '
+        Me.Combo_LOisolation.FormattingEnabled = True
+        Me.Combo_LOisolation.Items.AddRange(New Object() {"-10", "-15", "-20", "-25", "-30", "-35", "-40", "-45", "-50"})
+        Me.Combo_LOisolation.Location = New System.Drawing.Point(445, 104)
+        Me.Combo_LOisolation.Name = "Combo_LOisolation"
+        Me.Combo_LOisolation.Size = New System.Drawing.Size(50, 21)
+        Me.Combo_LOisolation.TabIndex = 33
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.Location = New System.Drawing.Point(365, 107)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(66, 13)
+        Me.Label17.TabIndex = 32
+        Me.Label17.Text = "LO Isolation "
+        '
+        'Combo_HarmOrderLO
+        '
+        Me.Combo_HarmOrderLO.FormattingEnabled = True
+        Me.Combo_HarmOrderLO.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7"})
+        Me.Combo_HarmOrderLO.Location = New System.Drawing.Point(445, 53)
+        Me.Combo_HarmOrderLO.Name = "Combo_HarmOrderLO"
+        Me.Combo_HarmOrderLO.Size = New System.Drawing.Size(50, 21)
+        Me.Combo_HarmOrderLO.TabIndex = 31
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.Location = New System.Drawing.Point(403, 56)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(28, 13)
+        Me.Label16.TabIndex = 30
+        Me.Label16.Tag = ""
+        Me.Label16.Text = "dBm"
+        Me.Label16.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.Location = New System.Drawing.Point(403, 31)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(28, 13)
+        Me.Label15.TabIndex = 29
+        Me.Label15.Tag = ""
+        Me.Label15.Text = "dBm"
+        '
+        'Txt_RFdbm
+        '
+        Me.Txt_RFdbm.Location = New System.Drawing.Point(367, 28)
+        Me.Txt_RFdbm.Name = "Txt_RFdbm"
+        Me.Txt_RFdbm.Size = New System.Drawing.Size(35, 20)
+        Me.Txt_RFdbm.TabIndex = 27
+        Me.Txt_RFdbm.Text = "-20"
+        '
+        'Txt_LOdbm
+        '
+        Me.Txt_LOdbm.Location = New System.Drawing.Point(367, 53)
+        Me.Txt_LOdbm.Name = "Txt_LOdbm"
+        Me.Txt_LOdbm.Size = New System.Drawing.Size(35, 20)
+        Me.Txt_LOdbm.TabIndex = 28
+        Me.Txt_LOdbm.Text = "10"
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Location = New System.Drawing.Point(365, 13)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(37, 13)
+        Me.Label14.TabIndex = 26
+        Me.Label14.Tag = ""
+        Me.Label14.Text = "Power"
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.Location = New System.Drawing.Point(8, 107)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(55, 13)
+        Me.Label13.TabIndex = 25
+        Me.Label13.Text = "IF CF/BW"
+        '
+        'Txt_IFBW
+        '
+        Me.Txt_IFBW.Location = New System.Drawing.Point(161, 104)
+        Me.Txt_IFBW.Name = "Txt_IFBW"
+        Me.Txt_IFBW.Size = New System.Drawing.Size(35, 20)
+        Me.Txt_IFBW.TabIndex = 11
+        '
+        'Combo_HarmOrderRF
+        '
+        Me.Combo_HarmOrderRF.FormattingEnabled = True
+        Me.Combo_HarmOrderRF.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7"})
+        Me.Combo_HarmOrderRF.Location = New System.Drawing.Point(445, 28)
+        Me.Combo_HarmOrderRF.Name = "Combo_HarmOrderRF"
+        Me.Combo_HarmOrderRF.Size = New System.Drawing.Size(50, 21)
+        Me.Combo_HarmOrderRF.TabIndex = 21
+        '
+        'Lbl_Mousedb
+        '
+        Me.Lbl_Mousedb.AutoSize = True
+        Me.Lbl_Mousedb.Location = New System.Drawing.Point(259, 532)
+        Me.Lbl_Mousedb.Name = "Lbl_Mousedb"
+        Me.Lbl_Mousedb.Size = New System.Drawing.Size(45, 13)
+        Me.Lbl_Mousedb.TabIndex = 43
+        Me.Lbl_Mousedb.Text = "Label18"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Check_CoupleToLO1)
+        Me.GroupBox1.Controls.Add(Me.Chk_RFLO)
+        Me.GroupBox1.Controls.Add(Me.Label8)
+        Me.GroupBox1.Controls.Add(Me.Combo_LOisolation)
+        Me.GroupBox1.Controls.Add(Me.Label17)
+        Me.GroupBox1.Controls.Add(Me.Combo_HarmOrderLO)
+        Me.GroupBox1.Controls.Add(Me.Label16)
+        Me.GroupBox1.Controls.Add(Me.Label15)
+        Me.GroupBox1.Controls.Add(Me.Txt_RFdbm)
+        Me.GroupBox1.Controls.Add(Me.Txt_LOdbm)
+        Me.GroupBox1.Controls.Add(Me.Label14)
+        Me.GroupBox1.Controls.Add(Me.Label13)
+        Me.GroupBox1.Controls.Add(Me.Txt_IFBW)
+        Me.GroupBox1.Controls.Add(Me.Combo_HarmOrderRF)
+        Me.GroupBox1.Controls.Add(Me.Label7)
+        Me.GroupBox1.Controls.Add(Me.Txt_ActualRF)
+        Me.GroupBox1.Controls.Add(Me.Scrl_IF)
+        Me.GroupBox1.Controls.Add(Me.Label1)
+        Me.GroupBox1.Controls.Add(Me.Txt_ActualIF)
+        Me.GroupBox1.Controls.Add(Me.Label2)
+        Me.GroupBox1.Controls.Add(Me.Txt_ActualLO)
+        Me.GroupBox1.Controls.Add(Me.Label3)
+        Me.GroupBox1.Controls.Add(Me.Label4)
+        Me.GroupBox1.Controls.Add(Me.Label6)
+        Me.GroupBox1.Controls.Add(Me.Scrl_LO)
+        Me.GroupBox1.Controls.Add(Me.Txt_LOlow)
+        Me.GroupBox1.Controls.Add(Me.Txt_IFHi)
+        Me.GroupBox1.Controls.Add(Me.Txt_LOHi)
+        Me.GroupBox1.Controls.Add(Me.Txt_IFlow)
+        Me.GroupBox1.Controls.Add(Me.Label5)
+        Me.GroupBox1.Location = New System.Drawing.Point(191, 106)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(527, 137)
+        Me.GroupBox1.TabIndex = 40
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Conversion 4"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(441, 14)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(57, 13)
+        Me.Label7.TabIndex = 19
+        Me.Label7.Text = "Harmonics"
+        '
+        'Txt_ActualRF
+        '
+        Me.Txt_ActualRF.Location = New System.Drawing.Point(161, 28)
+        Me.Txt_ActualRF.Name = "Txt_ActualRF"
+        Me.Txt_ActualRF.Size = New System.Drawing.Size(35, 20)
+        Me.Txt_ActualRF.TabIndex = 15
+        '
+        'Scrl_IF
+        '
+        Me.Scrl_IF.Enabled = False
+        Me.Scrl_IF.Location = New System.Drawing.Point(203, 80)
+        Me.Scrl_IF.Name = "Scrl_IF"
+        Me.Scrl_IF.Size = New System.Drawing.Size(150, 15)
+        Me.Scrl_IF.TabIndex = 18
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(11, 31)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(57, 13)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "RF in MHz"
+        '
+        'Txt_ActualIF
+        '
+        Me.Txt_ActualIF.Location = New System.Drawing.Point(120, 104)
+        Me.Txt_ActualIF.Name = "Txt_ActualIF"
+        Me.Txt_ActualIF.Size = New System.Drawing.Size(35, 20)
+        Me.Txt_ActualIF.TabIndex = 10
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(11, 56)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(46, 13)
+        Me.Label2.TabIndex = 1
+        Me.Label2.Text = "LO MHz"
+        '
+        'Txt_ActualLO
+        '
+        Me.Txt_ActualLO.Location = New System.Drawing.Point(161, 53)
+        Me.Txt_ActualLO.Name = "Txt_ActualLO"
+        Me.Txt_ActualLO.Size = New System.Drawing.Size(35, 20)
+        Me.Txt_ActualLO.TabIndex = 16
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(86, 13)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(27, 13)
+        Me.Label3.TabIndex = 2
+        Me.Label3.Text = "Low"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(125, 13)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(29, 13)
+        Me.Label4.TabIndex = 3
+        Me.Label4.Text = "High"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(162, 13)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(37, 13)
+        Me.Label6.TabIndex = 14
+        Me.Label6.Text = "Actual"
+        '
+        'Scrl_LO
+        '
+        Me.Scrl_LO.Enabled = False
+        Me.Scrl_LO.Location = New System.Drawing.Point(203, 55)
+        Me.Scrl_LO.Name = "Scrl_LO"
+        Me.Scrl_LO.Size = New System.Drawing.Size(150, 15)
+        Me.Scrl_LO.TabIndex = 12
+        '
+        'Txt_LOlow
+        '
+        Me.Txt_LOlow.Location = New System.Drawing.Point(81, 53)
+        Me.Txt_LOlow.Name = "Txt_LOlow"
+        Me.Txt_LOlow.Size = New System.Drawing.Size(35, 20)
+        Me.Txt_LOlow.TabIndex = 6
+        Me.Txt_LOlow.Text = "2000"
+        '
+        'Txt_IFHi
+        '
+        Me.Txt_IFHi.Location = New System.Drawing.Point(120, 78)
+        Me.Txt_IFHi.Name = "Txt_IFHi"
+        Me.Txt_IFHi.Size = New System.Drawing.Size(35, 20)
+        Me.Txt_IFHi.TabIndex = 9
+        '
+        'Txt_LOHi
+        '
+        Me.Txt_LOHi.Location = New System.Drawing.Point(120, 53)
+        Me.Txt_LOHi.Name = "Txt_LOHi"
+        Me.Txt_LOHi.Size = New System.Drawing.Size(35, 20)
+        Me.Txt_LOHi.TabIndex = 7
+        Me.Txt_LOHi.Text = "2100"
+        '
+        'Txt_IFlow
+        '
+        Me.Txt_IFlow.Location = New System.Drawing.Point(81, 78)
+        Me.Txt_IFlow.Name = "Txt_IFlow"
+        Me.Txt_IFlow.Size = New System.Drawing.Size(35, 20)
+        Me.Txt_IFlow.TabIndex = 8
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(9, 81)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(71, 13)
+        Me.Label5.TabIndex = 8
+        Me.Label5.Text = "IF range MHz"
+        '
+        'Lbl_MouseFreq
+        '
+        Me.Lbl_MouseFreq.AutoSize = True
+        Me.Lbl_MouseFreq.Location = New System.Drawing.Point(192, 532)
+        Me.Lbl_MouseFreq.Name = "Lbl_MouseFreq"
+        Me.Lbl_MouseFreq.Size = New System.Drawing.Size(45, 13)
+        Me.Lbl_MouseFreq.TabIndex = 42
+        Me.Lbl_MouseFreq.Text = "Label18"
+        '
+        'PB
+        '
+        Me.PB.BackColor = System.Drawing.Color.DarkGray
+        Me.PB.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PB.Enabled = False
+        Me.PB.Location = New System.Drawing.Point(191, 249)
+        Me.PB.Name = "PB"
+        Me.PB.Size = New System.Drawing.Size(527, 279)
+        Me.PB.TabIndex = 41
+        Me.PB.TabStop = False
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(887, 24)
+        Me.MenuStrip1.TabIndex = 44
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'pict_TopBar
+        '
+        Me.pict_TopBar.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.pict_TopBar.BackColor = System.Drawing.Color.Red
+        Me.pict_TopBar.Location = New System.Drawing.Point(0, 25)
+        Me.pict_TopBar.Name = "pict_TopBar"
+        Me.pict_TopBar.Size = New System.Drawing.Size(887, 5)
+        Me.pict_TopBar.TabIndex = 45
+        Me.pict_TopBar.TabStop = False
+        '
+        'Conversion4
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(887, 651)
+        Me.Controls.Add(Me.pict_TopBar)
+        Me.Controls.Add(Me.Lbl_Mousedb)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.Lbl_MouseFreq)
+        Me.Controls.Add(Me.PB)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.Name = "Conversion4"
+        Me.Text = "Conversion4"
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        CType(Me.PB, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pict_TopBar, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ToolTip As ToolTip
+    Friend WithEvents Check_CoupleToLO1 As CheckBox
+    Friend WithEvents Chk_RFLO As CheckBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Combo_LOisolation As ComboBox
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Combo_HarmOrderLO As ComboBox
+    Friend WithEvents Label16 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Txt_RFdbm As TextBox
+    Friend WithEvents Txt_LOdbm As TextBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Label13 As Label
+    Friend WithEvents Txt_IFBW As TextBox
+    Friend WithEvents Combo_HarmOrderRF As ComboBox
+    Friend WithEvents Lbl_Mousedb As Label
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Txt_ActualRF As TextBox
+    Friend WithEvents Scrl_IF As HScrollBar
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Txt_ActualIF As TextBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Txt_ActualLO As TextBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Scrl_LO As HScrollBar
+    Friend WithEvents Txt_LOlow As TextBox
+    Friend WithEvents Txt_IFHi As TextBox
+    Friend WithEvents Txt_LOHi As TextBox
+    Friend WithEvents Txt_IFlow As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Lbl_MouseFreq As Label
+    Friend WithEvents PB As PictureBox
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents pict_TopBar As PictureBox
+End Class
