@@ -27,7 +27,7 @@ Public Class WebBrowser_TrialRequest
         End If
     End Sub
 
-    Private Sub Eindelijk()
+    Private Sub Eindelijk(sender As Object, e As CoreWebView2NavigationCompletedEventArgs)
 
         BrowserIsLoaded = True
         ' Hiding and reshowing the view makes it redraw once the page is in.

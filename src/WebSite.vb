@@ -22,7 +22,7 @@ Public Class WebSite
         End If
     End Sub
 
-    Private Sub Eindelijk()
+    Private Sub Eindelijk(sender As Object, e As CoreWebView2NavigationCompletedEventArgs)
         ' Restores the normal cursor once a navigation has completed.
         Cursor = Cursors.Default
     End Sub

@@ -1,0 +1,22 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class StartTests
+
+    <Fact>
+    Public Sub ACalculatorOpensWithItsIconAndReportsItsOpening()
+        Dim MsgFile As String = MyRootDirectory & "\WinRFCalc\Settings\Msg.txt"
+        If IO.File.Exists(MsgFile) Then IO.File.Delete(MsgFile)
+        Using F As New Clc_Friis
+            F.Show()
+            Application.DoEvents()
+            Assert.Equal(16, F.Icon.Width)
+            Assert.Contains("[OF]::" & MyRandomNumber & ";Clc_Friis*[/OF]", IO.File.ReadAllText(MsgFile))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheTimeServerCheckSeesTheServerThatAnswers()
+        Assert.True(New TextTools().CheckNISTConnection())
+    End Sub
+
+End Class
