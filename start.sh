@@ -1,8 +1,8 @@
 #!/bin/bash
 # Starts WinRFCalc on this machine: builds it, installs the support file where IconFile points
 # (MONO_IOMAP maps "\WinRFCalc\..." to /WinRFCalc/...), points the time server's name at this
-# machine and starts the time-server stand-in there, then runs the program (under xvfb-run when
-# there is no display). "source start.sh prepare" does all but the last step.
+# machine and starts the time-server stand-in there, then runs the program (under xvfb-run with the
+# openbox window manager when there is no display). "source start.sh prepare" does all but the last step.
 cd "$(dirname "${BASH_SOURCE[0]}")"
 export MONO_IOMAP=all
 dotnet build -v q -nologo src/WinRFCalc.vbproj || exit 1
@@ -15,6 +15,6 @@ if [ "$1" != prepare ]; then
     if [ -n "$DISPLAY" ]; then
         mono src/bin/Debug/net48/WinRFCalc.exe
     else
-        xvfb-run -a mono src/bin/Debug/net48/WinRFCalc.exe
+        xvfb-run -a bash -c "openbox > /dev/null 2>&1 & sleep 1; mono src/bin/Debug/net48/WinRFCalc.exe"
     fi
 fi

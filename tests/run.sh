@@ -7,7 +7,7 @@ source ./start.sh prepare
 dotnet build -v q -nologo tests/WinRFCalc.Tests.vbproj
 RUNNER="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 set +e
-xvfb-run -a mono "$RUNNER" tests/bin/Debug/net48/WinRFCalc.Tests.dll -noshadow -parallel none | tee /tmp/winrfcalc-tests.log
+xvfb-run -a bash -c "openbox > /dev/null 2>&1 & sleep 1; mono '$RUNNER' tests/bin/Debug/net48/WinRFCalc.Tests.dll -noshadow -parallel none" | tee /tmp/winrfcalc-tests.log
 rc=${PIPESTATUS[0]}
 total=$(grep -oE "Total: [0-9]+" /tmp/winrfcalc-tests.log | tail -1 | grep -oE "[0-9]+")
 failed=$(grep -oE "Failed: [0-9]+" /tmp/winrfcalc-tests.log | tail -1 | grep -oE "[0-9]+")
