@@ -42,7 +42,7 @@ Public Class Clc_IFSettingsForm
                 Group_IF4.Enabled = False
             End If
 
-            FilnSpur = "C:\Bestanden\SpurSim\defaultsettings.ini"
+            FilnSpur = GlobalsMixerSpurs.MyWorkingDir & "\Defaultsettings.ini"
 
             If (FileIO.FileSystem.FileExists(FilnSpur)) Then
                 Try

@@ -158,11 +158,31 @@ Public Class Conversion3
         Ymin = GH.GetYmin(PB, GrphMarginV)
         Lbl_Mousedb.Text = ""
         Lbl_MouseFreq.Text = ""
+        AddHandler Sweep.Chk_SwpRF.CheckedChanged, AddressOf Chk_SwpRF_CheckedChanged
+        AddHandler Sweep.Chk_SwpLO.CheckedChanged, AddressOf Chk_SwpLO_CheckedChanged
+        AddHandler Sweep.Btn_FillMatrix.Click, AddressOf Sweep_Buttons_Click
+        AddHandler Sweep.Btn_ShwMatrix.Click, AddressOf Sweep_Buttons_Click
+        AddHandler Sweep.Btn_SingleSweep.Click, AddressOf Sweep_Buttons_Click
         ' When another conversion stage drives this LO, the manual LO range controls are hidden.
         If LO_conv1_controls = "conversion3" Or LO_conv2_controls = "conversion3" Then
             Txt_LOlow.Visible = False
             Txt_LOHi.Visible = False
             Scrl_LO.Visible = False
+        End If
+    End Sub
+    ''' <summary>
+    ''' The Sweep form's buttons act on every stage that is open: fill or plot the matrix, or step
+    ''' the LO once across its range.
+    ''' </summary>
+    Private Sub Sweep_Buttons_Click(sender As Object, e As EventArgs)
+        If IsDisposed Then Exit Sub
+        If sender Is Sweep.Btn_FillMatrix Then FillMatrix()
+        If sender Is Sweep.Btn_ShwMatrix Then PlotMatrix()
+        If sender Is Sweep.Btn_SingleSweep Then
+            For V = 0 To Scrl_LO.Maximum
+                Scrl_LO.Value = V
+                Scrl_LO_Scroll(Scrl_LO, Nothing)
+            Next
         End If
     End Sub
     Private Sub FillMatrix() 'Calculate the mixing products

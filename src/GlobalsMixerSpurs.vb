@@ -17,7 +17,7 @@ Module GlobalsMixerSpurs
     'Spur table save array
     Public Pointer As Integer = 0
 
-    Public MyWorkingDir As String = ""
+    Public MyWorkingDir As String = MyRootDirectory & "\WinRFCalc\Settings"
 
     Public GrphMarginV As Double = 20
     Public GrphMarginH As Double = 10
