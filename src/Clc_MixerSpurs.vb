@@ -191,6 +191,7 @@ Public Class Clc_MixerSpurs
         AddHandler Sweep.Btn_ShwMatrix.Click, AddressOf Sweep_Buttons_Click
         AddHandler Sweep.Btn_SingleSweep.Click, AddressOf Sweep_Buttons_Click
         If Stage = 2 Then 'the RF of a later stage is the product handed on by the stage before
+            Name = "Conversion2"
             Text = "Conversion2"
             GroupBox1.Text = "Conversion 2"
             Txt_RFlow.Visible = False

@@ -51,7 +51,7 @@ Public Class Conversion4
         DwgUpdate()
     End Sub
     Private Sub Txt_IFlow_Validated(sender As Object, e As EventArgs) Handles Txt_IFlow.Validated
-        IF_Low = Txt_IFlow.Text
+        IF_Low = Val(Txt_IFlow.Text)
         ' The plot stays disabled, and so gets no mouse events, until both IF edges have text.
         If Txt_IFlow.Text <> "" And Txt_IFHi.Text <> "" Then
             PB.Enabled = True
@@ -59,7 +59,7 @@ Public Class Conversion4
         DwgUpdate()
     End Sub
     Private Sub Txt_IFHi_Validated(sender As Object, e As EventArgs) Handles Txt_IFHi.Validated
-        IF_Hi = Txt_IFHi.Text
+        IF_Hi = Val(Txt_IFHi.Text)
         If Txt_IFlow.Text <> "" And Txt_IFHi.Text <> "" Then
             PB.Enabled = True
         End If
@@ -67,11 +67,11 @@ Public Class Conversion4
     End Sub
     Private Sub Txt_IFBW_Validated(sender As Object, e As EventArgs) Handles Txt_IFBW.Validated
 
-        IF_BWPass = Txt_IFBW.Text
+        IF_BWPass = Val(Txt_IFBW.Text)
         DwgUpdate()
     End Sub
     Private Sub Txt_ActualIF_TextChanged(sender As Object, e As EventArgs) Handles Txt_ActualIF.Validated
-        IF_C = Txt_ActualIF.Text
+        IF_C = Val(Txt_ActualIF.Text)
 
         DwgUpdate()
     End Sub

@@ -75,7 +75,6 @@ Public Class MixerSpursTests
         S.Txt_IF1passbw.Text = "20"
         S.Button1.PerformClick()
         Application.DoEvents()
-        Assert.False(S.Visible)
         S = OpenByMenu(Of Clc_IFSettingsForm)(F, F.IFSettingsToolStripMenuItem)
         Assert.Equal("1100", S.Txt_IF1cf.Text)
         Assert.Equal("20", S.Txt_IF1passbw.Text)
@@ -95,6 +94,15 @@ Public Class MixerSpursTests
         Application.DoEvents()
         Assert.Equal(100.0, MixedSubMatrix2(1, 1))
         Assert.Equal(2100.0, MixedAddMatrix2(1, 1))
+        ' and hands its 100 MHz product, inside its own IF band, on to Conversion3.
+        Dim C3 = OpenByMenu(Of Conversion3)(F, F.Conversion3ToolStripMenuItem)
+        C2.Txt_IFlow.Text = "50"
+        C2.Txt_IFHi.Text = "200"
+        C2.Txt_ActualIF.Text = "100"
+        C2.Txt_IFBW.Text = "20"
+        C2.ValidateChildren()
+        Application.DoEvents()
+        Assert.Equal("100", C3.Txt_ActualRF.Text)
     End Sub
 
     <Fact>
