@@ -1,5 +1,5 @@
 #!/bin/bash
-# Starts WinRFCalc on this machine: builds it, installs the support file where IconFile points
+# Starts WinRFCalc on this machine: builds it, installs the support files where the program reads them (IconFile...)
 # (MONO_IOMAP maps "\WinRFCalc\..." to /WinRFCalc/...), points the time server's name at this
 # machine and starts the time-server stand-in there, then runs the program (under xvfb-run with the
 # openbox window manager when there is no display). "source start.sh prepare" does all but the last step.
@@ -7,8 +7,8 @@ cd "$(dirname "${BASH_SOURCE[0]}")"
 export MONO_IOMAP=all
 dotnet build -v q -nologo src/WinRFCalc.vbproj || exit 1
 dotnet build -v q -nologo stubs/TimeServer/TimeServer.vbproj || exit 1
-mkdir -p /WinRFCalc/Supportfiles/ProgramIcon
-cp Supportfiles/ProgramIcon/RF_Favicon.ico /WinRFCalc/Supportfiles/ProgramIcon/
+mkdir -p /WinRFCalc
+cp -r Supportfiles /WinRFCalc/
 grep -q " time.nist.gov" /etc/hosts || echo "127.0.0.1 time.nist.gov" >> /etc/hosts
 pgrep -f TimeServer.exe > /dev/null || (mono stubs/TimeServer/bin/Debug/net48/TimeServer.exe > /dev/null 2>&1 &)
 if [ "$1" != prepare ]; then
