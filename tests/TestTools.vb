@@ -10,12 +10,21 @@ Public Module TestTools
 
     ''' <summary>Activates the button's form and clicks the button, as a user does, and returns the form of type T that it opened.</summary>
     Public Function OpenBy(Of T As Form)(Button As Button) As T
-        Button.FindForm().Activate()
-        Application.DoEvents()
+        Focus(Button.FindForm())
         Button.PerformClick()
         Application.DoEvents()
         Return Application.OpenForms.OfType(Of T)().Last()
     End Function
+
+    ''' <summary>Activates the form and waits until the window manager has made it the active one.</summary>
+    Public Sub Focus(F As Form)
+        F.Activate()
+        For I = 1 To 200
+            Application.DoEvents()
+            If Form.ActiveForm Is F Then Exit Sub
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
 
     ''' <summary>Closes every open form, so that the next test starts from none.</summary>
     Public Sub CloseAll()

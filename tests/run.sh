@@ -9,10 +9,10 @@ RUNNER="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 set +e
 xvfb-run -a bash -c "openbox > /dev/null 2>&1 & sleep 1; mono '$RUNNER' tests/bin/Debug/net48/WinRFCalc.Tests.dll -noshadow -parallel none" | tee /tmp/winrfcalc-tests.log
 rc=${PIPESTATUS[0]}
-total=$(grep -oE "Total: [0-9]+" /tmp/winrfcalc-tests.log | tail -1 | grep -oE "[0-9]+")
-failed=$(grep -oE "Failed: [0-9]+" /tmp/winrfcalc-tests.log | tail -1 | grep -oE "[0-9]+")
-errors=$(grep -oE "Errors: [0-9]+" /tmp/winrfcalc-tests.log | tail -1 | grep -oE "[0-9]+")
-skipped=$(grep -oE "Skipped: [0-9]+" /tmp/winrfcalc-tests.log | tail -1 | grep -oE "[0-9]+")
+total=$(grep -aoE "Total: [0-9]+" /tmp/winrfcalc-tests.log | tail -1 | grep -aoE "[0-9]+")
+failed=$(grep -aoE "Failed: [0-9]+" /tmp/winrfcalc-tests.log | tail -1 | grep -aoE "[0-9]+")
+errors=$(grep -aoE "Errors: [0-9]+" /tmp/winrfcalc-tests.log | tail -1 | grep -aoE "[0-9]+")
+skipped=$(grep -aoE "Skipped: [0-9]+" /tmp/winrfcalc-tests.log | tail -1 | grep -aoE "[0-9]+")
 failed=$(( ${failed:-0} + ${errors:-0} ))
 echo "$(( ${total:-0} - ${failed} - ${skipped:-0} )) passed, ${failed} failed"
 [ "$rc" = 0 ] && [ -n "$total" ] && [ "$failed" = 0 ]
