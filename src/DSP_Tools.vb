@@ -25,6 +25,19 @@ Public Class DSP_Tools
         ToolTip1.ReshowDelay = 10
     End Sub
 
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        Close()
+    End Sub
+
+    Private Sub FeedbackToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FeedbackToolStripMenuItem.Click
+        Me.Cursor = Cursors.AppStarting
+        screen = Screen.FromControl(Form.ActiveForm)
+        WebSite.StartPosition = FormStartPosition.Manual
+        WebSite.Location = screen.Bounds.Location + New Point(50, 50)
+        WebURI = New Uri("https://feedback-portal.example/Contact/")
+        WebSite.Show()
+    End Sub
+
     Private Sub txt_DSP_Click(sender As System.Object, e As System.EventArgs) Handles txt_FIRdesign.Click
         ' Each tool opens 400 pixels right and down from the top-left corner of the screen showing
         ' the active form, so it appears on that same monitor.
