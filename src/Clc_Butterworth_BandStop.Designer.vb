@@ -135,7 +135,7 @@ Partial Class Clc_Butterworth_BandStop
         Me.ud_Flow.Location = New System.Drawing.Point(130, 62)
         Me.ud_Flow.DecimalPlaces = 3
         Me.ud_Flow.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.ud_Flow.Minimum = New Decimal(New Integer() {1, 0, 0, 3})
+        Me.ud_Flow.Minimum = New Decimal(New Integer() {1, 0, 0, 196608})
         Me.ud_Flow.Name = "ud_Flow"
         Me.ud_Flow.Size = New System.Drawing.Size(100, 20)
         Me.ud_Flow.Value = New Decimal(New Integer() {100, 0, 0, 0})
@@ -152,7 +152,7 @@ Partial Class Clc_Butterworth_BandStop
         Me.ud_Fhigh.Location = New System.Drawing.Point(130, 89)
         Me.ud_Fhigh.DecimalPlaces = 3
         Me.ud_Fhigh.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.ud_Fhigh.Minimum = New Decimal(New Integer() {1, 0, 0, 3})
+        Me.ud_Fhigh.Minimum = New Decimal(New Integer() {1, 0, 0, 196608})
         Me.ud_Fhigh.Name = "ud_Fhigh"
         Me.ud_Fhigh.Size = New System.Drawing.Size(100, 20)
         Me.ud_Fhigh.Value = New Decimal(New Integer() {110, 0, 0, 0})

@@ -132,7 +132,7 @@ Partial Class Clc_Butterworth_LowPass
         Me.ud_Fc.Location = New System.Drawing.Point(130, 62)
         Me.ud_Fc.DecimalPlaces = 3
         Me.ud_Fc.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.ud_Fc.Minimum = New Decimal(New Integer() {1, 0, 0, 3})
+        Me.ud_Fc.Minimum = New Decimal(New Integer() {1, 0, 0, 196608})
         Me.ud_Fc.Name = "ud_Fc"
         Me.ud_Fc.Size = New System.Drawing.Size(100, 20)
         Me.ud_Fc.Value = New Decimal(New Integer() {100, 0, 0, 0})

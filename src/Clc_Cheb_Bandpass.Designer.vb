@@ -138,7 +138,7 @@ Partial Class Clc_Cheb_Bandpass
         Me.ud_Flow.Location = New System.Drawing.Point(130, 62)
         Me.ud_Flow.DecimalPlaces = 3
         Me.ud_Flow.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.ud_Flow.Minimum = New Decimal(New Integer() {1, 0, 0, 3})
+        Me.ud_Flow.Minimum = New Decimal(New Integer() {1, 0, 0, 196608})
         Me.ud_Flow.Name = "ud_Flow"
         Me.ud_Flow.Size = New System.Drawing.Size(100, 20)
         Me.ud_Flow.Value = New Decimal(New Integer() {100, 0, 0, 0})
@@ -155,7 +155,7 @@ Partial Class Clc_Cheb_Bandpass
         Me.ud_Fhigh.Location = New System.Drawing.Point(130, 89)
         Me.ud_Fhigh.DecimalPlaces = 3
         Me.ud_Fhigh.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.ud_Fhigh.Minimum = New Decimal(New Integer() {1, 0, 0, 3})
+        Me.ud_Fhigh.Minimum = New Decimal(New Integer() {1, 0, 0, 196608})
         Me.ud_Fhigh.Name = "ud_Fhigh"
         Me.ud_Fhigh.Size = New System.Drawing.Size(100, 20)
         Me.ud_Fhigh.Value = New Decimal(New Integer() {110, 0, 0, 0})
@@ -187,12 +187,12 @@ Partial Class Clc_Cheb_Bandpass
         '
         Me.ud_Ripple.Location = New System.Drawing.Point(130, 143)
         Me.ud_Ripple.DecimalPlaces = 2
-        Me.ud_Ripple.Increment = New Decimal(New Integer() {1, 0, 0, 1})
+        Me.ud_Ripple.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.ud_Ripple.Maximum = New Decimal(New Integer() {3, 0, 0, 0})
-        Me.ud_Ripple.Minimum = New Decimal(New Integer() {1, 0, 0, 2})
+        Me.ud_Ripple.Minimum = New Decimal(New Integer() {1, 0, 0, 131072})
         Me.ud_Ripple.Name = "ud_Ripple"
         Me.ud_Ripple.Size = New System.Drawing.Size(100, 20)
-        Me.ud_Ripple.Value = New Decimal(New Integer() {5, 0, 0, 1})
+        Me.ud_Ripple.Value = New Decimal(New Integer() {5, 0, 0, 65536})
         '
         'cbo_Unit
         '

@@ -135,7 +135,7 @@ Partial Class Clc_Cheb_LowPass
         Me.ud_Fc.Location = New System.Drawing.Point(130, 62)
         Me.ud_Fc.DecimalPlaces = 3
         Me.ud_Fc.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.ud_Fc.Minimum = New Decimal(New Integer() {1, 0, 0, 3})
+        Me.ud_Fc.Minimum = New Decimal(New Integer() {1, 0, 0, 196608})
         Me.ud_Fc.Name = "ud_Fc"
         Me.ud_Fc.Size = New System.Drawing.Size(100, 20)
         Me.ud_Fc.Value = New Decimal(New Integer() {100, 0, 0, 0})
@@ -167,12 +167,12 @@ Partial Class Clc_Cheb_LowPass
         '
         Me.ud_Ripple.Location = New System.Drawing.Point(130, 116)
         Me.ud_Ripple.DecimalPlaces = 2
-        Me.ud_Ripple.Increment = New Decimal(New Integer() {1, 0, 0, 1})
+        Me.ud_Ripple.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.ud_Ripple.Maximum = New Decimal(New Integer() {3, 0, 0, 0})
-        Me.ud_Ripple.Minimum = New Decimal(New Integer() {1, 0, 0, 2})
+        Me.ud_Ripple.Minimum = New Decimal(New Integer() {1, 0, 0, 131072})
         Me.ud_Ripple.Name = "ud_Ripple"
         Me.ud_Ripple.Size = New System.Drawing.Size(100, 20)
-        Me.ud_Ripple.Value = New Decimal(New Integer() {5, 0, 0, 1})
+        Me.ud_Ripple.Value = New Decimal(New Integer() {5, 0, 0, 65536})
         '
         'cbo_Unit
         '

@@ -1,0 +1,104 @@
+''' <summary>
+''' The Filters switchboard and the LC ladder calculators behind it. Hand values: Butterworth
+''' g(k) = 2 sin((2k-1)π/2N); Chebyshev 0.5 dB tables N=3: 1.5963, 1.0967, 1.5963; N=2: 1.4029,
+''' 0.7071, load 1.9841. LP: C = g/(ωc Z0), L = g Z0/ωc; HP: L = Z0/(ωc g), C = 1/(ωc g Z0);
+''' BP (ω0² = ω1 ω2, B = ω2-ω1): shunt C = g/(Z0 B), L = Z0 B/(ω0² g), series L = g Z0/B,
+''' C = B/(ω0² g Z0); BS: shunt L = Z0/(g B), C = g B/(Z0 ω0²), series L = g Z0 B/ω0²,
+''' C = 1/(g Z0 B).
+''' </summary>
+Public Class FiltersTests
+    Implements IDisposable
+
+    Public Sub New()
+        ProVersion = True
+    End Sub
+
+    Private Function Butterworth() As Clc_Butterworth_Filters
+        Return OpenBy(Of Clc_Butterworth_Filters)(Opened(New Clc_SWB_Filters).btn_OpenButterworth)
+    End Function
+
+    Private Function Chebyshev() As Clc_Chebyshev_Filters
+        Return OpenBy(Of Clc_Chebyshev_Filters)(Opened(New Clc_SWB_Filters).btn_OpenChebyshev)
+    End Function
+
+    Private Shared Function LastS21(ZG As ZedGraph.ZedGraphControl) As Double
+        Return ZG.GraphPane.CurveList(0).Points(400).Y
+    End Function
+
+    <Fact>
+    Public Sub ButterworthLowPass3rdOrder100MHz()
+        Dim F = OpenBy(Of Clc_Butterworth_LowPass)(Butterworth().btn_BW_LP)
+        ' 1/(2π·100 MHz·50) = 31.831 pF, 2·50/(2π·100 MHz) = 159.155 nH
+        Assert.Equal("g1 = 1.0000  shunt    C1 = 31.831 pF", F.lst_Result.Items(0))
+        Assert.Equal("g2 = 2.0000  series   L2 = 159.155 nH", F.lst_Result.Items(1))
+        Assert.Equal("g3 = 1.0000  shunt    C3 = 31.831 pF", F.lst_Result.Items(2))
+        Assert.Equal("g4 = 1.0000   load 50.00 Ω", F.lst_Result.Items(3))
+        ' At 3 fc: -10 log(1 + 3^6) = -28.63 dB
+        Assert.Equal(-28.63, LastS21(F.ZG_S21), 2)
+    End Sub
+
+    <Fact>
+    Public Sub ButterworthHighPass2ndOrder()
+        Dim F = OpenBy(Of Clc_Butterworth_HighPass)(Butterworth().btn_BW_HP)
+        F.ud_Order.Value = 2
+        ' g = √2: 50/(2π·100 MHz·√2) = 56.270 nH, 1/(2π·100 MHz·√2·50) = 22.508 pF
+        Assert.Equal("g1 = 1.4142  shunt    L1 = 56.270 nH", F.lst_Result.Items(0))
+        Assert.Equal("g2 = 1.4142  series   C2 = 22.508 pF", F.lst_Result.Items(1))
+    End Sub
+
+    <Fact>
+    Public Sub ButterworthBandPass1stOrderAndWrongEdges()
+        Dim F = OpenBy(Of Clc_Butterworth_BandPass)(Butterworth().btn_BW_BP)
+        F.ud_Order.Value = 1
+        ' 100..110 MHz, g1 = 2: 636.620 pF, 3.617 nH
+        Assert.Equal("g1 = 2.0000  shunt    L1 = 3.617 nH   C1 = 636.620 pF", F.lst_Result.Items(0))
+        F.ud_Fhigh.Value = 90
+        Assert.Equal("The upper edge must be above the lower edge", F.lst_Result.Items(0))
+        Assert.Empty(F.ZG_S21.GraphPane.CurveList)
+    End Sub
+
+    <Fact>
+    Public Sub ButterworthBandStop1stOrder()
+        Dim F = OpenBy(Of Clc_Butterworth_BandStop)(Butterworth().btn_BW_BS)
+        F.ud_Order.Value = 1
+        ' 100..110 MHz, g1 = 2: 50/(2·2π·10 MHz) = 397.887 nH, 2·2π·10 MHz/(50 ω0²) = 5.787 pF
+        Assert.Equal("g1 = 2.0000  shunt    L1 = 397.887 nH   C1 = 5.787 pF", F.lst_Result.Items(0))
+    End Sub
+
+    <Fact>
+    Public Sub ChebyshevLowPass3rdOrderHalfdB()
+        Dim F = OpenBy(Of Clc_Cheb_LowPass)(Chebyshev().btn_CH_LP)
+        Assert.Equal("g1 = 1.5963  shunt    C1 = 50.813 pF", F.lst_Result.Items(0))
+        Assert.Equal("g2 = 1.0967  series   L2 = 87.271 nH", F.lst_Result.Items(1))
+        Assert.Equal("g4 = 1.0000   load 50.00 Ω", F.lst_Result.Items(3))
+        ' At 3 fc: -10 log(1 + (10^0.05 - 1)·T3(3)²), T3(3) = 99: -30.78 dB
+        Assert.Equal(-30.78, LastS21(F.ZG_S21), 2)
+    End Sub
+
+    <Fact>
+    Public Sub ChebyshevHighPass3rdOrder()
+        Dim F = OpenBy(Of Clc_Cheb_HighPass)(Chebyshev().btn_CH_HP)
+        Assert.Equal("g1 = 1.5963  shunt    L1 = 49.850 nH", F.lst_Result.Items(0))
+        Assert.Equal("g2 = 1.0967  series   C2 = 29.025 pF", F.lst_Result.Items(1))
+    End Sub
+
+    <Fact>
+    Public Sub ChebyshevBandPassEvenOrderEndsInAnotherLoad()
+        Dim F = OpenBy(Of Clc_Cheb_Bandpass)(Chebyshev().btn_CH_BP)
+        F.ud_Order.Value = 2
+        Assert.Equal("g1 = 1.4029  shunt    L1 = 5.157 nH   C1 = 446.571 pF", F.lst_Result.Items(0))
+        Assert.Equal("g2 = 0.7071  series   L2 = 562.680 nH   C2 = 4.092 pF", F.lst_Result.Items(1))
+        Assert.Equal("g3 = 1.9841   load 99.21 Ω", F.lst_Result.Items(2))
+    End Sub
+
+    <Fact>
+    Public Sub ChebyshevBandStop3rdOrder()
+        Dim F = OpenBy(Of Clc_Cheb_Bandstop)(Chebyshev().btn_CH_BS)
+        Assert.Equal("g1 = 1.5963  shunt    L1 = 498.502 nH   C1 = 4.619 pF", F.lst_Result.Items(0))
+        Assert.Equal("g2 = 1.0967  series   L2 = 7.934 nH   C2 = 290.248 pF", F.lst_Result.Items(1))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+End Class
