@@ -18,11 +18,15 @@ Module LCLadder
         Ladder(Transform, g, F1, F2, Z0, Unit, lst, ZG)
     End Sub
 
-    ''' <summary>
-    ''' Chebyshev prototype for a pass-band ripple in dB; an even order ends in a load of
-    ''' Z0 * g(N+1).
-    ''' </summary>
     Public Sub Chebyshev(Transform As String, N As Integer, RippledB As Double, F1 As Double, F2 As Double, Z0 As Double, Unit As String, lst As ListBox, ZG As ZedGraphControl)
+        Ladder(Transform, ChebyshevG(N, RippledB), F1, F2, Z0, Unit, lst, ZG)
+    End Sub
+
+    ''' <summary>
+    ''' Chebyshev prototype g(0..N+1) for a pass-band ripple in dB; an even order ends in a load
+    ''' of g(N+1).
+    ''' </summary>
+    Public Function ChebyshevG(N As Integer, RippledB As Double) As Double()
         Dim g(N + 1) As Double
         Dim Beta As Double = Math.Log(1 / Math.Tanh(RippledB / 17.37))
         Dim Gam As Double = Math.Sinh(Beta / (2 * N))
@@ -37,8 +41,8 @@ Module LCLadder
             g(k) = 4 * a(k - 1) * a(k) / (b(k - 1) * g(k - 1))
         Next
         g(N + 1) = If(N Mod 2 = 1, 1, (1 / Math.Tanh(Beta / 4)) ^ 2)
-        Ladder(Transform, g, F1, F2, Z0, Unit, lst, ZG)
-    End Sub
+        Return g
+    End Function
 
     Public Function UnitFactor(Unit As String) As Double
         Select Case Unit

@@ -13,12 +13,24 @@ Public Class FiltersTests
         ProVersion = True
     End Sub
 
+    ''' <summary>The switchboard, shown and active (the window manager may take a moment).</summary>
+    Friend Shared Function Switchboard(Of T As Form)(F As T) As T
+        Opened(F)
+        For i = 1 To 200
+            If Form.ActiveForm Is F Then Exit For
+            F.Activate()
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+        Return F
+    End Function
+
     Private Function Butterworth() As Clc_Butterworth_Filters
-        Return OpenBy(Of Clc_Butterworth_Filters)(Opened(New Clc_SWB_Filters).btn_OpenButterworth)
+        Return OpenBy(Of Clc_Butterworth_Filters)(Switchboard(New Clc_SWB_Filters).btn_OpenButterworth)
     End Function
 
     Private Function Chebyshev() As Clc_Chebyshev_Filters
-        Return OpenBy(Of Clc_Chebyshev_Filters)(Opened(New Clc_SWB_Filters).btn_OpenChebyshev)
+        Return OpenBy(Of Clc_Chebyshev_Filters)(Switchboard(New Clc_SWB_Filters).btn_OpenChebyshev)
     End Function
 
     Private Shared Function LastS21(ZG As ZedGraph.ZedGraphControl) As Double
@@ -96,6 +108,35 @@ Public Class FiltersTests
         Dim F = OpenBy(Of Clc_Cheb_Bandstop)(Chebyshev().btn_CH_BS)
         Assert.Equal("g1 = 1.5963  shunt    L1 = 498.502 nH   C1 = 4.619 pF", F.lst_Result.Items(0))
         Assert.Equal("g2 = 1.0967  series   L2 = 7.934 nH   C2 = 290.248 pF", F.lst_Result.Items(1))
+    End Sub
+
+    ''' Interdigital, 5 rods, 0.1 dB (g = 1.1468, 1.3712, 1.9750, ...), 1 GHz, 50 MHz (W = 0.05), H 1 in,
+    ''' D 0.375 in: ln coth(πD/4H) = 1.2507, k12 = W/√(g1 g2) = 0.0399, S = (2H/π) atanh(e^(-k·1.2507))
+    ''' = 1.175 in; λ/4 = 2.951 in; Zrod = 60·1.2507 = 75.0 Ω; tap (2L/π) asin√(π·75.0/(4·50·g1/W)) = 0.430 in.
+    <Fact>
+    Public Sub InterdigitalFilterWithItsResponseAndBox()
+        Dim F = OpenBy(Of Clc_IntDigFilter)(Switchboard(New Clc_SWB_Filters).btn_InterDigital)
+        Assert.Equal("Rod 1:  g = 1.1468   position 1.000 in", F.lst_Result.Items(0))
+        Assert.Equal("k12 = 0.0399   spacing 1.175 in", F.lst_Result.Items(5))
+        Assert.Equal("Rod length 2.951 in, rod impedance 75.0 Ω", F.lst_Result.Items(9))
+        Assert.Equal("Tap 0.430 in from the grounded end", F.lst_Result.Items(10))
+        Assert.Equal("Box 6.873 x 3.951 x 1.000 in", F.lst_Result.Items(11))
+        Dim Graph = OpenBy(Of Clc_Graph_IDF)(F.btn_Graph)
+        ' 0 dB at F0; at 1100 MHz Ω = 20(1.1 - 1/1.1) = 3.818, -10 log(1 + 0.0233 T5(3.818)²) = -65.18 dB
+        Assert.Equal(0, Graph.ZG_Filter.GraphPane.CurveList(0).Points(100).Y, 3)
+        Assert.Equal(-65.18, Graph.ZG_Filter.GraphPane.CurveList(0).Points(200).Y, 2)
+        Dim Box = OpenBy(Of Clc_IDF_Mechanical)(F.btn_Mechanical)
+        Assert.Equal("Inch", Box.ToolStripStatusLabel1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub InterdigitalFilterInCmAndWithATooThickRod()
+        Dim F = OpenBy(Of Clc_IntDigFilter)(Switchboard(New Clc_SWB_Filters).btn_InterDigital)
+        F.CmToolStripMenuItem.PerformClick()
+        Assert.Equal("Rod length 7.495 cm, rod impedance 75.0 Ω", F.lst_Result.Items(9))
+        F.ud_D.Value = 1.5
+        Assert.Equal("The rod diameter must be below the ground-plane spacing H and", F.lst_Result.Items(0))
+        F.InchToolStripMenuItem.PerformClick()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
