@@ -106,6 +106,10 @@ Public Class Bin_Calc
         ConvertAll()
     End Sub
 
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
     Private Sub FeedbackToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FeedbackToolStripMenuItem.Click
         Me.Cursor = Cursors.AppStarting
         screen = Screen.FromControl(System.Windows.Forms.Form.ActiveForm)

@@ -321,8 +321,8 @@ Public Class Clc_FIRfilter_Design
             ' Only bins 0 to 511, from 0 to FS/2, are scanned. The peak found here is subtracted
             ' in the plot loop so the curve's top sits at 0. A zero-magnitude bin gives negative
             ' infinity from Math.Log and never becomes the peak.
-            If (10.0 * Math.Log(Math.Sqrt((Coef_Real(i) * Coef_Real(i) + (Coef_Imag(i) * Coef_Imag(i))))) > MaxVal) Then
-                MaxVal = (10.0 * Math.Log(Math.Sqrt((Coef_Real(i) * Coef_Real(i) + (Coef_Imag(i) * Coef_Imag(i))))))
+            If (20.0 * Math.Log10(Math.Sqrt((Coef_Real(i) * Coef_Real(i) + (Coef_Imag(i) * Coef_Imag(i))))) > MaxVal) Then
+                MaxVal = (20.0 * Math.Log10(Math.Sqrt((Coef_Real(i) * Coef_Real(i) + (Coef_Imag(i) * Coef_Imag(i))))))
             End If
         Next
 
@@ -394,7 +394,7 @@ Public Class Clc_FIRfilter_Design
         Me.ZG_Coef.Refresh()
 
         For i = 0 To 512 - 1
-            FltLogMag(i) = 10.0 * Math.Log(Math.Sqrt((Coef_Real(i) * Coef_Real(i) + (Coef_Imag(i) * Coef_Imag(i))))) - MaxVal
+            FltLogMag(i) = 20.0 * Math.Log10(Math.Sqrt((Coef_Real(i) * Coef_Real(i) + (Coef_Imag(i) * Coef_Imag(i))))) - MaxVal
             FltPhase(i) = Math.Atan2(Coef_Imag(i), Coef_Real(i))
             ' Int drops the fraction, so X values are whole hertz.
             S21_List.Add(Int(CDbl(i) * Delta_Freq), FltLogMag(i))
