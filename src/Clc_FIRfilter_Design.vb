@@ -320,7 +320,7 @@ Public Class Clc_FIRfilter_Design
         For i = 0 To 512 - 1
             ' Only bins 0 to 511, from 0 to FS/2, are scanned. The peak found here is subtracted
             ' in the plot loop so the curve's top sits at 0. A zero-magnitude bin gives negative
-            ' infinity from Math.Log and never becomes the peak.
+            ' infinity from Math.Log10 and never becomes the peak.
             If (20.0 * Math.Log10(Math.Sqrt((Coef_Real(i) * Coef_Real(i) + (Coef_Imag(i) * Coef_Imag(i))))) > MaxVal) Then
                 MaxVal = (20.0 * Math.Log10(Math.Sqrt((Coef_Real(i) * Coef_Real(i) + (Coef_Imag(i) * Coef_Imag(i))))))
             End If

@@ -25,12 +25,27 @@ Public Class FiltersTests
         Return F
     End Function
 
+    ''' <summary>Runs the action, closing each message box it shows; returns their captions.</summary>
+    Friend Shared Function MessageCaptions(Action As Action) As List(Of String)
+        Dim Captions As New List(Of String)
+        Dim T As New Timer With {.Interval = 100}
+        AddHandler T.Tick, Sub()
+                               For Each F In Application.OpenForms.Cast(Of Form).ToList()
+                                   If F.GetType().Name = "MessageBoxForm" Then Captions.Add(F.Text) : F.Close()
+                               Next
+                           End Sub
+        T.Start()
+        Action()
+        T.Stop()
+        Return Captions
+    End Function
+
     Private Function Butterworth() As Clc_Butterworth_Filters
-        Return OpenBy(Of Clc_Butterworth_Filters)(Switchboard(New Clc_SWB_Filters).btn_OpenButterworth)
+        Return Switchboard(OpenBy(Of Clc_Butterworth_Filters)(Switchboard(New Clc_SWB_Filters).btn_OpenButterworth))
     End Function
 
     Private Function Chebyshev() As Clc_Chebyshev_Filters
-        Return OpenBy(Of Clc_Chebyshev_Filters)(Switchboard(New Clc_SWB_Filters).btn_OpenChebyshev)
+        Return Switchboard(OpenBy(Of Clc_Chebyshev_Filters)(Switchboard(New Clc_SWB_Filters).btn_OpenChebyshev))
     End Function
 
     Private Shared Function LastS21(ZG As ZedGraph.ZedGraphControl) As Double
@@ -137,6 +152,33 @@ Public Class FiltersTests
         F.ud_D.Value = 1.5
         Assert.Equal("The rod diameter must be below the ground-plane spacing H and", F.lst_Result.Items(0))
         F.InchToolStripMenuItem.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub ImpedanceMatchingAt76MHzAndTheRatioCheck()
+        Dim F = OpenBy(Of Clc_Impedance_Matching)(Switchboard(New Clc_SWB_Filters).btn_impMatch)
+        F.btn_Calculate.PerformClick()
+        ' RG 10, RL 50: Q = √(50/10 - 1) = 2, XL = Q·RG = 20, XC = RL/Q = 25,
+        ' L = 20/(2π·76 MHz) = 4.19E-08, C = 1/(2π·76 MHz·25) = 8.38E-11, BW = 76/2
+        Assert.Equal("2.0", F.txt_Qa.Text)
+        Assert.Equal("4.19E-08", F.txt_La.Text)
+        Assert.Equal("8.38E-11", F.txt_Ca.Text)
+        Assert.Equal("38.0", F.txt_BWa.Text)
+        F.txt_RGa.Text = "60"
+        Assert.Equal({"Ratio RG vs. RL in A)"}, MessageCaptions(Sub() F.btn_Calculate.PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub Hybrid3dBAt100MHzAnd1GHz()
+        Dim F = OpenBy(Of Clc_3dBHybrid)(Switchboard(New Clc_SWB_Filters).btn_3dBHybrid)
+        F.ud_Frequency.Value = 100
+        ' Zs = 50/√2: L1 = Zs/ω = 5.63E-08, L2 = 50/ω = 7.96E-08, C = (1/ω)(1/Zs + 1/50) = 7.68E-11
+        Assert.Equal("5.63E-08", F.txt_L1.Text)
+        Assert.Equal("7.96E-08", F.txt_L2.Text)
+        Assert.Equal("7.68E-11", F.txt_C.Text)
+        F.cbo_FreqMult.SelectedIndex = 1
+        F.ud_Frequency.Value = 1
+        Assert.Equal("5.63E-09", F.txt_L1.Text)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
