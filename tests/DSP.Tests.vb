@@ -78,5 +78,6 @@ Public Class DSPTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAll()
+        ProVersion = False
     End Sub
 End Class

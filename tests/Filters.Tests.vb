@@ -183,5 +183,6 @@ Public Class FiltersTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAll()
+        ProVersion = False
     End Sub
 End Class
