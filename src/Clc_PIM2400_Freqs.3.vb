@@ -274,31 +274,31 @@ Partial Public Class Clc_PIM2400_Freqs
     PS.RX8 = ud_RX8.Value
   End Sub
 
-  Private Sub ud_RX9_ValueChanged(sender As Object, e As EventArgs)
+  Private Sub ud_RX9_ValueChanged(sender As Object, e As EventArgs) Handles ud_RX9.ValueChanged
     PS.RX9 = ud_RX9.Value
   End Sub
 
-  Private Sub ud_RX10_ValueChanged(sender As Object, e As EventArgs)
+  Private Sub ud_RX10_ValueChanged(sender As Object, e As EventArgs) Handles ud_RX10.ValueChanged
     PS.RX10 = ud_RX10.Value
   End Sub
 
-  Private Sub ud_RX11_ValueChanged(sender As Object, e As EventArgs)
+  Private Sub ud_RX11_ValueChanged(sender As Object, e As EventArgs) Handles ud_RX11.ValueChanged
     PS.RX11 = ud_RX11.Value
   End Sub
 
-  Private Sub ud_RX12_ValueChanged(sender As Object, e As EventArgs)
+  Private Sub ud_RX12_ValueChanged(sender As Object, e As EventArgs) Handles ud_RX12.ValueChanged
     PS.RX12 = ud_RX12.Value
   End Sub
 
-  Private Sub ud_RX13_ValueChanged(sender As Object, e As EventArgs)
+  Private Sub ud_RX13_ValueChanged(sender As Object, e As EventArgs) Handles ud_RX13.ValueChanged
     PS.RX13 = ud_RX13.Value
   End Sub
 
-  Private Sub ud_RX14_ValueChanged(sender As Object, e As EventArgs)
+  Private Sub ud_RX14_ValueChanged(sender As Object, e As EventArgs) Handles ud_RX14.ValueChanged
     PS.RX14 = ud_RX14.Value
   End Sub
 
-  Private Sub ud_RX15_ValueChanged(sender As Object, e As EventArgs)
+  Private Sub ud_RX15_ValueChanged(sender As Object, e As EventArgs) Handles ud_RX15.ValueChanged
     PS.RX15 = ud_RX15.Value
   End Sub
 
@@ -346,23 +346,23 @@ Partial Public Class Clc_PIM2400_Freqs
     PS.RW9En = chk_RW9.Checked
   End Sub
 
-  Private Sub chk_RW10_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub chk_RW10_CheckedChanged(sender As Object, e As EventArgs) Handles chk_RW10.CheckedChanged
     PS.RW10En = chk_RW10.Checked
   End Sub
 
-  Private Sub chk_RW11_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub chk_RW11_CheckedChanged(sender As Object, e As EventArgs) Handles chk_RW11.CheckedChanged
     PS.RW11En = chk_RW11.Checked
   End Sub
 
-  Private Sub chk_RW12_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub chk_RW12_CheckedChanged(sender As Object, e As EventArgs) Handles chk_RW12.CheckedChanged
     PS.RW12En = chk_RW12.Checked
   End Sub
 
-  Private Sub chk_RW13_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub chk_RW13_CheckedChanged(sender As Object, e As EventArgs) Handles chk_RW13.CheckedChanged
     PS.RW13En = chk_RW13.Checked
   End Sub
 
-  Private Sub chk_RW14_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub chk_RW14_CheckedChanged(sender As Object, e As EventArgs) Handles chk_RW14.CheckedChanged
     PS.RW14En = chk_RW14.Checked
   End Sub
 
@@ -410,19 +410,19 @@ Partial Public Class Clc_PIM2400_Freqs
     PS.RW8 = ud_RW8.Value
   End Sub
 
-  Private Sub ud_RW9_ValueChanged(sender As Object, e As EventArgs)
+  Private Sub ud_RW9_ValueChanged(sender As Object, e As EventArgs) Handles ud_RW9.ValueChanged
     PS.RW9 = ud_RW9.Value
   End Sub
 
-  Private Sub ud_RW10_ValueChanged(sender As Object, e As EventArgs)
+  Private Sub ud_RW10_ValueChanged(sender As Object, e As EventArgs) Handles ud_RW10.ValueChanged
     PS.RW10 = ud_RW10.Value
   End Sub
 
-  Private Sub ud_RW11_ValueChanged(sender As Object, e As EventArgs)
+  Private Sub ud_RW11_ValueChanged(sender As Object, e As EventArgs) Handles ud_RW11.ValueChanged
     PS.RW11 = ud_RW11.Value
   End Sub
 
-  Private Sub ud_RW12_ValueChanged(sender As Object, e As EventArgs)
+  Private Sub ud_RW12_ValueChanged(sender As Object, e As EventArgs) Handles ud_RW12.ValueChanged
     PS.RW12 = ud_RW12.Value
   End Sub
 
@@ -481,31 +481,31 @@ Partial Public Class Clc_PIM2400_Freqs
     PS.BW8 = cbo_BW8.Text
   End Sub
 
-  Private Sub cbo_BW9_SelectedIndexChanged(sender As Object, e As EventArgs)
+  Private Sub cbo_BW9_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo_BW9.SelectedIndexChanged
     PS.BW9 = cbo_BW9.Text
   End Sub
 
-  Private Sub cbo_BW10_SelectedIndexChanged(sender As Object, e As EventArgs)
+  Private Sub cbo_BW10_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo_BW10.SelectedIndexChanged
     PS.BW10 = cbo_BW10.Text
   End Sub
 
-  Private Sub cbo_BW11_SelectedIndexChanged(sender As Object, e As EventArgs)
+  Private Sub cbo_BW11_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo_BW11.SelectedIndexChanged
     PS.BW11 = cbo_BW11.Text
   End Sub
 
-  Private Sub cbo_BW12_SelectedIndexChanged(sender As Object, e As EventArgs)
+  Private Sub cbo_BW12_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo_BW12.SelectedIndexChanged
     PS.BW12 = cbo_BW12.Text
   End Sub
 
-  Private Sub cbo_BW13_SelectedIndexChanged(sender As Object, e As EventArgs)
+  Private Sub cbo_BW13_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo_BW13.SelectedIndexChanged
     PS.BW13 = cbo_BW13.Text
   End Sub
 
-  Private Sub cbo_BW14_SelectedIndexChanged(sender As Object, e As EventArgs)
+  Private Sub cbo_BW14_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo_BW14.SelectedIndexChanged
     PS.BW14 = cbo_BW14.Text
   End Sub
 
-  Private Sub cbo_BW15_SelectedIndexChanged(sender As Object, e As EventArgs)
+  Private Sub cbo_BW15_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo_BW15.SelectedIndexChanged
     PS.BW15 = cbo_BW15.Text
   End Sub
 

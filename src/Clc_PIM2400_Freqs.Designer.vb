@@ -1314,11 +1314,11 @@ Partial Class Clc_PIM2400_Freqs
         '
         'btn_AllRWon
         '
-        Me.btn_AllRWon.Location = New System.Drawing.Point(73, 76)
+        Me.btn_AllRWon.Location = New System.Drawing.Point(73, 46)
         Me.btn_AllRWon.Name = "btn_AllRWon"
         Me.btn_AllRWon.Size = New System.Drawing.Size(65, 24)
         Me.btn_AllRWon.TabIndex = 66
-        Me.btn_AllRWon.Text = "All RW off"
+        Me.btn_AllRWon.Text = "All RW on"
         Me.ToolTip1.SetToolTip(Me.btn_AllRWon, "Clear and set all the control to default:" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "- all ch" &
         "eck boxes deselected" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "- TX and RX frequencies to minimum" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "- Random walk ran" &
         "ges to 1 kHz" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "- IF Bandwidths to 15 kHz" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))
@@ -1326,11 +1326,11 @@ Partial Class Clc_PIM2400_Freqs
         '
         'btn_AllRWoff
         '
-        Me.btn_AllRWoff.Location = New System.Drawing.Point(73, 46)
+        Me.btn_AllRWoff.Location = New System.Drawing.Point(73, 76)
         Me.btn_AllRWoff.Name = "btn_AllRWoff"
         Me.btn_AllRWoff.Size = New System.Drawing.Size(65, 24)
         Me.btn_AllRWoff.TabIndex = 65
-        Me.btn_AllRWoff.Text = "All RW on"
+        Me.btn_AllRWoff.Text = "All RW off"
         Me.ToolTip1.SetToolTip(Me.btn_AllRWoff, "Clear and set all the control to default:" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "- all ch" &
         "eck boxes deselected" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "- TX and RX frequencies to minimum" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "- Random walk ran" &
         "ges to 1 kHz" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "- IF Bandwidths to 15 kHz" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))
