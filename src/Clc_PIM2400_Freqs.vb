@@ -76,6 +76,14 @@ Partial Public Class Clc_PIM2400_Freqs
     ''' </summary>
     Dim ZClc As ZoomComputations
 
+    Public Sub New()
+        ' The designer's start values reach PS through the handlers while the controls are built;
+        ' PS is kept as it was, for Load to show it.
+        Dim Saved As PIMsettings = PS
+        InitializeComponent()
+        PS = Saved
+    End Sub
+
     Private Sub Clc_PIM2400_Freqs_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TT = New TextTools
         pict_TopBar.BackColor = TopBarColor
