@@ -106,7 +106,6 @@ Partial Public Class Clc_PIM2400_Freqs
         ToolTip1.ReshowDelay = 10
 
         ShowPS()
-        Loaded = True
     End Sub
 
     ''' <summary>

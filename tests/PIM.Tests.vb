@@ -98,6 +98,23 @@ Public Class PIMTests
         Assert.Equal(938D, F.ud_TX15.Value)
     End Sub
 
+    <Fact>
+    Public Sub TheColumnButtonsActOnWholeColumns()
+        Dim F = OpenBy(Of Clc_PIM2400_Freqs)(OpenPIM().btn_Channels)
+        F.btn_AllTXon.PerformClick()
+        Assert.True(PS.TX15En)
+        Assert.Equal(Color.LightGreen, F.btn_AllTXon.BackColor)
+        F.chk_TX7.Checked = False
+        Assert.Equal(Color.LightGray, F.btn_AllTXon.BackColor)
+        F.btn_AllRWon.PerformClick()
+        Assert.True(PS.RW12En)
+        F.ud_RX3.Value = 1800
+        F.btn_ClearAll.PerformClick()
+        Assert.False(PS.TX15En Or PS.RW12En)
+        Assert.Equal(0!, PS.RX3)
+        Assert.Equal(200!, PS.TX0)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAll()
     End Sub
