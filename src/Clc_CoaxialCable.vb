@@ -120,6 +120,7 @@ Public Class Clc_CoaxialCable
     Private Sub hscrl_InnerDiam_Scroll(sender As Object, e As ScrollEventArgs) Handles hscrl_InnerDiam.Scroll
         ' When D drops below d, d is pulled down to the new cap.
         If Val(hscrl_InnerDiam.Value) < Val(hscrl_OuterDiam.Value) Then
+            txt_InnerDia.Text = hscrl_InnerDiam.Value
             hscrl_OuterDiam.Maximum = 0.98 * hscrl_InnerDiam.Value
             hscrl_OuterDiam.Value = hscrl_OuterDiam.Maximum
             txt_OuterDia.Text = hscrl_OuterDiam.Value

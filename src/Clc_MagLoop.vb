@@ -98,7 +98,7 @@ Public Class Clc_MagLoop
         ud_LoopCircum.Maximum = WaveLength * ScaleToFreq            '0.75 of the wavelength.
         ud_LoopCircum.Value = WaveLength * ScaleToFreq              'Restrict the Max size
 
-        ud_CondDiam.Value = 25.4 / 10
+        ud_CondDiam.Value = 25.4
         HS_Cap.Value = 50
         lbl_PF.Text = HS_Cap.Value.ToString + " pF"
         cbo_Shape.SelectedIndex = 0

@@ -165,6 +165,10 @@ Public Class Clc_SWB_GeneralRFFormulas
 
     End Sub
 
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
     Private Sub btn_TimeFreq_Click(sender As Object, e As EventArgs) Handles btn_TimeFreq.Click
 
         screen = Screen.FromControl(Form.ActiveForm)
