@@ -11,7 +11,7 @@ Public Class AntennasTests
 
     <Fact>
     Public Sub PowerDensityAndFieldFollowEachOther()
-        Dim F = OpenWhenActive(Of Clc_PowerdensityToField)(SWB.btn_PdtoVm)
+        Dim F = OpenBy(Of Clc_PowerdensityToField)(SWB.btn_PdtoVm)
         F.ud_PowerDensity.Value = 10
         Assert.Equal(61.4D, F.ud_EField.Value)
         F.ud_EField.Value = 100
@@ -20,12 +20,12 @@ Public Class AntennasTests
 
     <Fact>
     Public Sub AntennaGainOpens()
-        Assert.True(OpenWhenActive(Of Clc_AntennaGain)(SWB.btn_AntennaGain).Visible)
+        Assert.True(OpenBy(Of Clc_AntennaGain)(SWB.btn_AntennaGain).Visible)
     End Sub
 
     <Fact>
     Public Sub FriisReceivedPowerAndAnEmptyFrequencyComputesNothing()
-        Dim F = OpenWhenActive(Of Clc_Friis)(SWB.btn_Friis)
+        Dim F = OpenBy(Of Clc_Friis)(SWB.btn_Friis)
         F.ud_RadarTXpower.Value = 10 : F.ud_TXantgain.Value = 10 : F.ud_RXantgain.Value = 10 : F.Txt_FreqMHz.Text = "100"
         F.ud_Range.Value = 1000
         Assert.Equal("-42.44", F.Txt_RXpower.Text)
@@ -36,14 +36,14 @@ Public Class AntennasTests
 
     <Fact>
     Public Sub AntennaFactorAndFieldFromGain()
-        Dim F = OpenWhenActive(Of Clc_UnitConvAntennaGain)(SWB.btn_GainField)
+        Dim F = OpenBy(Of Clc_UnitConvAntennaGain)(SWB.btn_GainField)
         F.txt_FreqMhz.Text = "100" : F.ud_AntGaindB.Value = 7
         Assert.Equal({"5.01", "3.220", "70.78"}, {F.txt_Gnum.Text, F.txt_AntFactor.Text, F.txt_Field3M.Text})
     End Sub
 
     <Fact>
     Public Sub NearAndFarFieldRegions()
-        Dim F = OpenWhenActive(Of Clc_AntennaFieldRegions)(SWB.btn_FieldRegions)
+        Dim F = OpenBy(Of Clc_AntennaFieldRegions)(SWB.btn_FieldRegions)
         F.ud_Frequency.Value = 100 : F.ud_AntennaDiam.Value = 10
         Assert.Equal("11.32", F.txt_R1.Text)
         Assert.Equal("66.67", F.txt_R2.Text)
@@ -51,20 +51,20 @@ Public Class AntennasTests
 
     <Fact>
     Public Sub RadioHorizonOfTwoMasts()
-        Dim F = OpenWhenActive(Of Clc_RadioHorizon)(SWB.btn_RadioHorizon)
+        Dim F = OpenBy(Of Clc_RadioHorizon)(SWB.btn_RadioHorizon)
         F.ud_H1.Value = 10 : F.ud_H2.Value = 10 : F.cbo_Range_Unit.SelectedIndex = 1
         Assert.Equal("22.58", F.txt_Range.Text)
     End Sub
 
     <Fact>
     Public Sub MagneticLoopAndItsTuningCapacitor()
-        Dim F = OpenWhenActive(Of Clc_MagLoop)(SWB.btn_TXhloop)
+        Dim F = OpenBy(Of Clc_MagLoop)(SWB.btn_TXhloop)
         F.ud_HighFreq.Value = 10
         Assert.Equal({"24.61", "48.18", "0.785", "0.078", "6.903", "433.73", "251.54", "4.67"},
                      {F.txt_LoopCircumFt.Text, F.txt_LoopAreaSqFt.Text, F.txt_RadRes.Text, F.txt_LossRes.Text, F.txt_LoopInductance.Text, F.txt_LoopReactance.Text, F.txt_QF.Text, F.txt_VcapPk.Text})
         Assert.Equal(36, F.HS_Cap.Value)
         F.btn_Cmax.PerformClick()
-        Dim C = OpenWhenActive(Of Clc_Plate_Capacitor)(F.btn_CapCalc)
+        Dim C = OpenBy(Of Clc_Plate_Capacitor)(F.btn_CapCalc)
         F.ud_Ptx.Value = 200
         Assert.Equal({6.61D, 10.1D, 36D}, {C.ud_Vpeak.Value, C.ud_Freq.Value, C.ud_Capacitance.Value})
         Assert.Equal("2.75", C.txt_MinGap.Text)
@@ -77,7 +77,7 @@ Public Class AntennasTests
         IO.Directory.CreateDirectory(Dir)
         IO.File.Copy(AppDomain.CurrentDomain.BaseDirectory & "/../../../../Supportfiles/Textfiles/EMC antenna relationships.txt", Dir & "\EMC antenna relationships.txt", True)
         SWB.btn_AFandTAF.Visible = True   ' the designer hides it
-        Dim F = OpenWhenActive(Of Clc_Antennas_AF_TAF)(SWB.btn_AFandTAF)
+        Dim F = OpenBy(Of Clc_Antennas_AF_TAF)(SWB.btn_AFandTAF)
         Assert.Contains("AF = E / V", F.rtb.Text)
     End Sub
 

@@ -9,7 +9,7 @@ Public Class DSPTests
     End Sub
 
     Private Function DSP() As DSP_Tools
-        Return FiltersTests.Switchboard(New DSP_Tools)
+        Return Opened(New DSP_Tools)
     End Function
 
     ''' Opens as a 101-tap Kaiser high-pass, FS 44100, 11025..22050 Hz, 90 dB: centre tap
@@ -37,7 +37,7 @@ Public Class DSPTests
         Assert.Equal("144", F.txt_Octal.Text)
         Assert.Equal("64", F.txt_Hexadecimal.Text)
         ' Beyond an Integer the octal and hex conversions fail, the binary one does not
-        Assert.Equal({"Error message", "Error message"}, FiltersTests.MessageCaptions(Sub() F.txt_Decimal_Input.Text = "3000000000"))
+        Assert.Equal({"Error message", "Error message"}, MessageCaptions(Sub() F.txt_Decimal_Input.Text = "3000000000"))
         Assert.Equal("10110010110100000101111000000000", F.txt_Binary.Text)
     End Sub
 

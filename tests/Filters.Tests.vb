@@ -13,39 +13,12 @@ Public Class FiltersTests
         ProVersion = True
     End Sub
 
-    ''' <summary>The switchboard, shown and active (the window manager may take a moment).</summary>
-    Friend Shared Function Switchboard(Of T As Form)(F As T) As T
-        Opened(F)
-        For i = 1 To 200
-            If Form.ActiveForm Is F Then Exit For
-            F.Activate()
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Next
-        Return F
-    End Function
-
-    ''' <summary>Runs the action, closing each message box it shows; returns their captions.</summary>
-    Friend Shared Function MessageCaptions(Action As Action) As List(Of String)
-        Dim Captions As New List(Of String)
-        Dim T As New Timer With {.Interval = 100}
-        AddHandler T.Tick, Sub()
-                               For Each F In Application.OpenForms.Cast(Of Form).ToList()
-                                   If F.GetType().Name = "MessageBoxForm" Then Captions.Add(F.Text) : F.Close()
-                               Next
-                           End Sub
-        T.Start()
-        Action()
-        T.Stop()
-        Return Captions
-    End Function
-
     Private Function Butterworth() As Clc_Butterworth_Filters
-        Return Switchboard(OpenBy(Of Clc_Butterworth_Filters)(Switchboard(New Clc_SWB_Filters).btn_OpenButterworth))
+        Return Opened(OpenBy(Of Clc_Butterworth_Filters)(Opened(New Clc_SWB_Filters).btn_OpenButterworth))
     End Function
 
     Private Function Chebyshev() As Clc_Chebyshev_Filters
-        Return Switchboard(OpenBy(Of Clc_Chebyshev_Filters)(Switchboard(New Clc_SWB_Filters).btn_OpenChebyshev))
+        Return Opened(OpenBy(Of Clc_Chebyshev_Filters)(Opened(New Clc_SWB_Filters).btn_OpenChebyshev))
     End Function
 
     Private Shared Function LastS21(ZG As ZedGraph.ZedGraphControl) As Double
@@ -130,7 +103,7 @@ Public Class FiltersTests
     ''' = 1.175 in; λ/4 = 2.951 in; Zrod = 60·1.2507 = 75.0 Ω; tap (2L/π) asin√(π·75.0/(4·50·g1/W)) = 0.430 in.
     <Fact>
     Public Sub InterdigitalFilterWithItsResponseAndBox()
-        Dim F = OpenBy(Of Clc_IntDigFilter)(Switchboard(New Clc_SWB_Filters).btn_InterDigital)
+        Dim F = OpenBy(Of Clc_IntDigFilter)(Opened(New Clc_SWB_Filters).btn_InterDigital)
         Assert.Equal("Rod 1:  g = 1.1468   position 1.000 in", F.lst_Result.Items(0))
         Assert.Equal("k12 = 0.0399   spacing 1.175 in", F.lst_Result.Items(5))
         Assert.Equal("Rod length 2.951 in, rod impedance 75.0 Ω", F.lst_Result.Items(9))
@@ -146,7 +119,7 @@ Public Class FiltersTests
 
     <Fact>
     Public Sub InterdigitalFilterInCmAndWithATooThickRod()
-        Dim F = OpenBy(Of Clc_IntDigFilter)(Switchboard(New Clc_SWB_Filters).btn_InterDigital)
+        Dim F = OpenBy(Of Clc_IntDigFilter)(Opened(New Clc_SWB_Filters).btn_InterDigital)
         F.CmToolStripMenuItem.PerformClick()
         Assert.Equal("Rod length 7.495 cm, rod impedance 75.0 Ω", F.lst_Result.Items(9))
         F.ud_D.Value = 1.5
@@ -156,7 +129,7 @@ Public Class FiltersTests
 
     <Fact>
     Public Sub ImpedanceMatchingAt76MHzAndTheRatioCheck()
-        Dim F = OpenBy(Of Clc_Impedance_Matching)(Switchboard(New Clc_SWB_Filters).btn_impMatch)
+        Dim F = OpenBy(Of Clc_Impedance_Matching)(Opened(New Clc_SWB_Filters).btn_impMatch)
         F.btn_Calculate.PerformClick()
         ' RG 10, RL 50: Q = √(50/10 - 1) = 2, XL = Q·RG = 20, XC = RL/Q = 25,
         ' L = 20/(2π·76 MHz) = 4.19E-08, C = 1/(2π·76 MHz·25) = 8.38E-11, BW = 76/2
@@ -170,7 +143,7 @@ Public Class FiltersTests
 
     <Fact>
     Public Sub Hybrid3dBAt100MHzAnd1GHz()
-        Dim F = OpenBy(Of Clc_3dBHybrid)(Switchboard(New Clc_SWB_Filters).btn_3dBHybrid)
+        Dim F = OpenBy(Of Clc_3dBHybrid)(Opened(New Clc_SWB_Filters).btn_3dBHybrid)
         F.ud_Frequency.Value = 100
         ' Zs = 50/√2: L1 = Zs/ω = 5.63E-08, L2 = 50/ω = 7.96E-08, C = (1/ω)(1/Zs + 1/50) = 7.68E-11
         Assert.Equal("5.63E-08", F.txt_L1.Text)

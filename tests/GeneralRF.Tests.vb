@@ -11,7 +11,7 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub CascadedNoiseFigureOfTwoStages()
-        Dim F = OpenWhenActive(Of Clc_CascadedNF)(SWB.btn_CascadeNG)
+        Dim F = OpenBy(Of Clc_CascadedNF)(SWB.btn_CascadeNG)
         F.ud_NF1.Value = 3 : F.ud_G1.Value = 10 : F.ud_NF2.Value = 10 : F.ud_G2.Value = 20
         Assert.Equal("4.62", F.txt_NFtot.Text)
         Assert.Equal("30.00", F.txt_Gtot.Text)
@@ -19,7 +19,7 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub IP3FromCarrierAndIM3AndIM3StaysBelowTheCarrier()
-        Dim F = OpenWhenActive(Of Clc_IP3_Calculator)(SWB.txt_IP3calc)
+        Dim F = OpenBy(Of Clc_IP3_Calculator)(SWB.txt_IP3calc)
         F.ud_Fundamental.Value = 40 : F.ud_IM3.Value = 10
         Assert.Equal("55.0", F.txt_IP3.Text)
         Assert.Equal("316.2", F.txt_IP3_Watt.Text)
@@ -30,21 +30,21 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub AMtoPMConversion()
-        Dim F = OpenWhenActive(Of Clc_AMtoPM)(SWB.btn_AMtoPM)
+        Dim F = OpenBy(Of Clc_AMtoPM)(SWB.btn_AMtoPM)
         F.ud_TOI.Value = 40 : F.ud_RFin.Value = 10 : F.ud_Gain.Value = 20
         Assert.Equal("1.32", F.txt_AMPM.Text)
     End Sub
 
     <Fact>
     Public Sub ReflectionFromVSWR()
-        Dim F = OpenWhenActive(Of Clc_VSWR_Reflection)(SWB.btn_VSWR_Refl)
+        Dim F = OpenBy(Of Clc_VSWR_Reflection)(SWB.btn_VSWR_Refl)
         F.ud_VSWR.Value = 3
         Assert.Equal({"0.50", "6.02", "1.25", "75.00", "25.00"}, {F.txt_RC.Text, F.txt_RL.Text, F.txt_ML.Text, F.txt_FwdPerc.Text, F.txt_ReflPerc.Text})
     End Sub
 
     <Fact>
     Public Sub WavelengthAndFrequency()
-        Dim F = OpenWhenActive(Of Clc_WavelengthFreq)(SWB.btn_LamdaFreq)
+        Dim F = OpenBy(Of Clc_WavelengthFreq)(SWB.btn_LamdaFreq)
         F.cbo_Freq.SelectedIndex = 1
         ScrollTo(F.hs_Freq, 50)
         Assert.Equal("6.000", F.txt_wl.Text)
@@ -55,7 +55,7 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub ReactanceOfCapacitorAndInductor()
-        Dim F = OpenWhenActive(Of Clc_LC_reactance)(SWB.btn_Reactance)
+        Dim F = OpenBy(Of Clc_LC_reactance)(SWB.btn_Reactance)
         F.cbo_CapMult.SelectedIndex = 0 : F.cbo_IndMult.SelectedIndex = 1 : F.cbo_FreqMult.SelectedIndex = 1
         F.ud_Cap.Value = 100 : F.ud_Ind.Value = 1 : F.ud_Freq.Value = 10
         Assert.Equal("159.15", F.txt_CapReactance.Text)
@@ -64,7 +64,7 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub LCResonance()
-        Dim F = OpenWhenActive(Of Clc_LC_Resonance)(SWB.btn_Resonance)
+        Dim F = OpenBy(Of Clc_LC_Resonance)(SWB.btn_Resonance)
         F.cbo_CapMulti.SelectedIndex = 0 : F.cbo_IndMulti.SelectedIndex = 0 : F.cbo_FreqMulti.SelectedIndex = 1
         F.ud_Capacitor.Value = 100 : F.ud_Inductor.Value = 100
         Assert.Equal("50.329", F.txt_Frequency.Text)
@@ -72,7 +72,7 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub CoaxImpedanceAndInnerKeptBelowOuter()
-        Dim F = OpenWhenActive(Of Clc_CoaxialCable)(SWB.Button1)
+        Dim F = OpenBy(Of Clc_CoaxialCable)(SWB.Button1)
         ScrollTo(F.hscrl_InnerDiam, 100)
         ScrollTo(F.hscrl_OuterDiam, 30)
         Assert.Equal("72.16", F.txt_Z.Text)
@@ -82,7 +82,7 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub SingleLayerCoilInductanceAndTurns()
-        Dim F = OpenWhenActive(Of Clc_SingleLayerCoil)(SWB.btn_Coaxial_Cable)
+        Dim F = OpenBy(Of Clc_SingleLayerCoil)(SWB.btn_Coaxial_Cable)
         F.ud_Diameter.Value = 25.4D : F.ud_Length.Value = 25.4D : F.ud_Turns.Value = 10
         Assert.Equal("1.724", F.txt_Inductance.Text)
         F.ud_WantedL.Value = 1.724D
@@ -91,7 +91,7 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub IntermodProducts()
-        Dim F = OpenWhenActive(Of Clc_Intermod_Calculator)(SWB.btn_IMcalc)
+        Dim F = OpenBy(Of Clc_Intermod_Calculator)(SWB.btn_IMcalc)
         F.ud_Plow.Value = 10 : F.ud_Phigh.Value = 20 : F.ud_OIP3.Value = 30
         Assert.Equal("-20.0", F.txt_P_IM1.Text)
         Assert.Equal("-10.0", F.txt_P_IM2.Text)
@@ -99,7 +99,7 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub PlateCapacitorCapacitancePlatesAndGap()
-        Dim F = OpenWhenActive(Of Clc_Plate_Capacitor)(SWB.btn_PlateCap)
+        Dim F = OpenBy(Of Clc_Plate_Capacitor)(SWB.btn_PlateCap)
         Assert.True(PlateCapShowed)
         F.ud_Plates.Value = 10 : F.ud_Area.Value = 10 : F.ud_Gap.Value = 1 : F.ud_Capacitance.Value = 100
         Assert.Equal("79.69", F.txt_Capacitance.Text)
@@ -123,7 +123,7 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub NoiseTemperatureAndFigure()
-        Dim F = OpenWhenActive(Of Clc_Noise_KTB)(OpenWhenActive(Of Clc_NoiseCalculators)(SWB.btn_KTB).btn_NoiseKTB)
+        Dim F = OpenBy(Of Clc_Noise_KTB)(OpenBy(Of Clc_NoiseCalculators)(SWB.btn_KTB).btn_NoiseKTB)
         F.ud_NF.Value = 3 : F.ud_NoiseTemp.Value = 290
         Assert.Equal("288.63", F.txt_KelvinCalculated.Text)
         Assert.Equal("3.01", F.txt_dBCalculated.Text)
@@ -131,7 +131,7 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub ReceiverSensitivityAndNegativeNoiseFigureWarning()
-        Dim F = OpenWhenActive(Of Clc_RX_Sens_Noise)(OpenWhenActive(Of Clc_NoiseCalculators)(SWB.btn_KTB).btn_RXsens)
+        Dim F = OpenBy(Of Clc_RX_Sens_Noise)(OpenBy(Of Clc_NoiseCalculators)(SWB.btn_KTB).btn_RXsens)
         F.ud_NF.Value = 3
         Assert.Equal(-131.24, CDbl(F.ud_RXsens.Value), 2)
         Assert.Equal("-24.24", F.txt_SenseIndBuV.Text)
@@ -142,7 +142,7 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub ShannonDataThroughput()
-        Dim F = OpenWhenActive(Of Clc_DataThroughput)(OpenWhenActive(Of Clc_NoiseCalculators)(SWB.btn_KTB).btn_Mbps)
+        Dim F = OpenBy(Of Clc_DataThroughput)(OpenBy(Of Clc_NoiseCalculators)(SWB.btn_KTB).btn_Mbps)
         F.cbo_BW.SelectedIndex = 2
         Assert.Equal("34.59", F.txt_Mbps.Text)
         ScrollTo(F.hs_SNR, 3)
@@ -151,7 +151,7 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub EVMandSNRFollowEachOther()
-        Dim F = OpenWhenActive(Of Clc_EVM_SNR)(OpenWhenActive(Of Clc_NoiseCalculators)(SWB.btn_KTB).btn_EVM)
+        Dim F = OpenBy(Of Clc_EVM_SNR)(OpenBy(Of Clc_NoiseCalculators)(SWB.btn_KTB).btn_EVM)
         F.ud_SNR.Value = 30
         Assert.Equal(3.162D, F.ud_EVM.Value)
         F.ud_EVM.Value = 1
@@ -160,7 +160,7 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub SpuriousFreeDynamicRange()
-        Dim F = OpenWhenActive(Of Clc_SFDR)(OpenWhenActive(Of Clc_NoiseCalculators)(SWB.btn_KTB).btn_SFDR)
+        Dim F = OpenBy(Of Clc_SFDR)(OpenBy(Of Clc_NoiseCalculators)(SWB.btn_KTB).btn_SFDR)
         Assert.Equal("-161.86", F.txt_MDS.Text)
         Assert.Equal("114.57", F.txt_SFDR.Text)
         F.ud_3OIP.Value = 20
@@ -170,11 +170,11 @@ Public Class GeneralRFTests
     <Fact>
     Public Sub PCBMeanderAndSpiralInductors()
         SWB.btn_PCBinductors.Visible = True   ' the designer hides it
-        Dim P = OpenWhenActive(Of Clc_PCBinductors)(SWB.btn_PCBinductors)
-        Dim M = OpenWhenActive(Of Clc_PCBL_Meander)(P.btn_Meander)
+        Dim P = OpenBy(Of Clc_PCBinductors)(SWB.btn_PCBinductors)
+        Dim M = OpenBy(Of Clc_PCBL_Meander)(P.btn_Meander)
         M.ud_N.Value = 2 : M.ud_a.Value = 1 : M.ud_h.Value = 10 : M.ud_d.Value = 5 : M.ud_W.Value = 1
         Assert.Equal("37.037", M.txt_L.Text)
-        Dim S = OpenWhenActive(Of Clc_PCBL_Spiral)(P.btn_Spiral)
+        Dim S = OpenBy(Of Clc_PCBL_Spiral)(P.btn_Spiral)
         S.cbo_LayOutType.SelectedIndex = 0 : S.ud_N.Value = 2 : S.ud_D_Big.Value = 10 : S.ud_D_Small.Value = 5
         Assert.Equal("460.26", S.txt_L.Text)
     End Sub
@@ -182,11 +182,11 @@ Public Class GeneralRFTests
     <Fact>
     Public Sub TheFreeEditionLimitsStagesVSWRAndNoiseTools()
         ProVersion = False
-        Dim N = OpenWhenActive(Of Clc_NoiseCalculators)(SWB.btn_KTB)
+        Dim N = OpenBy(Of Clc_NoiseCalculators)(SWB.btn_KTB)
         Assert.Equal({False, False, False, False, True}, {N.btn_EVM.Enabled, N.btn_Mbps.Enabled, N.btn_RXsens.Enabled, N.btn_SFDR.Enabled, N.btn_NoiseKTB.Enabled})
-        Assert.Equal(1, OpenWhenActive(Of Clc_CascadedNF)(SWB.btn_CascadeNG).cbo_Stages.Items.Count)
-        Assert.Equal(2D, OpenWhenActive(Of Clc_VSWR_Reflection)(SWB.btn_VSWR_Refl).ud_VSWR.Maximum)
-        Assert.False(OpenWhenActive(Of Clc_AMtoPM)(SWB.btn_AMtoPM).ud_Gain.Enabled)
+        Assert.Equal(1, OpenBy(Of Clc_CascadedNF)(SWB.btn_CascadeNG).cbo_Stages.Items.Count)
+        Assert.Equal(2D, OpenBy(Of Clc_VSWR_Reflection)(SWB.btn_VSWR_Refl).ud_VSWR.Maximum)
+        Assert.False(OpenBy(Of Clc_AMtoPM)(SWB.btn_AMtoPM).ud_Gain.Enabled)
     End Sub
 
     <Fact>

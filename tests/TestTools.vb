@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 ''' <summary>Opens forms the way the program does, for the tests.</summary>
 Public Module TestTools
 
@@ -32,6 +34,27 @@ Public Module TestTools
             F.Close()
         Next
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Runs the action, closing each message box it shows; returns their captions.</summary>
+    Public Function MessageCaptions(Action As Action) As List(Of String)
+        Dim Captions As New List(Of String)
+        Dim T As New Timer With {.Interval = 100}
+        AddHandler T.Tick, Sub()
+                               For Each F In Application.OpenForms.Cast(Of Form).ToList()
+                                   If F.GetType().Name = "MessageBoxForm" Then Captions.Add(F.Text) : F.Close()
+                               Next
+                           End Sub
+        T.Start()
+        Action()
+        T.Stop()
+        Return Captions
+    End Function
+
+    ''' <summary>Moves the scroll bar as a user drags it: the value, then its Scroll event.</summary>
+    Public Sub ScrollTo(Bar As ScrollBar, Value As Integer)
+        Bar.Value = Value
+        GetType(ScrollBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bar, {New ScrollEventArgs(ScrollEventType.EndScroll, Value)})
     End Sub
 
 End Module
