@@ -23,7 +23,6 @@ Partial Class Clc_DatasheetViewer
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.WebView21 = New Microsoft.Web.WebView2.WinForms.WebView2()
-        CType(Me.WebView21, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'WebView21
@@ -45,7 +44,6 @@ Partial Class Clc_DatasheetViewer
         Me.Controls.Add(Me.WebView21)
         Me.Name = "Clc_DatasheetViewer"
         Me.Text = "Datasheet viewer"
-        CType(Me.WebView21, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub

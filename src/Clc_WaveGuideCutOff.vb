@@ -31,7 +31,7 @@ Public Class Clc_WaveGuideCutOff
     End Sub
     Private Sub Calculate()
         ' Both results are in MHz, with sizes given in mm. For example, a radius of 10 mm gives
-        ' 552360000 / (2π × 0.01) / 1e6 ≈ 8791.13. The spinner minimum of 1 mm keeps the divisor
+        ' 552360000 / (2π × 0.01) / 1e6 ≈ 8791.08. The spinner minimum of 1 mm keeps the divisor
         ' from being zero.
         txt_CutOffCirc.Text = Format(552360000.0 / (2 * Math.PI * Convert.ToDouble(ud_r.Value) / 1000) / 1000000, "0.00")
         ' Rectangular cut-off is c / (2W), so a width of 10 mm gives 3e8 / 0.02 / 1e6 = 15000.00.

@@ -1,0 +1,101 @@
+Public Class EMCTests
+    Implements IDisposable
+
+    <Fact>
+    Public Sub TheTEMcellGivesTheFieldForThePowerAndThePowerForTheField()
+        Dim F = OpenBy(Of Clc_TEMcell)(Opened(New Clc_SWB_EMC).btn_TEMcell)
+        F.ud_Power.Value = 1 : F.ud_Impedance.Value = 50 : F.ud_Height.Value = 0.1D
+        Assert.Equal("70.71", F.txt_Efield.Text)
+        Assert.Equal("30.00", F.txt_PowerdBm.Text)
+        F.ud_Efield.Value = 10
+        Assert.Equal("0.020", F.txt_ReqPower.Text)
+        Assert.Equal("13.01", F.txt_ReqPowerdBm.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheModulationIndexGivesTheExtraP1dBPower()
+        Dim F = OpenBy(Of Clc_ModulationIndex)(Opened(New Clc_SWB_EMC).txt_ModIdx)
+        F.ud_ModIndex.Value = 80
+        Assert.Equal("5.11", F.txt_AddP1dB.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheRFexposureGivesPowerDensityFieldAndSAR()
+        Dim F = OpenBy(Of Clc_RFexposure)(Opened(New Clc_SWB_EMC).btn_RFexposure)
+        F.ud_Power.Value = 100 : F.ud_Gain.Value = 0 : F.ud_Distance.Value = 1
+        F.ud_Conductivity.Value = 0.5D : F.ud_Density.Value = 1000
+        Assert.Equal("7.958", F.txt_PowerDensity.Text)
+        Assert.Equal("54.77", F.txt_Efield.Text)
+        Assert.Equal("1.500", F.txt_SAR.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheStriplineGivesTheFieldBehindItsMatchingAttenuatorAndFlagsTooLittleAttenuation()
+        Dim F = OpenBy(Of Clc_StripLine)(Opened(New Clc_SWB_EMC).btn_Stripline)
+        ' 50 to 75 Ohm needs at least 5.72 dB. A 10 dB pad (R1 77.1, R2 87.1, R3 207.4 Ohm) into 75 Ohm: 1 W gives 2.739 V on the strip, 6.847 V/m over 40 cm.
+        Assert.Equal("5.7", F.txt_AttMin.Text)
+        Assert.Equal("2.739", F.txt_Vstrip_rms.Text)
+        Assert.Equal("6.847", F.txt_FieldStrength.Text)
+        F.ud_Att.Value = 3
+        Assert.Equal(Color.Red, F.txt_AttMin.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub TheConductedImmunityFormGivesThePeakCurrentOfTheModulationAndSetsUpForProbesOrManualEntry()
+        Dim F = OpenBy(Of Clc_RFimmunity_Conducted)(Opened(New Clc_SWB_EMC).btn_ConductedImm)
+        Assert.Equal("5.11", F.mtxt_AMpeakCurrentdB.Text)
+        Assert.Equal("180", F.mtxt_AMPeakCurrentmA.Text)
+        F.txt_ModDepth.Text = "30"
+        Assert.Equal("2.28", F.mtxt_AMpeakCurrentdB.Text)
+        Assert.Equal("130", F.mtxt_AMPeakCurrentmA.Text)
+        ' Predefined probes replace manual entry: Set and Reset go, the probe list comes.
+        F.radio_PreDefined.Checked = True
+        Assert.False(F.btn_Set.Enabled)
+        Assert.True(F.cbo_Probes.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub TheRadiatedImmunityFormOpensReadyForDataEntryAndShowsItsDiagram()
+        Dim F = OpenBy(Of Clc_RFimmunity_Radiated)(Opened(New Clc_SWB_EMC).btn_RadiatedImm)
+        ' The free edition offers 5 points at 1 m; choosing the distance enables Set.
+        Assert.Equal("1", F.cbo_Testdistance.Text)
+        Assert.True(F.btn_Set.Enabled)
+        F.ShowDiagramToolStripMenuItem.PerformClick()
+        Assert.True(Application.OpenForms.OfType(Of Clc_RIimmDiagram).Single.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub TheDatasheetViewerShowsAnExistingFileAndReloadsWhenShownWithAnother()
+        Dim Pdf As String = IO.Path.GetTempFileName()
+        Dim V = Global.WinRFCalc.My.MyProject.Forms.Clc_DatasheetViewer
+        PDFviewerfile = Pdf
+        V.Show()
+        Assert.Equal(New Uri(Pdf), V.WebView21.Source)
+        PDFviewerfile = Pdf & ".missing.pdf"
+        V.Show()
+        Assert.Equal("File not found: " & PDFviewerfile, V.Text)
+        IO.File.Delete(Pdf)
+    End Sub
+
+    <Fact>
+    Public Sub TheHIRFdesignListsTheBandsOfItsFieldSpecificationAndZoomsToOne()
+        ' The specification files an installation brings, here with one CW band of 200 V/m.
+        Dim Dir As String = MyRootDirectory & "\WinRFCalc\Supportfiles\HIRF\"
+        IO.Directory.CreateDirectory(Dir)
+        IO.File.WriteAllText(Dir & "hirf_specs.txt", "MIL-STD-464,C,10,100,200,-" & vbCrLf)
+        IO.File.WriteAllText(Dir & "area_cw.txt", "AREA,10,100,1" & vbCrLf)
+        IO.File.WriteAllText(Dir & "area_pulsed.txt", "AREA,10,100,1" & vbCrLf)
+        Dim SWB = Opened(New Clc_SWB_EMC)
+        SWB.btn_HIRF.Visible = True                                 'hidden in the switchboard
+        Dim F = OpenBy(Of Design_HIRF)(SWB.btn_HIRF)
+        Assert.Equal({"ALL", "10-100"}, F.lb_FreqBands.Items.Cast(Of String))
+        F.lb_FreqBands.SelectedIndex = 1
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.lb_FreqBands, {EventArgs.Empty})
+        Assert.Equal(10D, F.ud_GrphFstart.Value)
+        Assert.Equal(100D, F.ud_GrphFstop.Value)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+End Class
