@@ -3,7 +3,7 @@ Public Class EMCTests
 
     <Fact>
     Public Sub TheTEMcellGivesTheFieldForThePowerAndThePowerForTheField()
-        Dim F = OpenBy(Of Clc_TEMcell)(Opened(New Clc_SWB_EMC).btn_TEMcell)
+        Dim F = OpenBy(Of Clc_TEMcell)(Active(New Clc_SWB_EMC).btn_TEMcell)
         F.ud_Power.Value = 1 : F.ud_Impedance.Value = 50 : F.ud_Height.Value = 0.1D
         Assert.Equal("70.71", F.txt_Efield.Text)
         Assert.Equal("30.00", F.txt_PowerdBm.Text)
@@ -14,14 +14,14 @@ Public Class EMCTests
 
     <Fact>
     Public Sub TheModulationIndexGivesTheExtraP1dBPower()
-        Dim F = OpenBy(Of Clc_ModulationIndex)(Opened(New Clc_SWB_EMC).txt_ModIdx)
+        Dim F = OpenBy(Of Clc_ModulationIndex)(Active(New Clc_SWB_EMC).txt_ModIdx)
         F.ud_ModIndex.Value = 80
         Assert.Equal("5.11", F.txt_AddP1dB.Text)
     End Sub
 
     <Fact>
     Public Sub TheRFexposureGivesPowerDensityFieldAndSAR()
-        Dim F = OpenBy(Of Clc_RFexposure)(Opened(New Clc_SWB_EMC).btn_RFexposure)
+        Dim F = OpenBy(Of Clc_RFexposure)(Active(New Clc_SWB_EMC).btn_RFexposure)
         F.ud_Power.Value = 100 : F.ud_Gain.Value = 0 : F.ud_Distance.Value = 1
         F.ud_Conductivity.Value = 0.5D : F.ud_Density.Value = 1000
         Assert.Equal("7.958", F.txt_PowerDensity.Text)
@@ -31,18 +31,20 @@ Public Class EMCTests
 
     <Fact>
     Public Sub TheStriplineGivesTheFieldBehindItsMatchingAttenuatorAndFlagsTooLittleAttenuation()
-        Dim F = OpenBy(Of Clc_StripLine)(Opened(New Clc_SWB_EMC).btn_Stripline)
+        Dim F = OpenBy(Of Clc_StripLine)(Active(New Clc_SWB_EMC).btn_Stripline)
         ' 50 to 75 Ohm needs at least 5.72 dB. A 10 dB pad (R1 77.1, R2 87.1, R3 207.4 Ohm) into 75 Ohm: 1 W gives 2.739 V on the strip, 6.847 V/m over 40 cm.
         Assert.Equal("5.7", F.txt_AttMin.Text)
         Assert.Equal("2.739", F.txt_Vstrip_rms.Text)
         Assert.Equal("6.847", F.txt_FieldStrength.Text)
+        ClickOn(F.lbl_ShowTEMAtt)
+        Assert.Equal("77.1 Ohm", Application.OpenForms.OfType(Of Clc_TEM_Attenuator).Single.lbl_R1.Text)
         F.ud_Att.Value = 3
         Assert.Equal(Color.Red, F.txt_AttMin.BackColor)
     End Sub
 
     <Fact>
     Public Sub TheConductedImmunityFormGivesThePeakCurrentOfTheModulationAndSetsUpForProbesOrManualEntry()
-        Dim F = OpenBy(Of Clc_RFimmunity_Conducted)(Opened(New Clc_SWB_EMC).btn_ConductedImm)
+        Dim F = OpenBy(Of Clc_RFimmunity_Conducted)(Active(New Clc_SWB_EMC).btn_ConductedImm)
         Assert.Equal("5.11", F.mtxt_AMpeakCurrentdB.Text)
         Assert.Equal("180", F.mtxt_AMPeakCurrentmA.Text)
         F.txt_ModDepth.Text = "30"
@@ -52,15 +54,17 @@ Public Class EMCTests
         F.radio_PreDefined.Checked = True
         Assert.False(F.btn_Set.Enabled)
         Assert.True(F.cbo_Probes.Enabled)
+        Active(F).ShowDiagramToolStripMenuItem.PerformClick()
+        Assert.True(Application.OpenForms.OfType(Of Clc_CIimmDiagram).Single.Visible)
     End Sub
 
     <Fact>
     Public Sub TheRadiatedImmunityFormOpensReadyForDataEntryAndShowsItsDiagram()
-        Dim F = OpenBy(Of Clc_RFimmunity_Radiated)(Opened(New Clc_SWB_EMC).btn_RadiatedImm)
+        Dim F = OpenBy(Of Clc_RFimmunity_Radiated)(Active(New Clc_SWB_EMC).btn_RadiatedImm)
         ' The free edition offers 5 points at 1 m; choosing the distance enables Set.
         Assert.Equal("1", F.cbo_Testdistance.Text)
         Assert.True(F.btn_Set.Enabled)
-        F.ShowDiagramToolStripMenuItem.PerformClick()
+        Active(F).ShowDiagramToolStripMenuItem.PerformClick()
         Assert.True(Application.OpenForms.OfType(Of Clc_RIimmDiagram).Single.Visible)
     End Sub
 
@@ -85,14 +89,39 @@ Public Class EMCTests
         IO.File.WriteAllText(Dir & "hirf_specs.txt", "MIL-STD-464,C,10,100,200,-" & vbCrLf)
         IO.File.WriteAllText(Dir & "area_cw.txt", "AREA,10,100,1" & vbCrLf)
         IO.File.WriteAllText(Dir & "area_pulsed.txt", "AREA,10,100,1" & vbCrLf)
-        Dim SWB = Opened(New Clc_SWB_EMC)
+        Dim SWB = Active(New Clc_SWB_EMC)
         SWB.btn_HIRF.Visible = True                                 'hidden in the switchboard
         Dim F = OpenBy(Of Design_HIRF)(SWB.btn_HIRF)
         Assert.Equal({"ALL", "10-100"}, F.lb_FreqBands.Items.Cast(Of String))
         F.lb_FreqBands.SelectedIndex = 1
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.lb_FreqBands, {EventArgs.Empty})
+        ClickOn(F.lb_FreqBands)
         Assert.Equal(10D, F.ud_GrphFstart.Value)
         Assert.Equal(100D, F.ud_GrphFstop.Value)
+        ' The CW system data, as a loaded file leaves it, in its table (the menu opens after a load).
+        HIRFcw = {New AmpAnt With {.FreqMHz = 100, .PNet = 50, .GdBiBoreSight = 10, .Beam_3dB = 60}}
+        F.CWToolStripMenuItem.Enabled = True
+        Active(F).CWToolStripMenuItem.PerformClick()
+        Dim D = Application.OpenForms.OfType(Of Clc_seeHIRFdata).Single.DGV
+        Assert.Equal("50", D.Rows(0).Cells("Net ant power").Value)
+    End Sub
+
+    <Fact>
+    Public Sub TheDebugButtonsShowOnlyInDebugAndOpenRI2023()
+        Assert.False(Active(New Clc_SWB_EMC).btn_RI2023.Visible)
+        SystemDebug = True
+        Try
+            Dim F = OpenBy(Of RI_2023)(Active(New Clc_SWB_EMC).btn_RI2023)
+            Assert.True(F.Visible)
+        Finally
+            SystemDebug = False
+        End Try
+    End Sub
+
+    ''' <summary>Clicks a control that has no PerformClick (a label, a list), as a user does.</summary>
+    Private Sub ClickOn(C As Control)
+        Active(C.FindForm())
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(C, {EventArgs.Empty})
+        Application.DoEvents()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -3,7 +3,7 @@ Public Class RadarTests
 
     <Fact>
     Public Sub TheRadarCalcFollowsThePowerFromTheRadarToTheTargetAndBack()
-        Dim F = OpenBy(Of Clc_RadarCalc)(Opened(New Clc_SWB_RadarTools).btn_Range)
+        Dim F = OpenBy(Of Clc_RadarCalc)(Active(New Clc_SWB_RadarTools).btn_Range)
         F.ud_Frequency.Value = 3000 : F.ud_RadarTXpower.Value = 1000 : F.ud_RadarAntGain.Value = 30
         F.ud_Range.Value = 10 : F.ud_TargetRCS.Value = 1
         ' PD = 1000 * 1000 / (4*pi*1E8); lambda = 0.0999 m; target gain 4*pi/lambda^2 = 1258.
@@ -20,7 +20,7 @@ Public Class RadarTests
 
     <Fact>
     Public Sub TheRadarVariousGivesApertureRangesAndTargetGain()
-        Dim F = OpenBy(Of Clc_RadarVarious)(Opened(New Clc_SWB_RadarTools).btn_Various)
+        Dim F = OpenBy(Of Clc_RadarVarious)(Active(New Clc_SWB_RadarTools).btn_Various)
         F.ud_Frequency.Value = 3000 : F.ud_Gain.Value = 30 : F.ud_PRF.Value = 1 : F.ud_Range.Value = 150
         F.ud_TXpower.Value = 1000 : F.ud_RCS.Value = 1 : F.ud_MinPower.Value = -100
         Assert.Equal("0.795", F.txt_Aperture.Text)
@@ -32,7 +32,7 @@ Public Class RadarTests
 
     <Fact>
     Public Sub TheHiddenRCSButtonOpensTheBistaticRCScalculator()
-        Dim SWB = Opened(New Clc_SWB_RadarTools)
+        Dim SWB = Active(New Clc_SWB_RadarTools)
         Assert.False(SWB.btn_RCScalc.Visible)
         SWB.btn_RCScalc.Visible = True
         Dim F = OpenBy(Of Clc_RCS)(SWB.btn_RCScalc)
@@ -45,7 +45,7 @@ Public Class RadarTests
 
     <Fact>
     Public Sub TheTargetVelocityGivesTheDopplerShift()
-        Dim F = OpenBy(Of Clc_RadarTargetVelocity)(Opened(New Clc_SWB_RadarTools).btn_VelocityAndDoppler)
+        Dim F = OpenBy(Of Clc_RadarTargetVelocity)(Active(New Clc_SWB_RadarTools).btn_VelocityAndDoppler)
         F.ud_MHz.Value = 1500 : F.ud_Range.Value = 100 : F.ud_FL.Value = 10 : F.ud_Kts.Value = 400
         Assert.Equal("740.80", F.txt_GroundSpeed.Text)
         Assert.Equal("1.029", F.txt_Doppler.Text)
@@ -53,7 +53,7 @@ Public Class RadarTests
 
     <Fact>
     Public Sub TheHiddenPulsedRFbuttonOpensItsForm()
-        Dim SWB = Opened(New Clc_SWB_RadarTools)
+        Dim SWB = Active(New Clc_SWB_RadarTools)
         Assert.False(SWB.bn_PulsedRF.Visible)
         SWB.bn_PulsedRF.Visible = True
         Dim F = OpenBy(Of PulsedRF)(SWB.bn_PulsedRF)

@@ -3,7 +3,7 @@ Public Class ShieldingTests
 
     <Fact>
     Public Sub TheNearFieldShieldingSeparatesEandHsourcesCloseByAndJoinsThemInTheFarField()
-        Dim F = OpenBy(Of Clc_NFshielding)(Opened(New Clc_SWB_Shielding).btn_NFshielding)
+        Dim F = OpenBy(Of Clc_NFshielding)(Active(New Clc_SWB_Shielding).btn_NFshielding)
         ' Copper 0.1 mm at 1 MHz, 10 cm from the source: skin depth 65.2 um, A = 8.686 * 100 / 65.2,
         ' Zs = 3.64E-4 Ohm, lambda/(2*pi) = 47.7 m, so Zw is 1.8E5 Ohm (E) or 0.79 Ohm (H).
         F.cbo_Material.SelectedIndex = 0
@@ -22,7 +22,7 @@ Public Class ShieldingTests
 
     <Fact>
     Public Sub TheCavityResonancesOfABoxACylinderAndAPCB()
-        Dim F = OpenBy(Of Clc_CavityResonances)(Opened(New Clc_SWB_Shielding).btn_CavityResonances)
+        Dim F = OpenBy(Of Clc_CavityResonances)(Active(New Clc_SWB_Shielding).btn_CavityResonances)
         F.ud_BoxA.Value = 1 : F.ud_BoxB.Value = 1 : F.ud_BoxD.Value = 0.5D
         F.ud_BoxM.Value = 1 : F.ud_BoxN.Value = 1 : F.ud_BoxP.Value = 0
         Assert.Equal("211.99", F.txt_BoxFreq.Text)                  'c/2 * sqrt(2)
@@ -38,7 +38,7 @@ Public Class ShieldingTests
 
     <Fact>
     Public Sub ThePlaneWaveShieldingAddsAbsorptionAndReflection()
-        Dim F = OpenBy(Of Clc_PlaneWaveShielding)(Opened(New Clc_SWB_Shielding).btn_PWshielding)
+        Dim F = OpenBy(Of Clc_PlaneWaveShielding)(Active(New Clc_SWB_Shielding).btn_PWshielding)
         ' The thickness unit waits for a material.
         Assert.False(F.cbo_ThickNessUnits.Enabled)
         F.cbo_Material.SelectedIndex = 0                            'Copper at the 100 MHz the form starts with
@@ -52,7 +52,7 @@ Public Class ShieldingTests
 
     <Fact>
     Public Sub TheSkinDepthOfTheFreeEditionOffersCopperAndAluminiumAt1MHz()
-        Dim F = OpenBy(Of Clc_Skindepth)(Opened(New Clc_SWB_Shielding).btn_SkinDepth)
+        Dim F = OpenBy(Of Clc_Skindepth)(Active(New Clc_SWB_Shielding).btn_SkinDepth)
         Assert.Equal(2, F.cbo_Material.Items.Count)
         Assert.False(F.txt_frequency.Enabled)
         F.cbo_Material.SelectedIndex = 1
@@ -61,7 +61,7 @@ Public Class ShieldingTests
 
     <Fact>
     Public Sub TheWaveguideCutOffOfTheFreeEditionStopsAt20mm()
-        Dim F = OpenBy(Of Clc_WaveGuideCutOff)(Opened(New Clc_SWB_Shielding).txt_Wgcutoff)
+        Dim F = OpenBy(Of Clc_WaveGuideCutOff)(Active(New Clc_SWB_Shielding).txt_Wgcutoff)
         F.ud_r.Value = 10 : F.ud_W.Value = 10
         Assert.Equal("8791.08", F.txt_CutOffCirc.Text)
         Assert.Equal("15000.00", F.txt_CutOffRect.Text)
