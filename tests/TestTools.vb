@@ -3,10 +3,10 @@ Imports System.Reflection
 ''' <summary>Opens forms the way the program does, for the tests.</summary>
 Public Module TestTools
 
-    ''' <summary>Shows the form (its Load runs) and lets it paint.</summary>
+    ''' <summary>Shows the form (its Load runs) and makes it the active one, as a user works in it.</summary>
     Public Function Opened(Of T As Form)(F As T) As T
         F.Show()
-        Application.DoEvents()
+        Focus(F)
         Return F
     End Function
 
