@@ -60,6 +60,9 @@ Public Class Clc_SWB_BasicElectrical
         Clc_Rpar_Cser.Location = screen.Bounds.Location + New Point(400, 400)
         Clc_Rpar_Cser.Show()
     End Sub
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
     Private Sub btn_ComposeR_Click(sender As Object, e As EventArgs) Handles btn_ComposeR.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_Compose_Resistor.StartPosition = FormStartPosition.Manual

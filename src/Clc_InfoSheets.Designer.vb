@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Clc_ReferenceSheets
+Partial Class Clc_InfoSheets
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -23,7 +23,7 @@ Partial Class Clc_ReferenceSheets
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Clc_ReferenceSheets))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Clc_InfoSheets))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -33,6 +33,8 @@ Partial Class Clc_ReferenceSheets
         Me.pict_TopBar = New System.Windows.Forms.PictureBox()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.ToolStripStatusLabel2 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.lbl_Info = New System.Windows.Forms.Label()
+        Me.lst_Sheets = New System.Windows.Forms.ListBox()
         Me.MenuStrip1.SuspendLayout()
         Me.StatusStrip1.SuspendLayout()
         CType(Me.pict_TopBar, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -98,18 +100,36 @@ Partial Class Clc_ReferenceSheets
         Me.ToolStripStatusLabel2.Size = New System.Drawing.Size(119, 17)
         Me.ToolStripStatusLabel2.Text = "ToolStripStatusLabel2"
         '
-        'Clc_ReferenceSheets
+        'lbl_Info
+        '
+        Me.lbl_Info.AutoSize = True
+        Me.lbl_Info.Location = New System.Drawing.Point(12, 32)
+        Me.lbl_Info.Name = "lbl_Info"
+        Me.lbl_Info.Size = New System.Drawing.Size(160, 13)
+        Me.lbl_Info.TabIndex = 24
+        Me.lbl_Info.Text = "Double-click a sheet to open it"
+        '
+        'lst_Sheets
+        '
+        Me.lst_Sheets.Location = New System.Drawing.Point(12, 52)
+        Me.lst_Sheets.Name = "lst_Sheets"
+        Me.lst_Sheets.Size = New System.Drawing.Size(397, 407)
+        Me.lst_Sheets.TabIndex = 25
+        '
+        'Clc_InfoSheets
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(421, 491)
+        Me.Controls.Add(Me.lst_Sheets)
+        Me.Controls.Add(Me.lbl_Info)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.pict_TopBar)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
-        Me.Name = "Clc_ReferenceSheets"
+        Me.Name = "Clc_InfoSheets"
         Me.Text = "Reference Sheets"
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
@@ -129,4 +149,6 @@ Partial Class Clc_ReferenceSheets
     Friend WithEvents pict_TopBar As System.Windows.Forms.PictureBox
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lbl_Info As System.Windows.Forms.Label
+    Friend WithEvents lst_Sheets As System.Windows.Forms.ListBox
 End Class
