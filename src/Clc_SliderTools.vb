@@ -133,8 +133,8 @@ Public Class Clc_SliderTools
 
         Select Case Me.cbo_Power.SelectedIndex
             Case 0
-                txt_uV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1 * Z), "0.0")
-                txt_mV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 0.001 * Z), "0.0")
+                txt_uV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1000000.0 * Z), "0.0")
+                txt_mV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1 * Z), "0.0")
                 txt_V.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 0.000001 * Z), "0.0")
 
                 ' The dB voltages come from the rounded text, not from the unrounded value. Val
@@ -145,8 +145,8 @@ Public Class Clc_SliderTools
                 txt_dBV.Text = Format(20 * Math.Log10(Val(txt_V.Text)), "0.0")
 
             Case 1
-                txt_uV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1000.0 * Z), "0.0")
-                txt_mV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1 * Z), "0.0")
+                txt_uV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1000000000.0 * Z), "0.0")
+                txt_mV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1000.0 * Z), "0.0")
                 txt_V.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 0.001 * Z), "0.0")
 
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.0")
@@ -154,8 +154,8 @@ Public Class Clc_SliderTools
                 txt_dBV.Text = Format(20 * Math.Log10(Val(txt_V.Text)), "0.0")
 
             Case 2
-                txt_uV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1000000.0 * Z), "0.0")
-                txt_mV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1000.0 * Z), "0.0")
+                txt_uV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1000000000000.0 * Z), "0.0")
+                txt_mV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1000000.0 * Z), "0.0")
                 txt_V.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1 * Z), "0.0")
 
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.0")
@@ -164,16 +164,16 @@ Public Class Clc_SliderTools
 
             Case 3
                 txt_uV.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000000 * Z), "0.0")
-                txt_mV.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000 * Z), "0.0")
-                txt_V.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * Z), "0.0")
+                txt_mV.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1 * Z), "0.0")
+                txt_V.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 0.000001 * Z), "0.0")
 
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.0")
                 txt_dBmV.Text = Format(20 * Math.Log10(Val(txt_mV.Text)), "0.0")
                 txt_dBV.Text = Format(20 * Math.Log10(Val(txt_V.Text)), "0.0")
 
             Case 4
-                txt_uV.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000 * Z), "0.0")
-                txt_mV.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1 * Z), "0.0")
+                txt_uV.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000000000.0 * Z), "0.0")
+                txt_mV.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000 * Z), "0.0")
                 txt_V.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 0.001 * Z), "0.0")
 
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.0")
@@ -181,9 +181,9 @@ Public Class Clc_SliderTools
                 txt_dBV.Text = Format(20 * Math.Log10(Val(txt_V.Text)), "0.0")
 
             Case 5
-                txt_uV.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1 * Z), "0.0")
-                txt_mV.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 0.001 * Z), "0.0")
-                txt_V.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 0.000001 * Z), "0.0")
+                txt_uV.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000000000000.0 * Z), "0.0")
+                txt_mV.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000000.0 * Z), "0.0")
+                txt_V.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1 * Z), "0.0")
 
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.0")
                 txt_dBmV.Text = Format(20 * Math.Log10(Val(txt_mV.Text)), "0.0")
@@ -203,8 +203,8 @@ Public Class Clc_SliderTools
 
         Select Case Me.cbo_Power.SelectedIndex
             Case 0
-                ' Divides the displayed uV by Z. At 100 uW and 50 ohm, uV is sqrt(100 * 1 * 50) =
-                ' 70.7, so uA is 70.7 / 50 = 1.4.
+                ' Divides the displayed uV by Z. At 100 uW and 50 ohm, uV is sqrt(100 * 1000000 * 50)
+                ' = 70710.7, so uA is 70710.7 / 50 = 1414.2.
                 txt_uA.Text = Format(Val(txt_uV.Text) / Z, "0.0")
                 txt_mA.Text = Format(Me.hscrl_Power.Value / 1000, "0.0")
                 txt_A.Text = Format(Me.hscrl_Power.Value / 1000000, "0.0")
@@ -215,9 +215,9 @@ Public Class Clc_SliderTools
                 txt_uW.Text = Format(Me.hscrl_Power.Value * 1000, "0.0")
                 txt_mW.Text = Format(Me.hscrl_Power.Value, "0.0")
                 txt_W.Text = Format(Me.hscrl_Power.Value / 1000, "0.0")
-                txt_dBuW.Text = Format((10 * Math.Log10(Val(txt_uW.Text))) + 30, "0.0")
+                txt_dBuW.Text = Format(10 * Math.Log10(Val(txt_uW.Text)), "0.0")
                 txt_dBmW.Text = Format(10 * Math.Log10(Val(txt_mW.Text)), "0.0")
-                txt_dBW.Text = Format((10 * Math.Log10(Val(txt_W.Text))) - 30, "0.0")
+                txt_dBW.Text = Format(10 * Math.Log10(Val(txt_W.Text)), "0.0")
             Case 2
                 txt_uW.Text = Format(Me.hscrl_Power.Value * 1000000, "0.0")
                 txt_mW.Text = Format(Me.hscrl_Power.Value * 1000, "0.0")

@@ -1,0 +1,47 @@
+Public Class BasicElectricalTests
+    Implements IDisposable
+
+    <Fact>
+    Public Sub ParallelResistorsAndSeriesCapacitorsCombine()
+        Dim SWB = Opened(New Clc_SWB_BasicElectrical)
+        Dim F = OpenBy(Of Clc_Rpar_Cser)(SWB.btn_RparCser)
+        F.txt_Values.Text = "100" & vbCrLf & "100"
+        Assert.Equal("50.000 Ohm", F.txt_Result.Text)
+        F.radio_Cser.Checked = True
+        F.txt_Values.Text = "10" & vbCrLf & "10" & vbCrLf & "5"
+        Assert.Equal("2.500 pF", F.txt_Result.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AValueThatIsNoPositiveNumberIsRefused()
+        Dim SWB = Opened(New Clc_SWB_BasicElectrical)
+        Dim F = OpenBy(Of Clc_Rpar_Cser)(SWB.btn_RparCser)
+        F.txt_Values.Text = "100" & vbCrLf & "abc"
+        Assert.Equal("Only positive numbers please", F.txt_Result.Text)
+        F.txt_Values.Text = "100" & vbCrLf & "-100"
+        Assert.Equal("Only positive numbers please", F.txt_Result.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PowerFactorOfAResistorAndACoil()
+        Dim SWB = Opened(New Clc_SWB_BasicElectrical)
+        Dim F = OpenBy(Of Clc_VolPowCur)(SWB.btn_VIP)
+        ' 240 V on 40 ohm: 6 A, 1440 W; 0.015 H at 50 Hz: 4.71 ohm.
+        Assert.Equal("6.000", F.txt_Ires.Text)
+        Assert.Equal("1440.00", F.txt_RealPower.Text)
+        Assert.Equal("4.71", F.txt_XL.Text)
+        F.ud_Resistor.Value = 60
+        Assert.Equal("4.000", F.txt_Ires.Text)
+        Assert.Equal("960.00", F.txt_RealPower.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheComposeResistorFormOpens()
+        Dim SWB = Opened(New Clc_SWB_BasicElectrical)
+        Assert.True(OpenBy(Of Clc_Compose_Resistor)(SWB.btn_ComposeR).Visible)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+End Class

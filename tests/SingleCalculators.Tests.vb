@@ -1,0 +1,110 @@
+''' <summary>The calculators the main window opens with one button each.</summary>
+Public Class SingleCalculatorsTests
+    Implements IDisposable
+
+    <Fact>
+    Public Sub ComplexNumbersAdd()
+        Dim F = Opened(New Clc_Complex_Calculations)
+        F.btn_Add.PerformClick()
+        ' (14 + 5j) + (22 + 4j) = 36 + 9j.
+        Assert.Equal("36", F.txt_ResultReal.Text)
+        Assert.Equal("9", F.txt_ResultImag.Text)
+        F.txt_RealA.Text = "3" : F.txt_ImagA.Text = "4"
+        F.txt_RealB.Text = "1" : F.txt_ImagB.Text = "-1"
+        F.btn_Add.PerformClick()
+        ' |3 + 4j| = 5 at 53.13 degrees; the sum is 4 + 3j.
+        Assert.Equal("5.00", F.txt_MagnA.Text)
+        Assert.StartsWith("53.13", F.txt_AngleA.Text)
+        Assert.Equal("4", F.txt_ResultReal.Text)
+        Assert.Equal("3", F.txt_ResultImag.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheComplexHelpOpensFromItsMenu()
+        Dim F = Opened(New Clc_Complex_Calculations)
+        F.Activate()
+        Application.DoEvents()
+        F.HelpToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Assert.True(Application.OpenForms.OfType(Of Clc_Complex_help)().Single().Visible)
+    End Sub
+
+    <Fact>
+    Public Sub DecimalToBinaryOctalHex()
+        Dim F = Opened(New Clc_DBOH)
+        F.txt_Decimal_Input.Text = "100"
+        Assert.Equal("1100100", F.txt_Binary.Text)
+        Assert.Equal("144", F.txt_Octal.Text)
+        Assert.Equal("64", F.txt_Hexadecimal.Text)
+        ' The free edition converts four digits at most and keeps the last result.
+        F.txt_Decimal_Input.Text = "12345"
+        Assert.Equal("64", F.txt_Hexadecimal.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ConductorImpedance()
+        Dim F = Opened(New Clc_TransmissionLines)
+        ' 138 log(D/d) in air: D/d = 10 gives 138 ohm, D/d = 100 gives 276 ohm.
+        Assert.Equal("138.00", F.txt_A2_Z.Text)
+        F.ud_A2_Distance.Value = 100
+        Assert.Equal("276.00", F.txt_A2_Z.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AZeroDiameterResetsTheConductor()
+        Dim F = Opened(New Clc_TransmissionLines)
+        F.ud_A2_Diam.Value = 0
+        Assert.Equal(0.1D, F.ud_A2_Diam.Value)
+        Assert.Equal(0.1D, F.ud_A2_Distance.Value)
+        Assert.Equal("0.00", F.txt_A2_Z.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SliderToolsConvertPowerAndLevel()
+        Dim F = Opened(New Clc_SliderTools)
+        ' 100 mW = 50 dBuW = -10 dBW.
+        Assert.Equal("50.0", F.txt_dBuW.Text)
+        Assert.Equal("-10.0", F.txt_dBW.Text)
+        ' 0 dBm = 1 mW = 223607 uV = 107 dBuV at 50 ohm.
+        F.cbo_Power.SelectedIndex = 4
+        Assert.Equal("1.0", F.txt_mW.Text)
+        Assert.Equal("223606.8", F.txt_uV.Text)
+        Assert.Equal("107.0", F.txt_dBuV.Text)
+        ' 100 W = 50 dBm = 70.7 V at 50 ohm.
+        F.cbo_Power.SelectedIndex = 2
+        Assert.Equal("50.0", F.txt_dBmW.Text)
+        Assert.Equal("70.7", F.txt_V.Text)
+    End Sub
+
+    <Fact>
+    Public Sub InfoSheetsListThePdfFiles()
+        Dim Saved As String = PDFfilepath
+        PDFfilepath = IO.Path.Combine(IO.Path.GetTempPath(), "WinRFCalcSheets" & Guid.NewGuid.ToString("N")) & IO.Path.DirectorySeparatorChar
+        Try
+            Dim Empty = Opened(New Clc_InfoSheets)
+            Assert.Equal(0, Empty.lst_Sheets.Items.Count)
+            Assert.StartsWith("No info sheets found", Empty.lbl_Info.Text)
+            Empty.Close()
+
+            IO.Directory.CreateDirectory(PDFfilepath)
+            IO.File.WriteAllText(PDFfilepath & "Sheet.pdf", "%PDF-1.4")
+            IO.File.WriteAllText(PDFfilepath & "Notes.txt", "")
+            Dim F = Opened(New Clc_InfoSheets)
+            Assert.Equal({"Sheet.pdf"}, F.lst_Sheets.Items.Cast(Of String))
+            F.lst_Sheets.SelectedIndex = 0
+            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                Invoke(F.lst_Sheets, {EventArgs.Empty})
+            Application.DoEvents()
+            Assert.Equal(PDFfilepath & "Sheet.pdf", PDFviewerfile)
+            Assert.Single(Application.OpenForms.OfType(Of Clc_DatasheetViewer)())
+        Finally
+            CloseAll()
+            If IO.Directory.Exists(PDFfilepath) Then IO.Directory.Delete(PDFfilepath, True)
+            PDFfilepath = Saved
+        End Try
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+End Class
