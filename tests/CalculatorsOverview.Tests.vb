@@ -25,6 +25,16 @@ Public Class CalculatorsOverviewTests
         ' Mono hands an exception in a form's Load to Application.ThreadException.
         Dim Handler As Threading.ThreadExceptionEventHandler = Sub(s, e) Failed.Add(Name & ": " & e.Exception.Message)
         AddHandler Application.ThreadException, Handler
+        ' A dialog that a form opens on its own (a message box) is closed and counted as a failure,
+        ' so that the run goes on.
+        Dim Guard As New Timer With {.Interval = 300}
+        AddHandler Guard.Tick, Sub()
+                                   For Each Dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(D) D.Modal).ToList()
+                                       Failed.Add(Name & ": opened the dialog " & Dialog.Text)
+                                       Dialog.Close()
+                                   Next
+                               End Sub
+        Guard.Start()
         For Each Name In F.Calculators_List.Items.Cast(Of String).ToList()
             Try
                 DoubleClick(F, Name)
@@ -36,6 +46,7 @@ Public Class CalculatorsOverviewTests
             Next
             Application.DoEvents()
         Next
+        Guard.Dispose()
         RemoveHandler Application.ThreadException, Handler
         Assert.True(Failed.Count = 0, String.Join(vbLf, Failed))
     End Sub
