@@ -68,7 +68,7 @@ Partial Class Clc_Complex_help
         'StatusStrip1
         '
         Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1, Me.ToolStripStatusLabel2})
-        Me.StatusStrip1.Location = New System.Drawing.Point(0, 311)
+        Me.StatusStrip1.Location = New System.Drawing.Point(0, 258)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New System.Drawing.Size(471, 22)
         Me.StatusStrip1.TabIndex = 1
@@ -129,7 +129,7 @@ Partial Class Clc_Complex_help
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(471, 333)
+        Me.ClientSize = New System.Drawing.Size(471, 280)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.pict_TopBar)

@@ -19,7 +19,7 @@ Public Class Clc_SliderTools
         Me.Icon = New System.Drawing.Icon(IconFile)
 
         ' Outside the pro version, the on-top option and the impedance slider stay disabled.
-        ' Impedance then comes only from cbo_Impedance at load.
+        ' Impedance then comes only from cbo_Impedance.
         If ProVersion = False Then
             OnTopToolStripMenuItem.Enabled = False
             hscrl_Impedance.Enabled = False
@@ -137,12 +137,12 @@ Public Class Clc_SliderTools
                 txt_mV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1 * Z), "0.0")
                 txt_V.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 0.000001 * Z), "0.0")
 
-                ' The dB voltages come from the rounded text, not from the unrounded value. Val
-                ' reads only "." as a decimal point, and a box showing 0.0 makes Log10 return
-                ' negative infinity.
+                ' The dB voltages come from the rounded text, not from the unrounded value; dBV
+                ' from the mV box, which keeps more digits than the V box. Val reads only "." as a
+                ' decimal point, and a box showing 0.0 makes Log10 return negative infinity.
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.0")
                 txt_dBmV.Text = Format(20 * Math.Log10(Val(txt_mV.Text)), "0.0")
-                txt_dBV.Text = Format(20 * Math.Log10(Val(txt_V.Text)), "0.0")
+                txt_dBV.Text = Format(20 * Math.Log10(Val(txt_mV.Text) / 1000), "0.0")
 
             Case 1
                 txt_uV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1000000000.0 * Z), "0.0")
@@ -151,7 +151,7 @@ Public Class Clc_SliderTools
 
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.0")
                 txt_dBmV.Text = Format(20 * Math.Log10(Val(txt_mV.Text)), "0.0")
-                txt_dBV.Text = Format(20 * Math.Log10(Val(txt_V.Text)), "0.0")
+                txt_dBV.Text = Format(20 * Math.Log10(Val(txt_mV.Text) / 1000), "0.0")
 
             Case 2
                 txt_uV.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1000000000000.0 * Z), "0.0")
@@ -160,7 +160,7 @@ Public Class Clc_SliderTools
 
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.0")
                 txt_dBmV.Text = Format(20 * Math.Log10(Val(txt_mV.Text)), "0.0")
-                txt_dBV.Text = Format(20 * Math.Log10(Val(txt_V.Text)), "0.0")
+                txt_dBV.Text = Format(20 * Math.Log10(Val(txt_mV.Text) / 1000), "0.0")
 
             Case 3
                 txt_uV.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000000 * Z), "0.0")
@@ -169,7 +169,7 @@ Public Class Clc_SliderTools
 
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.0")
                 txt_dBmV.Text = Format(20 * Math.Log10(Val(txt_mV.Text)), "0.0")
-                txt_dBV.Text = Format(20 * Math.Log10(Val(txt_V.Text)), "0.0")
+                txt_dBV.Text = Format(20 * Math.Log10(Val(txt_mV.Text) / 1000), "0.0")
 
             Case 4
                 txt_uV.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000000000.0 * Z), "0.0")
@@ -178,7 +178,7 @@ Public Class Clc_SliderTools
 
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.0")
                 txt_dBmV.Text = Format(20 * Math.Log10(Val(txt_mV.Text)), "0.0")
-                txt_dBV.Text = Format(20 * Math.Log10(Val(txt_V.Text)), "0.0")
+                txt_dBV.Text = Format(20 * Math.Log10(Val(txt_mV.Text) / 1000), "0.0")
 
             Case 5
                 txt_uV.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000000000000.0 * Z), "0.0")
@@ -187,7 +187,7 @@ Public Class Clc_SliderTools
 
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.0")
                 txt_dBmV.Text = Format(20 * Math.Log10(Val(txt_mV.Text)), "0.0")
-                txt_dBV.Text = Format(20 * Math.Log10(Val(txt_V.Text)), "0.0")
+                txt_dBV.Text = Format(20 * Math.Log10(Val(txt_mV.Text) / 1000), "0.0")
         End Select
 
 
@@ -351,6 +351,8 @@ Public Class Clc_SliderTools
 
     Private Sub cbo_Impedance_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cbo_Impedance.SelectedIndexChanged
         lbl_Impedance.Text = "Impedance = " & Me.cbo_Impedance.Text & " Ohm"
+        Impedance = Me.cbo_Impedance.Text
+        CalculateVoltage()
     End Sub
 
 
@@ -362,6 +364,7 @@ Public Class Clc_SliderTools
 
         lbl_Impedance.Text = "Impedance = " & hscrl_Impedance.Value.ToString & " Ohm"
         Impedance = hscrl_Impedance.Value
+        CalculateVoltage()
     End Sub
 
 End Class

@@ -70,10 +70,14 @@ Public Class SingleCalculatorsTests
         Assert.Equal("1.0", F.txt_mW.Text)
         Assert.Equal("223606.8", F.txt_uV.Text)
         Assert.Equal("107.0", F.txt_dBuV.Text)
-        ' 100 W = 50 dBm = 70.7 V at 50 ohm.
+        Assert.Equal("-13.0", F.txt_dBV.Text)
+        ' At 75 ohm: 0.2739 V, 108.8 dBuV.
+        F.cbo_Impedance.SelectedIndex = 1
+        Assert.Equal("108.8", F.txt_dBuV.Text)
+        ' 100 W = 50 dBm = 86.6 V at 75 ohm.
         F.cbo_Power.SelectedIndex = 2
         Assert.Equal("50.0", F.txt_dBmW.Text)
-        Assert.Equal("70.7", F.txt_V.Text)
+        Assert.Equal("86.6", F.txt_V.Text)
     End Sub
 
     <Fact>
