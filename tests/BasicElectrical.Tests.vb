@@ -41,6 +41,18 @@ Public Class BasicElectricalTests
         Assert.True(OpenBy(Of Clc_Compose_Resistor)(SWB.btn_ComposeR).Visible)
     End Sub
 
+    <Fact>
+    Public Sub TheSwitchboardsCloseFromTheirExitItem()
+        Dim Basic = Opened(New Clc_SWB_BasicElectrical)
+        Dim Att = Opened(New Clc_SWB_Attenuators)
+        Dim Units = Opened(New Clc_SWB_UnitConversions)
+        Basic.ExitToolStripMenuItem.PerformClick()
+        Att.ExitToolStripMenuItem.PerformClick()
+        Units.ExitToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Assert.True(Basic.IsDisposed And Att.IsDisposed And Units.IsDisposed)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAll()
     End Sub
