@@ -35,7 +35,9 @@ Public Class CalculatorsOverviewTests
                                    Next
                                End Sub
         Guard.Start()
-        For Each Name In F.Calculators_List.Items.Cast(Of String).ToList()
+        ' The main window is listed too; it runs the start-up and licence checks, which end the
+        ' program when the licence is refused, so it is left out here.
+        For Each Name In F.Calculators_List.Items.Cast(Of String).Where(Function(N) N <> "Clc_SWB_RFtoolbox").ToList()
             Try
                 DoubleClick(F, Name)
             Catch ex As Exception
