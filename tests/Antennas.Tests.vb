@@ -90,6 +90,7 @@ Public Class AntennasTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ProVersion = False
         CloseAll()
     End Sub
 End Class

@@ -77,7 +77,7 @@ Public Class DSPTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAll()
         ProVersion = False
+        CloseAll()
     End Sub
 End Class

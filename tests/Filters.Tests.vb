@@ -155,7 +155,7 @@ Public Class FiltersTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAll()
         ProVersion = False
+        CloseAll()
     End Sub
 End Class

@@ -196,6 +196,7 @@ Public Class GeneralRFTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ProVersion = False
         CloseAll()
     End Sub
 End Class
