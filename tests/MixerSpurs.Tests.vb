@@ -27,15 +27,6 @@ Public Class MixerSpursTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Activates the form and clicks its menu item; returns the form of type T it opened.</summary>
-    Private Function OpenByMenu(Of T As Form)(F As Form, Item As ToolStripMenuItem) As T
-        F.Activate()
-        Application.DoEvents()
-        Item.PerformClick()
-        Application.DoEvents()
-        Return Application.OpenForms.OfType(Of T)().Last()
-    End Function
-
     <Fact>
     Public Sub TheFirstStageFindsTheProductsAndCountsThoseInTheIFBand()
         Dim F = OpenedMixer()
@@ -60,7 +51,7 @@ Public Class MixerSpursTests
     Public Sub TheSpursListShowsTheProductsOfTheFirstStage()
         Dim F = OpenedMixer()
         EnterPlan(F, "900", "1000", "2000", "2100")
-        Dim L = OpenByMenu(Of SpursList1)(F, F.SpursListToolStripMenuItem)
+        Dim L = OpenBy(Of SpursList1)(F.SpursListToolStripMenuItem)
         Assert.Contains("LO fundamental  2000 @ -30 dBm", L.RTB1.Text)
         Assert.Contains("LSB -1 x RF, 1 x LO : 1100 MHz, -26dBm", L.RTB1.Text)
         Assert.Contains("USB  2 x RF, 1 x LO : 3800 MHz, -66dBm", L.RTB1.Text)
@@ -70,12 +61,12 @@ Public Class MixerSpursTests
     Public Sub TheIFSettingsAreSavedAndReadBack()
         Dim F = OpenedMixer()
         EnterPlan(F, "900", "1000", "2000", "2100")
-        Dim S = OpenByMenu(Of Clc_IFSettingsForm)(F, F.IFSettingsToolStripMenuItem)
+        Dim S = OpenBy(Of Clc_IFSettingsForm)(F.IFSettingsToolStripMenuItem)
         S.Txt_IF1cf.Text = "1100"
         S.Txt_IF1passbw.Text = "20"
         S.Button1.PerformClick()
         Application.DoEvents()
-        S = OpenByMenu(Of Clc_IFSettingsForm)(F, F.IFSettingsToolStripMenuItem)
+        S = OpenBy(Of Clc_IFSettingsForm)(F.IFSettingsToolStripMenuItem)
         Assert.Equal("1100", S.Txt_IF1cf.Text)
         Assert.Equal("20", S.Txt_IF1passbw.Text)
         Assert.True(S.Group_IF1.Enabled)
@@ -84,7 +75,7 @@ Public Class MixerSpursTests
     <Fact>
     Public Sub AStageHandsItsProductToTheNext()
         Dim F = OpenedMixer()
-        Dim C2 = OpenByMenu(Of Conversion2)(F, F.Conversion2ToolStripMenuItem)
+        Dim C2 = OpenBy(Of Conversion2)(F.Conversion2ToolStripMenuItem)
         EnterPlan(F, "900", "1000", "2000", "2100")
         Assert.Equal("1100", C2.Txt_ActualRF.Text)
         ' Conversion2 mixes it with its own LO into matrix set 2.
@@ -95,7 +86,7 @@ Public Class MixerSpursTests
         Assert.Equal(100.0, MixedSubMatrix2(1, 1))
         Assert.Equal(2100.0, MixedAddMatrix2(1, 1))
         ' and hands its 100 MHz product, inside its own IF band, on to Conversion3.
-        Dim C3 = OpenByMenu(Of Conversion3)(F, F.Conversion3ToolStripMenuItem)
+        Dim C3 = OpenBy(Of Conversion3)(F.Conversion3ToolStripMenuItem)
         C2.Txt_IFlow.Text = "50"
         C2.Txt_IFHi.Text = "200"
         C2.Txt_ActualIF.Text = "100"

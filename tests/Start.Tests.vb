@@ -15,6 +15,13 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub TheFeedbackMenuOpensTheWebPageInTheBrowserWindow()
+        InternetIsOn = True
+        Dim F = OpenBy(Of WebSite)(Opened(New Clc_SWB_Attenuators).FeedbackToolStripMenuItem)
+        Assert.Equal(New Uri("https://vendor-site.example/Contact/"), F.WebView21.Source)
+    End Sub
+
+    <Fact>
     Public Sub TheTimeServerCheckSeesTheServerThatAnswers()
         Assert.True(New TextTools().CheckNISTConnection())
     End Sub

@@ -18,6 +18,18 @@ Public Module TestTools
         Return Application.OpenForms.OfType(Of T)().Last()
     End Function
 
+    ''' <summary>The same for a menu item: activates its form, clicks the item, returns the form it opened.</summary>
+    Public Function OpenBy(Of T As Form)(Item As ToolStripItem) As T
+        Dim Owner As ToolStrip = Item.Owner
+        Do While TypeOf Owner Is ToolStripDropDown
+            Owner = CType(Owner, ToolStripDropDown).OwnerItem.Owner
+        Loop
+        Focus(Owner.FindForm())
+        Item.PerformClick()
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
     ''' <summary>Activates the form and waits until the window manager has made it the active one.</summary>
     Public Sub Focus(F As Form)
         F.Activate()

@@ -33,6 +33,7 @@ Namespace Microsoft.Web.WebView2.WinForms
 
     Public Class WebView2
         Inherits Control
+        Implements System.ComponentModel.ISupportInitialize
 
         Private _source As Uri
 
@@ -61,6 +62,12 @@ Namespace Microsoft.Web.WebView2.WinForms
 
         Private Sub Navigated()
             RaiseEvent NavigationCompleted(Me, New Microsoft.Web.WebView2.Core.CoreWebView2NavigationCompletedEventArgs(False, 0))
+        End Sub
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
 
         Public Function ExecuteScriptAsync(script As String) As Task(Of String)
