@@ -5,7 +5,7 @@ Imports System.IO
 Partial Public Class Clc_SWB_RFtoolbox
     Inherits System.Windows.Forms.Form
 
-    Private Sub RequestTrialToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub RequestTrialToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RequestTrialToolStripMenuItem.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_Trial_Request.StartPosition = FormStartPosition.Manual
         Clc_Trial_Request.Location = screen.Bounds.Location + New Point(100, 100)
@@ -75,42 +75,42 @@ Partial Public Class Clc_SWB_RFtoolbox
     ''' right and down from that screen's corner. Clicking again on an open window moves it back to
     ''' that spot.
     ''' </summary>
-    Private Sub btn_AntAndProp_Click(sender As Object, e As EventArgs)
+    Private Sub btn_AntAndProp_Click(sender As Object, e As EventArgs) Handles btn_AntAndProp.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_SWB_AntennasAndPropagation.StartPosition = FormStartPosition.Manual
         Clc_SWB_AntennasAndPropagation.Location = screen.Bounds.Location + New Point(400, 400)
         Clc_SWB_AntennasAndPropagation.Show()
     End Sub
 
-    Private Sub btn_UnitConversions_Click(sender As Object, e As EventArgs)
+    Private Sub btn_UnitConversions_Click(sender As Object, e As EventArgs) Handles btn_UnitConversions.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_SWB_UnitConversions.StartPosition = FormStartPosition.Manual
         Clc_SWB_UnitConversions.Location = screen.Bounds.Location + New Point(400, 400)
         Clc_SWB_UnitConversions.Show()
     End Sub
 
-    Private Sub AboutToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub AboutToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
         screen = Screen.FromControl(Form.ActiveForm)
         AboutBox.StartPosition = FormStartPosition.Manual
         AboutBox.Location = screen.Bounds.Location + New Point(400, 400)
         AboutBox.Show()
     End Sub
 
-    Private Sub btn_RadarCalc_Click(sender As Object, e As EventArgs)
+    Private Sub btn_RadarCalc_Click(sender As Object, e As EventArgs) Handles btn_RadarCalc.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_SWB_RadarTools.StartPosition = FormStartPosition.Manual
         Clc_SWB_RadarTools.Location = screen.Bounds.Location + New Point(400, 400)
         Clc_SWB_RadarTools.Show()
     End Sub
 
-    Private Sub btn_EMC_Click(sender As Object, e As EventArgs)
+    Private Sub btn_EMC_Click(sender As Object, e As EventArgs) Handles btn_EMC.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_SWB_EMC.StartPosition = FormStartPosition.Manual
         Clc_SWB_EMC.Location = screen.Bounds.Location + New Point(400, 400)
         Clc_SWB_EMC.Show()
     End Sub
 
-    Private Sub btn_Shielding_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Shielding_Click(sender As Object, e As EventArgs) Handles btn_Shielding.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_SWB_Shielding.StartPosition = FormStartPosition.Manual
         Clc_SWB_Shielding.Location = screen.Bounds.Location + New Point(400, 400)
@@ -118,63 +118,63 @@ Partial Public Class Clc_SWB_RFtoolbox
     End Sub
 
 
-    Private Sub btn_AttandMatch_Click(sender As Object, e As EventArgs)
+    Private Sub btn_AttandMatch_Click(sender As Object, e As EventArgs) Handles btn_AttandMatch.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_SWB_Attenuators.StartPosition = FormStartPosition.Manual
         Clc_SWB_Attenuators.Location = screen.Bounds.Location + New Point(400, 400)
         Clc_SWB_Attenuators.Show()
     End Sub
 
-    Private Sub btn_GeneralRF_Click(sender As Object, e As EventArgs)
+    Private Sub btn_GeneralRF_Click(sender As Object, e As EventArgs) Handles btn_GeneralRF.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_SWB_GeneralRFFormulas.StartPosition = FormStartPosition.Manual
         Clc_SWB_GeneralRFFormulas.Location = screen.Bounds.Location + New Point(400, 400)
         Clc_SWB_GeneralRFFormulas.Show()
     End Sub
 
-    Private Sub DisclaimerToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DisclaimerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DisclaimerToolStripMenuItem.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Disclaimer.StartPosition = FormStartPosition.Manual
         Disclaimer.Location = screen.Bounds.Location + New Point(400, 400)
         Disclaimer.Show()
     End Sub
 
-    Private Sub btn_RFMixers_Click(sender As Object, e As EventArgs)
+    Private Sub btn_RFMixers_Click(sender As Object, e As EventArgs) Handles btn_RFMixers.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_MixerSpurs.StartPosition = FormStartPosition.Manual
         Clc_MixerSpurs.Location = screen.Bounds.Location + New Point(400, 400)
         Clc_MixerSpurs.Show()
     End Sub
 
-    Private Sub btn_DSP_Click(sender As Object, e As EventArgs)
+    Private Sub btn_DSP_Click(sender As Object, e As EventArgs) Handles btn_DSP.Click
         screen = Screen.FromControl(Form.ActiveForm)
         DSP_Tools.StartPosition = FormStartPosition.Manual
         DSP_Tools.Location = screen.Bounds.Location + New Point(400, 400)
         DSP_Tools.Show()
     End Sub
 
-    Private Sub btn_ShowInfoSheets_Click(sender As Object, e As EventArgs)
+    Private Sub btn_ShowInfoSheets_Click(sender As Object, e As EventArgs) Handles btn_ShowInfoSheets.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_InfoSheets.StartPosition = FormStartPosition.Manual
         Clc_InfoSheets.Location = screen.Bounds.Location + New Point(400, 400)
         Clc_InfoSheets.Show()
     End Sub
 
-    Private Sub btn_BasicElectrical_Click(sender As Object, e As EventArgs)
+    Private Sub btn_BasicElectrical_Click(sender As Object, e As EventArgs) Handles btn_BasicElectrical.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_SWB_BasicElectrical.StartPosition = FormStartPosition.Manual
         Clc_SWB_BasicElectrical.Location = screen.Bounds.Location + New Point(400, 400)
         Clc_SWB_BasicElectrical.Show()
     End Sub
 
-    Private Sub btn_Filters_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Filters_Click(sender As Object, e As EventArgs) Handles btn_Filters.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_SWB_Filters.StartPosition = FormStartPosition.Manual
         Clc_SWB_Filters.Location = screen.Bounds.Location + New Point(400, 400)
         Clc_SWB_Filters.Show()
     End Sub
 
-    Private Sub btn_ComplexCalc_Click(sender As Object, e As EventArgs)
+    Private Sub btn_ComplexCalc_Click(sender As Object, e As EventArgs) Handles btn_ComplexCalc.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_Complex_Calculations.StartPosition = FormStartPosition.Manual
         Clc_Complex_Calculations.Location = screen.Bounds.Location + New Point(400, 400)
@@ -190,21 +190,21 @@ Partial Public Class Clc_SWB_RFtoolbox
         Smith.Show()
     End Sub
 
-    Private Sub btn_ConductorImpedance_Click(sender As Object, e As EventArgs)
+    Private Sub btn_ConductorImpedance_Click(sender As Object, e As EventArgs) Handles btn_ConductorImpedance.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_TransmissionLines.StartPosition = FormStartPosition.Manual
         Clc_TransmissionLines.Location = screen.Bounds.Location + New Point(400, 400)
         Clc_TransmissionLines.Show()
     End Sub
 
-    Private Sub btn_SliderTools_Click(sender As Object, e As EventArgs)
+    Private Sub btn_SliderTools_Click(sender As Object, e As EventArgs) Handles btn_SliderTools.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_SliderTools.StartPosition = FormStartPosition.Manual
         Clc_SliderTools.Location = screen.Bounds.Location + New Point(400, 400)
         Clc_SliderTools.Show()
     End Sub
 
-    Private Sub btn_BinCalc_Click(sender As Object, e As EventArgs)
+    Private Sub btn_BinCalc_Click(sender As Object, e As EventArgs) Handles btn_BinCalc.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_DBOH.StartPosition = FormStartPosition.Manual
         Clc_DBOH.Location = screen.Bounds.Location + New Point(400, 400)
@@ -215,7 +215,7 @@ Partial Public Class Clc_SWB_RFtoolbox
     ''' The PIM window is placed 100 pixels in from the screen's corner rather than 400, the same as
     ''' btn_OnlyPIM.
     ''' </summary>
-    Private Sub btn_PIM_Click(sender As Object, e As EventArgs)
+    Private Sub btn_PIM_Click(sender As Object, e As EventArgs) Handles btn_PIM.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_PIM2400.StartPosition = FormStartPosition.Manual
         Clc_PIM2400.Location = screen.Bounds.Location + New Point(100, 100)
@@ -268,7 +268,7 @@ Partial Public Class Clc_SWB_RFtoolbox
         Return aRndNum
     End Function
 
-    Private Sub Timer_ChkInet_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer_ChkInet_Tick(sender As Object, e As EventArgs) Handles Timer_ChkInet.Tick
         ' The server is checked only while InternetIsOn is True. A failed check stops the program
         ' on every tick, not only on the first one.
         If InternetIsOn = True And Not (TT.CheckNISTConnection()) Then
@@ -416,27 +416,27 @@ Partial Public Class Clc_SWB_RFtoolbox
     ''' The menu item numbers do not follow the channel counts: item 3 gives 2 channels, 4 gives 4,
     ''' the unnumbered item gives 8, 1 gives 12 and 2 gives 16.
     ''' </summary>
-    Private Sub ChToolStripMenuItem3_Click(sender As Object, e As EventArgs)
+    Private Sub ChToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ChToolStripMenuItem3.Click
         PIM_Channels = 2
     End Sub
 
-    Private Sub ChToolStripMenuItem4_Click(sender As Object, e As EventArgs)
+    Private Sub ChToolStripMenuItem4_Click(sender As Object, e As EventArgs) Handles ChToolStripMenuItem4.Click
         PIM_Channels = 4
     End Sub
 
-    Private Sub ChToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ChToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChToolStripMenuItem.Click
         PIM_Channels = 8
     End Sub
 
-    Private Sub ChToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub ChToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ChToolStripMenuItem1.Click
         PIM_Channels = 12
     End Sub
 
-    Private Sub ChToolStripMenuItem2_Click(sender As Object, e As EventArgs)
+    Private Sub ChToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ChToolStripMenuItem2.Click
         PIM_Channels = 16
     End Sub
 
-    Private Sub TestZOOMFFTToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub TestZOOMFFTToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestZOOMFFTToolStripMenuItem.Click
         screen = Screen.FromControl(Form.ActiveForm)
         ZoomFFTDemo.StartPosition = FormStartPosition.Manual
         ZoomFFTDemo.Location = screen.Bounds.Location + New Point(400, 400)
@@ -456,11 +456,11 @@ Partial Public Class Clc_SWB_RFtoolbox
         End If
     End Function
 
-    Private Sub btn_mix2_Click(sender As Object, e As EventArgs)
+    Private Sub btn_mix2_Click(sender As Object, e As EventArgs) Handles btn_mix2.Click
         screen = Screen.FromControl(Form.ActiveForm)
-        Clc_MixerSpurs2.StartPosition = FormStartPosition.Manual
-        Clc_MixerSpurs2.Location = screen.Bounds.Location + New Point(400, 400)
-        Clc_MixerSpurs2.Show()
+        Clc_MixerSpurs.StartPosition = FormStartPosition.Manual
+        Clc_MixerSpurs.Location = screen.Bounds.Location + New Point(400, 400)
+        Clc_MixerSpurs.Show()
     End Sub
 
     Private Function NIST() As Date
@@ -513,11 +513,98 @@ Partial Public Class Clc_SWB_RFtoolbox
         Return dateUTC
     End Function
 
-    Private Sub btn_OnlyPIM_Click(sender As Object, e As EventArgs)
+    Private Sub btn_OnlyPIM_Click(sender As Object, e As EventArgs) Handles btn_OnlyPIM.Click
         screen = Screen.FromControl(Form.ActiveForm)
         Clc_PIM2400.StartPosition = FormStartPosition.Manual
         Clc_PIM2400.Location = screen.Bounds.Location + New Point(100, 100)
         Clc_PIM2400.Show()
+    End Sub
+
+    Private Sub CalculatorsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CalculatorsToolStripMenuItem.Click
+        screen = Screen.FromControl(Form.ActiveForm)
+        Calculators_Overview.StartPosition = FormStartPosition.Manual
+        Calculators_Overview.Location = screen.Bounds.Location + New Point(400, 400)
+        Calculators_Overview.Show()
+    End Sub
+
+    Private Sub LicenseStatusToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LicenseStatusToolStripMenuItem.Click
+        screen = Screen.FromControl(Form.ActiveForm)
+        License_Status.StartPosition = FormStartPosition.Manual
+        License_Status.Location = screen.Bounds.Location + New Point(400, 400)
+        License_Status.Show()
+    End Sub
+
+    Private Sub IHaveANewDeviceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IHaveANewDeviceToolStripMenuItem.Click
+        screen = Screen.FromControl(Form.ActiveForm)
+        NewDevice.StartPosition = FormStartPosition.Manual
+        NewDevice.Location = screen.Bounds.Location + New Point(400, 400)
+        NewDevice.Show()
+    End Sub
+
+    Private Sub UserInfoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UserInfoToolStripMenuItem.Click
+        screen = Screen.FromControl(Form.ActiveForm)
+        Clc_ProgramMonitor.StartPosition = FormStartPosition.Manual
+        Clc_ProgramMonitor.Location = screen.Bounds.Location + New Point(400, 400)
+        Clc_ProgramMonitor.Show()
+    End Sub
+
+    Private Sub ShowDevelopmentNotesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowDevelopmentNotesToolStripMenuItem.Click
+        screen = Screen.FromControl(Form.ActiveForm)
+        A_Form24_0_3.StartPosition = FormStartPosition.Manual
+        A_Form24_0_3.Location = screen.Bounds.Location + New Point(400, 400)
+        A_Form24_0_3.Show()
+    End Sub
+
+    Private Sub WwwrfcalculatorcomToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WwwrfcalculatorcomToolStripMenuItem.Click
+        WebURI = New Uri("https://toolbox-site.example/")
+        screen = Screen.FromControl(Form.ActiveForm)
+        WebSite.StartPosition = FormStartPosition.Manual
+        WebSite.Location = screen.Bounds.Location + New Point(50, 50)
+        WebSite.Show()
+    End Sub
+
+    Private Sub YoutubeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YoutubeToolStripMenuItem.Click
+        screen = Screen.FromControl(Form.ActiveForm)
+        YouTube_Full.StartPosition = FormStartPosition.Manual
+        YouTube_Full.Location = screen.Bounds.Location + New Point(400, 400)
+        YouTube_Full.Show()
+    End Sub
+
+    Private Sub PROUpgradeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PROUpgradeToolStripMenuItem.Click
+        screen = Screen.FromControl(Form.ActiveForm)
+        Clc_Pro_Upgrade.StartPosition = FormStartPosition.Manual
+        Clc_Pro_Upgrade.Location = screen.Bounds.Location + New Point(100, 100)
+        Clc_Pro_Upgrade.Show()
+    End Sub
+
+    Private Sub MyIDToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MyIDToolStripMenuItem.Click
+        screen = Screen.FromControl(Form.ActiveForm)
+        MyIDInfo.StartPosition = FormStartPosition.Manual
+        MyIDInfo.Location = screen.Bounds.Location + New Point(100, 100)
+        MyIDInfo.Show()
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub OnTopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OnTopToolStripMenuItem.Click
+        If Me.TopMost Then
+            Me.TopMost = False
+            OnTopToolStripMenuItem.Checked = False
+        Else
+            Me.TopMost = True
+            OnTopToolStripMenuItem.Checked = True
+        End If
+    End Sub
+
+    Private Sub ResetAskFeedbackToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ResetAskFeedbackToolStripMenuItem.Click
+        ProgSet.AskFeedback = 0
+        WriteINI()
+    End Sub
+
+    Private Sub CheckUpdateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CheckUpdateToolStripMenuItem.Click
+        VersionCheck()
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

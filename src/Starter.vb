@@ -1,6 +1,6 @@
 Public Class Starter
 
-    Private Sub Starter_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Starter_Load(sender As Object, e As EventArgs) Handles MyBase.Shown
         Debug.Print("Starter loaded, open WinRFCalc")
         wait(5)
         Clc_SWB_RFtoolbox.Show()

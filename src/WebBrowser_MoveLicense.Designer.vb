@@ -28,7 +28,6 @@ Partial Class WebBrowser_MoveLicense
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.pict_TopBar = New System.Windows.Forms.PictureBox()
-        CType(Me.WebView21, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MenuStrip1.SuspendLayout()
         CType(Me.pict_TopBar, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -89,7 +88,6 @@ Partial Class WebBrowser_MoveLicense
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "WebBrowser_MoveLicense"
         Me.Text = "WebBrowser Moving a User License"
-        CType(Me.WebView21, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
         CType(Me.pict_TopBar, System.ComponentModel.ISupportInitialize).EndInit()

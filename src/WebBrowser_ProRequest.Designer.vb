@@ -28,7 +28,6 @@ Partial Class WebBrowser_ProRequest
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.pict_TopBar = New System.Windows.Forms.PictureBox()
-        CType(Me.WebView21, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MenuStrip1.SuspendLayout()
         CType(Me.pict_TopBar, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -91,7 +90,6 @@ Partial Class WebBrowser_ProRequest
         Me.Name = "WebBrowser_ProRequest"
         Me.Text = "Web Browser Pro Request Form"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
-        CType(Me.WebView21, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
         CType(Me.pict_TopBar, System.ComponentModel.ISupportInitialize).EndInit()

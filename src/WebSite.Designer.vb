@@ -24,7 +24,6 @@ Partial Class WebSite
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(WebSite))
         Me.WebView21 = New Microsoft.Web.WebView2.WinForms.WebView2()
-        CType(Me.WebView21, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'WebView21
@@ -52,7 +51,6 @@ Partial Class WebSite
         Me.Name = "WebSite"
         Me.Text = "WinRFCalc web browser"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
-        CType(Me.WebView21, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub

@@ -1,6 +1,6 @@
 Option Compare Text
 
-Public Class Welcome_OLD
+Public Class Welcome
     Dim TT As New TextTools
 
     Private Sub Welcome_Load(sender As Object, e As EventArgs) Handles MyBase.Load

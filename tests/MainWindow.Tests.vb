@@ -1,0 +1,229 @@
+Imports System.Reflection
+
+''' <summary>
+''' The main window and its start-up. Without a settings file the start-up is a first run and stops
+''' at Welcome; a known user would go on to the licence check, which here ends in code 400 with a
+''' modal message and End, so that check is tested on its deciding step.
+''' </summary>
+Public Class MainWindowTests
+    Implements IDisposable
+
+    Private Shared Function FirstRun() As Clc_SWB_RFtoolbox
+        If IO.File.Exists(RFTfileName) Then IO.File.Delete(RFTfileName)
+        Return Opened(New Clc_SWB_RFtoolbox)
+    End Function
+
+    ' A main window after a first run whose Welcome (closed with its start-code page) is left.
+    Private Shared Function MainWindow() As Clc_SWB_RFtoolbox
+        Dim F = FirstRun()
+        LeaveWelcome()
+        Application.OpenForms.OfType(Of WebBrowser_StartRequest)().Single().Close()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    ' Welcome checks the e-mail address whenever the focus leaves it, under Mono also when it
+    ' closes, and shows a modal message for a wrong one: give it a right one before it closes.
+    Private Shared Sub LeaveWelcome()
+        For Each W In Application.OpenForms.OfType(Of Welcome)()
+            W.txt_email.Text = "ann@mail.example"
+        Next
+    End Sub
+
+    ' The window manager hands the focus on a moment after a form opens: the launchers read
+    ' Form.ActiveForm, so wait until F holds it again.
+    Private Shared Function Active(Of T As Form)(F As T) As T
+        Dim Until = Now.AddSeconds(5)
+        Do
+            F.Activate()
+            Application.DoEvents()
+        Loop Until Form.ActiveForm Is F Or Now > Until
+        Return F
+    End Function
+
+    Private Shared Function MenuOpens(Of T As Form)(F As Form, Item As ToolStripMenuItem) As T
+        Active(F)
+        Item.PerformClick()
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
+    <Fact>
+    Public Sub StarterOpensTheMainWindowAndListsTheStartUpSteps()
+        If IO.File.Exists(RFTfileName) Then IO.File.Delete(RFTfileName)
+        Opened(New Starter)
+        Assert.True(Application.OpenForms.OfType(Of Clc_SWB_RFtoolbox)().Single().Visible)
+        Assert.Empty(Application.OpenForms.OfType(Of Starter)())
+        Dim Steps = Application.OpenForms.OfType(Of StartSteps)().Single().ListBox.Items.Cast(Of String)().ToList()
+        Assert.Contains(Steps, Function(S) S.EndsWith("Directories checked and confirmed"))
+        Assert.Contains(Steps, Function(S) S.EndsWith("Device is connected to INTERNET"))
+        Assert.Contains(Steps, Function(S) S.EndsWith("First start of WinRFCalc, please enter your details"))
+    End Sub
+
+    <Fact>
+    Public Sub AFirstRunTakesTheUsersDetailsInWelcomeAndOpensTheLicenseRequest()
+        FirstRun()
+        Dim W = Application.OpenForms.OfType(Of Welcome)().Single()
+        ' The start-code page drives Welcome's OK once it has loaded.
+        Assert.Equal("Request your start code", W.btn_OK.Text)
+        W.txt_name.Text = "Ann"
+        W.txt_lastname.Text = "Bell"
+        W.txt_email.Text = "ann@mail.example"
+        W.cbo_HowFound.SelectedIndex = 0
+        W.chk_Trial.Checked = True
+        Dim Upgrade = OpenBy(Of Clc_Pro_Upgrade)(W.btn_OK)
+        Assert.True(Upgrade.Visible)
+        Assert.Equal(CLng(MyRandomNumber), ProgSet.RandomUserNumber)
+        Assert.True(IO.File.Exists(RFTfileName))
+        Assert.False(ProgSet.UserIsKnown)
+    End Sub
+
+    <Fact>
+    Public Sub WithNoLicencePageServedTheLicenceCheckRefusesWithCode400()
+        Dim F = MainWindow()
+        Dim Check = GetType(Clc_SWB_RFtoolbox).GetMethod("ValidLicenceCheck", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Assert.Equal(400, CInt(Check.Invoke(F, Nothing)))
+    End Sub
+
+    <Fact>
+    Public Sub VersionCheckWithNoReplyLeavesTheProgramRunning()
+        Dim F = MainWindow()
+        F.CheckUpdateToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Assert.Equal("", WebLastVersion)
+        Assert.True(F.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub TheButtonsOpenTheirSwitchboards()
+        Dim F = MainWindow()
+        F.btn_SliderTools.Visible = True ' hidden in the designer
+        For Each Launcher In {(F.btn_AttandMatch, GetType(Clc_SWB_Attenuators)),
+            (F.btn_AntAndProp, GetType(Clc_SWB_AntennasAndPropagation)),
+            (F.btn_RadarCalc, GetType(Clc_SWB_RadarTools)),
+            (F.btn_EMC, GetType(Clc_SWB_EMC)),
+            (F.btn_Shielding, GetType(Clc_SWB_Shielding)),
+            (F.btn_GeneralRF, GetType(Clc_SWB_GeneralRFFormulas)),
+            (F.btn_DSP, GetType(DSP_Tools)),
+            (F.btn_BasicElectrical, GetType(Clc_SWB_BasicElectrical)),
+            (F.btn_Filters, GetType(Clc_SWB_Filters)),
+            (F.btn_ComplexCalc, GetType(Clc_Complex_Calculations)),
+            (F.btn_ConductorImpedance, GetType(Clc_TransmissionLines)),
+            (F.btn_SliderTools, GetType(Clc_SliderTools)),
+            (F.btn_BinCalc, GetType(Clc_DBOH))}
+            Active(F)
+            Launcher.Item1.PerformClick()
+            Application.DoEvents()
+            Assert.True(Application.OpenForms.Cast(Of Form)().Any(Function(X) X.GetType() Is Launcher.Item2 AndAlso X.Visible), Launcher.Item2.Name)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub UnitConversionsOpensItsSwitchboard()
+        Assert.True(OpenBy(Of Clc_SWB_UnitConversions)(MainWindow().btn_UnitConversions).Visible)
+    End Sub
+
+    <Fact>
+    Public Sub InfoSheetsOpensTheInfoSheets()
+        Assert.True(OpenBy(Of Clc_InfoSheets)(MainWindow().btn_ShowInfoSheets).Visible)
+    End Sub
+
+    <Fact>
+    Public Sub BothMixerButtonsOpenTheMixerTool()
+        Dim F = MainWindow()
+        Assert.True(OpenBy(Of Clc_MixerSpurs)(Active(F).btn_RFMixers).Visible)
+        F.btn_mix2.Visible = True
+        Assert.True(OpenBy(Of Clc_MixerSpurs)(Active(F).btn_mix2).Visible)
+    End Sub
+
+    <Fact>
+    Public Sub BothPIMButtonsOpenThePIMTool()
+        Dim F = MainWindow()
+        ' The licence shows them (BtnsOn, PimSettings).
+        F.btn_PIM.Visible = True
+        F.btn_OnlyPIM.Visible = True
+        Assert.True(OpenBy(Of Clc_PIM2400)(Active(F).btn_PIM).Visible)
+        Assert.True(OpenBy(Of Clc_PIM2400)(Active(F).btn_OnlyPIM).Visible)
+    End Sub
+
+    <Fact>
+    Public Sub TestZoomFFTOpensTheDemo()
+        Dim F = MainWindow()
+        Assert.True(MenuOpens(Of ZoomFFTDemo)(F, F.TestZOOMFFTToolStripMenuItem).Visible)
+    End Sub
+
+    <Fact>
+    Public Sub TheMenuItemsOpenTheirForms()
+        Dim F = MainWindow()
+        Assert.True(MenuOpens(Of Calculators_Overview)(F, F.CalculatorsToolStripMenuItem).Visible)
+        Assert.True(MenuOpens(Of AboutBox)(F, F.AboutToolStripMenuItem).Visible)
+        Assert.True(MenuOpens(Of Clc_ProgramMonitor)(F, F.UserInfoToolStripMenuItem).Visible)
+        Assert.True(MenuOpens(Of YouTube_Full)(F, F.YoutubeToolStripMenuItem).Visible)
+        Assert.True(MenuOpens(Of Disclaimer)(F, F.DisclaimerToolStripMenuItem).Visible)
+        Assert.True(MenuOpens(Of License_Status)(F, F.LicenseStatusToolStripMenuItem).Visible)
+        Assert.True(MenuOpens(Of NewDevice)(F, F.IHaveANewDeviceToolStripMenuItem).Visible)
+        Assert.True(MenuOpens(Of A_Form24_0_3)(F, F.ShowDevelopmentNotesToolStripMenuItem).Visible)
+        Assert.Equal("https://toolbox-site.example/", MenuOpens(Of WebSite)(F, F.WwwrfcalculatorcomToolStripMenuItem).WebView21.Source.ToString)
+    End Sub
+
+    <Fact>
+    Public Sub TheLicenseFormsOpenTheirPagesWhichMarkTheirButtons()
+        Dim F = MainWindow()
+        Dim Trial = MenuOpens(Of Clc_Trial_Request)(F, F.RequestTrialToolStripMenuItem)
+        Dim Upgrade = MenuOpens(Of Clc_Pro_Upgrade)(F, F.PROUpgradeToolStripMenuItem)
+        Dim ID = MenuOpens(Of MyIDInfo)(F, F.MyIDToolStripMenuItem)
+        Application.DoEvents()
+        Assert.True(Trial.btn_ToClipBoard.Enabled)
+        Assert.Equal("Yes!, I want to buy a license", Upgrade.btn_ToClipBoard.Text)
+        Assert.True(ID.btn_MoveLicense.Enabled)
+        Assert.Equal("Your user ID: " & ProgSet.RandomUserNumber, ID.lbl_MyID.Text)
+        ID.btn_MoveLicense.PerformClick()
+        Dim Page = Application.OpenForms.OfType(Of WebBrowser_MoveLicense)().Single()
+        Dim Until = Now.AddSeconds(3)
+        Do
+            Application.DoEvents()
+        Loop Until Page.WindowState = FormWindowState.Normal Or Now > Until
+        Assert.Equal(FormWindowState.Normal, Page.WindowState)
+    End Sub
+
+    <Fact>
+    Public Sub ThePIMChannelItemsSetTheirChannelCounts()
+        Dim F = MainWindow()
+        Dim Counts As New List(Of Integer)
+        For Each Item In {F.ChToolStripMenuItem3, F.ChToolStripMenuItem4, F.ChToolStripMenuItem, F.ChToolStripMenuItem1, F.ChToolStripMenuItem2}
+            Item.PerformClick()
+            Counts.Add(Globals_PIM.PIM_Channels)
+        Next
+        Assert.Equal({2, 4, 8, 12, 16}, Counts)
+    End Sub
+
+    <Fact>
+    Public Sub ResetAskFeedbackWritesTheSetting()
+        Dim F = MainWindow()
+        ProgSet.AskFeedback = 2
+        F.ResetAskFeedbackToolStripMenuItem.PerformClick()
+        Dim Stored As ProgSettings
+        Dim N As Integer = FreeFile()
+        FileOpen(N, RFTfileName, OpenMode.Random, , , RecLenProgSet)
+        FileGet(N, Stored, 1)
+        FileClose(N)
+        Assert.Equal(0, Stored.AskFeedback)
+    End Sub
+
+    <Fact>
+    Public Sub OnTopTogglesAndExitCloses()
+        Dim F = MainWindow()
+        F.OnTopToolStripMenuItem.PerformClick()
+        Assert.True(F.TopMost)
+        F.OnTopToolStripMenuItem.PerformClick()
+        Assert.False(F.TopMost)
+        F.ExitToolStripMenuItem.PerformClick()
+        Assert.True(F.IsDisposed)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        LeaveWelcome()
+        CloseAll()
+        If IO.File.Exists(RFTfileName) Then IO.File.Delete(RFTfileName)
+    End Sub
+End Class
