@@ -221,6 +221,31 @@ Public Class MainWindowTests
         Assert.True(F.IsDisposed)
     End Sub
 
+    <Fact>
+    Public Sub TellUsWhatYouThinkSendsOnceTheFeedbackPageHasLoaded()
+        Active(Opened(New Disclaimer)) ' it opens its page on the screen of the active form
+        Dim T = Opened(New TellUsWhatYouThink)
+        Assert.True(Application.OpenForms.OfType(Of WebBrowser_Feedback)().Single().Visible)
+        T.rtb_Message.Text = "Fine"
+        T.btn_Send.PerformClick()
+        Assert.True(BrowserIsLoaded)
+        Dim Until = Now.AddSeconds(5)
+        Do
+            Application.DoEvents()
+        Loop Until T.IsDisposed Or Now > Until
+        Assert.True(T.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub AskExperienceOpensTheFeedbackPageOnYes()
+        Dim A = Active(Opened(New AskExperience))
+        A.btn_Yes.PerformClick()
+        Application.DoEvents()
+        Assert.True(A.grp_Feedback.Visible)
+        Assert.True(Application.OpenForms.OfType(Of WebBrowser_AskFeedback)().Single().Visible)
+        Assert.True(BrowserIsLoaded)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         LeaveWelcome()
         CloseAll()
