@@ -31,13 +31,15 @@ Public Class MainWindowTests
     End Sub
 
     ' The window manager hands the focus on a moment after a form opens: the launchers read
-    ' Form.ActiveForm, so wait until F holds it again.
+    ' Form.ActiveForm, so wait until F holds it for a while.
     Private Shared Function Active(Of T As Form)(F As T) As T
         Dim Until = Now.AddSeconds(5)
+        Dim Held As Integer = 0
         Do
-            F.Activate()
+            If Form.ActiveForm Is F Then Held += 1 Else F.Activate() : Held = 0
+            Threading.Thread.Sleep(20)
             Application.DoEvents()
-        Loop Until Form.ActiveForm Is F Or Now > Until
+        Loop Until Held = 5 Or Now > Until
         Return F
     End Function
 
@@ -250,5 +252,6 @@ Public Class MainWindowTests
         LeaveWelcome()
         CloseAll()
         If IO.File.Exists(RFTfileName) Then IO.File.Delete(RFTfileName)
+        WebReplyMsg = "" ' Welcome leaves its "Source" message in it for the next usage lines
     End Sub
 End Class
