@@ -13,7 +13,7 @@ Public Class MainWindowTests
         Return Opened(New Clc_SWB_RFtoolbox)
     End Function
 
-    ' A main window after a first run whose Welcome (closed with its start-code page) is left.
+    ' A main window past its first-run start-up, with Welcome closed (closing its start-code page closes it).
     Private Shared Function MainWindow() As Clc_SWB_RFtoolbox
         Dim F = FirstRun()
         LeaveWelcome()
