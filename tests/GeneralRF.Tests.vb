@@ -195,6 +195,12 @@ Public Class GeneralRFTests
         Assert.False(SWB.Visible)
     End Sub
 
+    <Fact>
+    Public Sub TheIntermodAndTimeFrequencyButtonsOpenThePIMAndFFTTools()
+        Assert.True(OpenBy(Of Clc_PIM2400)(SWB.btn_Intermod).Visible)
+        Assert.True(OpenBy(Of Clc_Time_Frequency)(SWB.btn_TimeFreq).Visible)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         ProVersion = False
         CloseAll()

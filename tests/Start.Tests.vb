@@ -21,9 +21,4 @@ Public Class StartTests
         Assert.Equal(New Uri("https://vendor-site.example/Contact/"), F.WebView21.Source)
     End Sub
 
-    <Fact>
-    Public Sub TheTimeServerCheckSeesTheServerThatAnswers()
-        Assert.True(New TextTools().CheckNISTConnection())
-    End Sub
-
 End Class
