@@ -19,6 +19,7 @@ Public Class CalculatorsOverviewTests
 
     <Fact>
     Public Sub EveryListedCalculatorOpens()
+        PresetPIMtmp()
         Dim F = Opened(New Calculators_Overview)
         Dim Failed As New List(Of String)
         Dim Name As String = ""

@@ -197,6 +197,7 @@ Public Class GeneralRFTests
 
     <Fact>
     Public Sub TheIntermodAndTimeFrequencyButtonsOpenThePIMAndFFTTools()
+        PresetPIMtmp()
         Assert.True(OpenBy(Of Clc_PIM2400)(SWB.btn_Intermod).Visible)
         Assert.True(OpenBy(Of Clc_Time_Frequency)(SWB.btn_TimeFreq).Visible)
     End Sub

@@ -140,6 +140,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub BothPIMButtonsOpenThePIMTool()
+        PresetPIMtmp()
         Dim F = MainWindow()
         ' The licence shows them (BtnsOn, PimSettings).
         F.btn_PIM.Visible = True

@@ -2,18 +2,11 @@ Public Class PIMTests
     Implements IDisposable
 
     ''' <summary>
-    ''' Prepares what the start does (settings folder, PIM.tmp with the defaults, a licence of
-    ''' 2 PIM channels) and opens the PIM analyser's default instance as its launchers do.
+    ''' Prepares what the start does (PIM.tmp with the defaults, a licence of 2 PIM channels) and
+    ''' opens the PIM analyser's default instance as its launchers do.
     ''' </summary>
     Private Function OpenPIM() As Clc_PIM2400
-        CheckExist_SettingsDir()
-        PS = New PIMsettings With {.TX0 = 250, .TX1 = 250, .TX2 = 250, .TX3 = 250, .TX4 = 250, .TX5 = 250, .TX6 = 250, .TX7 = 250,
-            .TX8 = 250, .TX9 = 250, .TX10 = 250, .TX11 = 250, .TX12 = 250, .TX13 = 250, .TX14 = 250, .TX15 = 250,
-            .BW0 = 9, .BW1 = 9, .BW2 = 9, .BW3 = 9, .BW4 = 9, .BW5 = 9, .BW6 = 9, .BW7 = 9,
-            .BW8 = 9, .BW9 = 9, .BW10 = 9, .BW11 = 9, .BW12 = 9, .BW13 = 9, .BW14 = 9, .BW15 = 9}
-        PIMtmpWrite()
-        PS = New PIMsettings
-        PIMfileLoaded = False
+        PresetPIMtmp()
         PIM_Channels = 2
         Dim PIM = Global.WinRFCalc.My.MyProject.Forms.Clc_PIM2400
         PIM.StartPosition = FormStartPosition.Manual

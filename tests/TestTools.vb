@@ -63,6 +63,21 @@ Public Module TestTools
         Return Captions
     End Function
 
+    ''' <summary>
+    ''' Leaves the settings folder and PIM.tmp as the program's start does (the start-up defaults),
+    ''' for the next PIM tool that opens to read afresh; a test that opens the PIM tool calls it first.
+    ''' </summary>
+    Public Sub PresetPIMtmp()
+        CheckExist_SettingsDir()
+        PS = New PIMsettings With {.TX0 = 250, .TX1 = 250, .TX2 = 250, .TX3 = 250, .TX4 = 250, .TX5 = 250, .TX6 = 250, .TX7 = 250,
+            .TX8 = 250, .TX9 = 250, .TX10 = 250, .TX11 = 250, .TX12 = 250, .TX13 = 250, .TX14 = 250, .TX15 = 250,
+            .BW0 = 9, .BW1 = 9, .BW2 = 9, .BW3 = 9, .BW4 = 9, .BW5 = 9, .BW6 = 9, .BW7 = 9,
+            .BW8 = 9, .BW9 = 9, .BW10 = 9, .BW11 = 9, .BW12 = 9, .BW13 = 9, .BW14 = 9, .BW15 = 9}
+        PIMtmpWrite()
+        PS = New PIMsettings
+        PIMfileLoaded = False
+    End Sub
+
     ''' <summary>Moves the scroll bar as a user drags it: the value, then its Scroll event.</summary>
     Public Sub ScrollTo(Bar As ScrollBar, Value As Integer)
         Bar.Value = Value
