@@ -114,7 +114,7 @@ Partial Class Clc_RFimmunity_Radiated
         ' DGV
         ' 
         DGV.AllowUserToOrderColumns = True
-        DGV.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
+        DGV.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DGV.CellBorderStyle = DataGridViewCellBorderStyle.Raised
         DGV.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DGV.Location = New Point(80, 367)

@@ -69,6 +69,27 @@ Public Class EMCTests
     End Sub
 
     <Fact>
+    Public Sub SetFillsBothImmunityTablesAndTheirGraphs()
+        ProVersion = True
+        Try
+            Dim R = OpenBy(Of Clc_RFimmunity_Radiated)(Opened(New Clc_SWB_EMC).btn_RadiatedImm)
+            ' 2 points, 80 and 1000 MHz; 100 m of cable at 1 and 2 dB/100m; 50 dB gain; P1dB 47 and 46 dBm, gain 2 at 1 m.
+            Answering({"80", "1000", "100", "1", "2", "50", "47", "2", "46", "2"}, Sub() R.btn_Set.PerformClick())
+            Application.DoEvents()
+            Assert.Equal({34.6, 27.48}, Values(R.DGV, "E @P1dB"))
+            Assert.Equal(2, R.ZG_P1dBlevel.GraphPane.CurveList(0).Points.Count)
+            Dim C = OpenBy(Of Clc_RFimmunity_Conducted)(Opened(New Clc_SWB_EMC).btn_ConductedImm)
+            ' 2 points, 80 and 400 MHz; 10 m of cable at 10 and 20 dB/100m; 50 dB gain; 10 dB injection loss: 180 mA into 50 Ohm.
+            Answering({"80", "400", "10", "10", "20", "50", "10", "10"}, Sub() C.btn_Set.PerformClick())
+            Application.DoEvents()
+            Assert.Equal({163.16, 205.4}, Values(C.DGV, "P1dB"))
+            Assert.Equal(2, C.ZG_BCI_atP1dB.GraphPane.CurveList(0).Points.Count)
+        Finally
+            ProVersion = False
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TheDatasheetViewerShowsAnExistingFileAndReloadsWhenShownWithAnother()
         Dim Pdf As String = IO.Path.GetTempFileName()
         Dim V = Global.WinRFCalc.My.MyProject.Forms.Clc_DatasheetViewer
@@ -116,6 +137,11 @@ Public Class EMCTests
             SystemDebug = False
         End Try
     End Sub
+
+    ''' <summary>The values a grid shows in the column, its new-row line left out.</summary>
+    Private Function Values(DGV As DataGridView, Column As String) As Double()
+        Return DGV.Rows.Cast(Of DataGridViewRow).Where(Function(Row) Not Row.IsNewRow).Select(Function(Row) CDbl(Row.Cells(Column).Value)).ToArray()
+    End Function
 
     ''' <summary>Clicks a control that has no PerformClick (a label, a list), as a user does.</summary>
     Private Sub ClickOn(C As Control)

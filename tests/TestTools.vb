@@ -78,6 +78,21 @@ Public Module TestTools
         PIMfileLoaded = False
     End Sub
 
+    ''' <summary>Runs the action, answering each input box it shows (a dialog with a text box) with the next answer, OK.</summary>
+    Public Sub Answering(Answers As String(), Action As Action)
+        Dim Queue As New Queue(Of String)(Answers)
+        Dim T As New Timer With {.Interval = 100}
+        AddHandler T.Tick, Sub()
+                               For Each F In Application.OpenForms.Cast(Of Form).Where(Function(D) D.Modal).ToList()
+                                   Dim Box = F.Controls.OfType(Of TextBox).FirstOrDefault()
+                                   If Box IsNot Nothing AndAlso Queue.Count > 0 Then Box.Text = Queue.Dequeue() : F.DialogResult = DialogResult.OK
+                               Next
+                           End Sub
+        T.Start()
+        Action()
+        T.Stop()
+    End Sub
+
     ''' <summary>Moves the scroll bar as a user drags it: the value, then its Scroll event.</summary>
     Public Sub ScrollTo(Bar As ScrollBar, Value As Integer)
         Bar.Value = Value
