@@ -8,7 +8,9 @@ export MONO_IOMAP=all
 dotnet build -v q -nologo src/WinRFCalc.vbproj || exit 1
 dotnet build -v q -nologo stubs/TimeServer/TimeServer.vbproj || exit 1
 mkdir -p /WinRFCalc
-cp -r Supportfiles /WinRFCalc/
+cp -r Supportfiles Reports /WinRFCalc/
+# Windows finds \WinRFCalc\supportfiles\... (lower case, as parts of the program write it) in the same folder.
+[ -e /WinRFCalc/supportfiles ] || ln -s Supportfiles /WinRFCalc/supportfiles
 grep -q " time.nist.gov" /etc/hosts || echo "127.0.0.1 time.nist.gov" >> /etc/hosts
 pgrep -f TimeServer.exe > /dev/null || (mono stubs/TimeServer/bin/Debug/net48/TimeServer.exe > /dev/null 2>&1 &)
 if [ "$1" != prepare ]; then

@@ -403,7 +403,7 @@ Public Class Clc_MagLoop
         BM = New Bitmap(bmSize.Width, bmSize.Height, graph)
         graph = Graphics.FromImage(BM)
         graph.CopyFromScreen(Me.PointToScreen(pnl.Location), New Point(0, 0), bmSize)
-        BM.Save(myPNGdir & "\ScreenShot.bmp")
+        BM.Save(myPNGdir & "/ScreenShot.bmp")
 
         ' The bitmap is disposed before its file is copied and deleted.
         BM.Dispose()
@@ -431,11 +431,11 @@ Public Class Clc_MagLoop
         Dim myimg As Image
         ' FromFile keeps the file locked until disposed, and Tmp_Screenshot is deleted at the end.
         ' Pasting goes through the clipboard, so its previous content is replaced.
-        myimg = Image.FromFile(myPNGdir & "\Tmp_Screenshot")
+        myimg = Image.FromFile(myPNGdir & "/Tmp_Screenshot")
         Clipboard.SetImage(myimg)
-        myimg.Dispose()
 
         ReportGen.RTB.Paste()
+        myimg.Dispose()
 
         ' Print some values
         ReportGen.RTB.AppendText(vbCrLf & "Performance sweep : " & vbCrLf)

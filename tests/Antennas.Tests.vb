@@ -71,11 +71,19 @@ Public Class AntennasTests
     End Sub
 
     <Fact>
+    Public Sub TheMagneticLoopReportHoldsItsSweep()
+        CheckExist_ReportsDir() : CheckExist_PNGDir()   ' as the start leaves them
+        Dim F = OpenBy(Of Clc_MagLoop)(SWB.btn_TXhloop)
+        ScrollTo(F.HS_Cap, 20) : F.btn_cMin.PerformClick()
+        ScrollTo(F.HS_Cap, 30) : F.btn_Cmax.PerformClick()
+        Opened(F).ReportToolStripMenuItem.PerformClick()
+        Dim Report As String = IO.File.ReadAllText(reportFileName)
+        Assert.Contains("Magnetic Loop Transmit antenna with a highest frequency of " & F.ud_HighFreq.Value & " MHz with a tuning capacitor ranging from 20 pF to 30 pF.", Report)
+        Assert.Contains("29.3 pF", Report)   ' 20 pF up in 10 % steps to below 1.05 * 30 pF
+    End Sub
+
+    <Fact>
     Public Sub AntennaFactorRelationsShowTheirSupportText()
-        ' Installed where the program reads it, as an installer does.
-        Dim Dir As String = MyRootDirectory & "\WinRFCalc\supportfiles\Textfiles"
-        IO.Directory.CreateDirectory(Dir)
-        IO.File.Copy(AppDomain.CurrentDomain.BaseDirectory & "/../../../../Supportfiles/Textfiles/EMC antenna relationships.txt", Dir & "\EMC antenna relationships.txt", True)
         SWB.btn_AFandTAF.Visible = True   ' the designer hides it
         Dim F = OpenBy(Of Clc_Antennas_AF_TAF)(SWB.btn_AFandTAF)
         Assert.Contains("AF = E / V", F.rtb.Text)
