@@ -36,9 +36,19 @@ Public Class BasicElectricalTests
     End Sub
 
     <Fact>
-    Public Sub TheComposeResistorFormOpens()
+    Public Sub TheComposedResistorIsTheParallelValueOfAllPieces()
         Dim SWB = Opened(New Clc_SWB_BasicElectrical)
-        Assert.True(OpenBy(Of Clc_Compose_Resistor)(SWB.btn_ComposeR).Visible)
+        Dim F = OpenBy(Of Clc_Compose_Resistor)(SWB.btn_ComposeR)
+        ' 2 x 100 ohm and 1 x 10 ohm: 1 / (2/100 + 1/10) = 8.333 ohm; 10.5 ohm from E48 in place of 10: 8.678 ohm.
+        F.ComboBox24.SelectedItem = "E12"
+        F.cbo_E12_A.SelectedItem = "100"
+        F.NumericUpDown23.Value = 2
+        F.ComboBox23.SelectedItem = "E24"
+        F.ComboBox15.SelectedItem = "10"
+        Assert.Equal("8.333", F.TextBox1.Text)
+        F.ComboBox23.SelectedItem = "E48"
+        F.ComboBox15.SelectedItem = "10.5"
+        Assert.Equal("8.678", F.TextBox1.Text)
     End Sub
 
     <Fact>
