@@ -86,8 +86,8 @@ Public Class Clc_Impedance_Matching
             'calcualte C-matching
             Qc = Math.Sqrt(RLc / RGc - 1)
             txt_Qc.Text = Format(Qc, "0.0")
-            ' Here the coil takes Q times RL and the capacitor takes RG times Q, the reverse of A.
-            XLc = Qc * RLc                                         '1st calc X
+            ' Here the coil takes RL over Q and the capacitor takes RG times Q, the reverse of A.
+            XLc = RLc / Qc                                         '1st calc X
             txt_XLc.Text = Format(XLc, "0.0")
             Lc = XLc / W                                           '2nd calc L
             txt_Lc.Text = Format(Lc, "Scientific")

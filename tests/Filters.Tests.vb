@@ -137,6 +137,8 @@ Public Class FiltersTests
         Assert.Equal("4.19E-08", F.txt_La.Text)
         Assert.Equal("8.38E-11", F.txt_Ca.Text)
         Assert.Equal("38.0", F.txt_BWa.Text)
+        ' C has the same RG 10, RL 50 and Q 2: XL = RL/Q = 25, XC = Q·RG = 20
+        Assert.Equal({"25.0", "20.0"}, {F.txt_XLc.Text, F.txt_XCc.Text})
         F.txt_RGa.Text = "60"
         Assert.Equal({"Ratio RG vs. RL in A)"}, MessageCaptions(Sub() F.btn_Calculate.PerformClick()))
     End Sub
