@@ -160,6 +160,12 @@ Public Class Clc_Skindepth
                 txt_Resistivity.Text = Resistivity
                 txt_relpermeability.Text = RelPermeability
 
+            Case 11 ' Stainless Steel 316
+                Resistivity = 7.4E-7
+                RelPermeability = 1
+                txt_Resistivity.Text = Resistivity
+                txt_relpermeability.Text = RelPermeability
+
             Case 12 ' Stainless Steel 17-7 PH
                 Resistivity = 8.20E-7
                 RelPermeability = 120

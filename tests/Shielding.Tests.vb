@@ -60,6 +60,17 @@ Public Class ShieldingTests
     End Sub
 
     <Fact>
+    Public Sub TheSkinDepthOfStainlessSteel316At10MHzAfterNickel()
+        ProVersion = True
+        Dim F = OpenBy(Of Clc_Skindepth)(Opened(New Clc_SWB_Shielding).btn_SkinDepth)
+        F.txt_frequency.Text = "10"
+        F.cbo_Material.SelectedIndex = 4
+        Assert.Equal("1.18", F.txt_skindepth_um.Text)
+        F.cbo_Material.SelectedIndex = 11                           'sqrt(2 * 7.4E-7 / (2*pi * 1E7 * 4*pi*1E-7))
+        Assert.Equal("136.91", F.txt_skindepth_um.Text)
+    End Sub
+
+    <Fact>
     Public Sub TheWaveguideCutOffOfTheFreeEditionStopsAt20mm()
         Dim F = OpenBy(Of Clc_WaveGuideCutOff)(Opened(New Clc_SWB_Shielding).txt_Wgcutoff)
         F.ud_r.Value = 10 : F.ud_W.Value = 10
@@ -69,6 +80,7 @@ Public Class ShieldingTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ProVersion = False
         CloseAll()
     End Sub
 End Class
