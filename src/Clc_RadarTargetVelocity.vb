@@ -48,12 +48,12 @@ Public Class Clc_RadarTargetVelocity
         'Target vectorial speed (speed in the angle direction)
         txt_VectorialSpeed.Text = Format(CDbl(txt_GroundSpeed.Text) * Math.Cos(theta_deg * Math.PI / 180), "0.0")
 
-        ' Shifted frequency is f * c / (c - v), with v in m/s. For 740.8 km/h (205.8 m/s) at 1500
-        ' MHz, the shift is about 1.029 kHz.
+        ' Shifted frequency is f * c / (c - v), with v in m/s; the echo carries that shift twice.
+        ' For 740.8 km/h (205.8 m/s) at 1500 MHz, the shift is about 2.058 kHz.
         Dim FrequencyCorrected As Double = CDbl(ud_MHz.Value) * 1000000 * (300000000 / (300000000 - CDbl(txt_VectorialSpeed.Text) * (1000 / 3600)))
 
         'Doppler shift in kHz
-        txt_Doppler.Text = Format((FrequencyCorrected - CDbl(ud_MHz.Value) * 1000000) / 1000, "0.000")
+        txt_Doppler.Text = Format(2 * (FrequencyCorrected - CDbl(ud_MHz.Value) * 1000000) / 1000, "0.000")
 
     End Sub
 

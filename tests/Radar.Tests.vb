@@ -48,7 +48,8 @@ Public Class RadarTests
         Dim F = OpenBy(Of Clc_RadarTargetVelocity)(Opened(New Clc_SWB_RadarTools).btn_VelocityAndDoppler)
         F.ud_MHz.Value = 1500 : F.ud_Range.Value = 100 : F.ud_FL.Value = 10 : F.ud_Kts.Value = 400
         Assert.Equal("740.80", F.txt_GroundSpeed.Text)
-        Assert.Equal("1.029", F.txt_Doppler.Text)
+        ' The echo is shifted twice: 2 * 205.78 m/s * 1500 MHz / 3E8 m/s = 2.058 kHz
+        Assert.Equal("2.058", F.txt_Doppler.Text)
     End Sub
 
     <Fact>
