@@ -192,27 +192,27 @@ Private Sub Calculate()
             txt_P1dBtot.Text = Format(10 * Math.Log10((1 / (P1dB1 * G2) + 1 / P1dB2) ^ -1), "0.00")
             ' With the defaults, 1 / (100000 * 10) + 1 / 100000 = 1.1e-5, which gives 90909 mW and
             ' shows as 49.59 dBm.
-            txt_IPtot.Text = Format(10 * Math.Log10(1 / ((1 / (IP1 * G1)) + (1 / IP2))), "0.00")
+            txt_IPtot.Text = Format(10 * Math.Log10(1 / ((1 / (IP1 * G2)) + (1 / IP2))), "0.00")
         Case "3"
             txt_Gtot.Text = Format(10 * Math.Log10(G1 * G2 * G3), "0.00")
             txt_NFtot.Text = Format(10 * Math.Log10(NF1 + (NF2 - 1) / G1 + (NF3 - 1) / (G1 * G2)), "0.00")
             txt_P1dBtot.Text = Format(10 * Math.Log10((1 / (P1dB1 * G2 * G3) + 1 / (P1dB2 * G3) + 1 / (P1dB3)) ^ -1), "0.00")
-            txt_IPtot.Text = Format(10 * Math.Log10(1 / ((1 / (IP1 * G1 * G2)) + (1 / (IP2 * G1)) + 1 / (IP3))), "0.00")
+            txt_IPtot.Text = Format(10 * Math.Log10(1 / ((1 / (IP1 * G2 * G3)) + (1 / (IP2 * G3)) + 1 / (IP3))), "0.00")
         Case "4"
             txt_Gtot.Text = Format(10 * Math.Log10(G1 * G2 * G3 * G4), "0.00")
             txt_NFtot.Text = Format(10 * Math.Log10(NF1 + (NF2 - 1) / G1 + (NF3 - 1) / (G1 * G2) + (NF4 - 1) / (G1 * G2 * G3)), "0.00")
             txt_P1dBtot.Text = Format(10 * Math.Log10((1 / (P1dB1 * G2 * G3 * G4) + 1 / (P1dB2 * G3 * G4) + 1 / (P1dB3 * G4) + 1 / (P1dB4)) ^ -1), "0.00")
-            txt_IPtot.Text = Format(10 * Math.Log10(1 / ((1 / (IP1 * G1 * G2 * G3)) + (1 / (IP2 * G1 * G2)) + 1 / (IP3 * G1) + 1 / IP4)), "0.00")
+            txt_IPtot.Text = Format(10 * Math.Log10(1 / ((1 / (IP1 * G2 * G3 * G4)) + (1 / (IP2 * G3 * G4)) + 1 / (IP3 * G4) + 1 / IP4)), "0.00")
         Case "5"
             txt_Gtot.Text = Format(10 * Math.Log10(G1 * G2 * G3 * G4 * G5), "0.00")
             txt_NFtot.Text = Format(10 * Math.Log10(NF1 + (NF2 - 1) / G1 + (NF3 - 1) / (G1 * G2) + (NF4 - 1) / (G1 * G2 * G3) + (NF5 - 1) / (G1 * G2 * G3 * G4)), "0.00")
             txt_P1dBtot.Text = Format(10 * Math.Log10((1 / (P1dB1 * G2 * G3 * G4 * G5) + 1 / (P1dB2 * G3 * G4 * G5) + 1 / (P1dB3 * G4 * G5) + 1 / (P1dB4 * G5) + 1 / (P1dB5)) ^ -1), "0.00")
-            txt_IPtot.Text = Format(10 * Math.Log10(1 / ((1 / (IP1 * G1 * G2 * G3 * G4)) + (1 / (IP2 * G1 * G2 * G3)) + 1 / (IP3 * G1 * G2) + 1 / (IP4 * G1) + 1 / (IP5))), "0.00")
+            txt_IPtot.Text = Format(10 * Math.Log10(1 / ((1 / (IP1 * G2 * G3 * G4 * G5)) + (1 / (IP2 * G3 * G4 * G5)) + 1 / (IP3 * G4 * G5) + 1 / (IP4 * G5) + 1 / (IP5))), "0.00")
         Case "6"
             txt_Gtot.Text = Format(10 * Math.Log10(G1 * G2 * G3 * G4 * G5 * G6), "0.00")
             txt_NFtot.Text = Format(10 * Math.Log10(NF1 + (NF2 - 1) / G1 + (NF3 - 1) / (G1 * G2) + (NF4 - 1) / (G1 * G2 * G3) + (NF5 - 1) / (G1 * G2 * G3 * G4) + (NF6 - 1) / (G1 * G2 * G3 * G4 * G5)), "0.00")
             txt_P1dBtot.Text = Format(10 * Math.Log10(((1 / (P1dB1 * G2 * G3 * G4 * G5 * G6)) + (1 / (P1dB2 * G3 * G4 * G5 * G6)) + (1 / (P1dB3 * G4 * G5 * G6)) + (1 / (P1dB4 * G5 * G6)) + (1 / (P1dB5 * G6)) + 1 / (P1dB6)) ^ -1), "0.00")
-            txt_IPtot.Text = Format(10 * Math.Log10(1 / (1 / (IP1 * G1 * G2 * G3 * G4 * G5) + (1 / (IP2 * G1 * G2 * G3 * G4)) + (1 / (IP3 * G1 * G2 * G3)) + (1 / (IP4 * G1 * G2)) + (1 / (IP5 * G1)) + (1 / IP6))), "0.00")
+            txt_IPtot.Text = Format(10 * Math.Log10(1 / (1 / (IP1 * G2 * G3 * G4 * G5 * G6) + (1 / (IP2 * G3 * G4 * G5 * G6)) + (1 / (IP3 * G4 * G5 * G6)) + (1 / (IP4 * G5 * G6)) + (1 / (IP5 * G6)) + (1 / IP6))), "0.00")
 
     End Select
 

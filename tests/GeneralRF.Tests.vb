@@ -15,6 +15,12 @@ Public Class GeneralRFTests
         F.ud_NF1.Value = 3 : F.ud_G1.Value = 10 : F.ud_NF2.Value = 10 : F.ud_G2.Value = 20
         Assert.Equal("4.62", F.txt_NFtot.Text)
         Assert.Equal("30.00", F.txt_Gtot.Text)
+        ' Output IP3 = 1/(1/(IP1·G2) + 1/IP2) in mW: G 20/10 dB, OIP3 30/40 dBm give 5000 mW
+        F.ud_G1.Value = 20 : F.ud_G2.Value = 10 : F.ud_IP1.Value = 30 : F.ud_IP2.Value = 40
+        Assert.Equal("36.99", F.txt_IPtot.Text)
+        ' A third stage of 10 dB, 50 dBm: 1/(1/(IP1·G2·G3) + 1/(IP2·G3) + 1/IP3) = 1/3E-5 mW
+        F.cbo_Stages.SelectedIndex = 1
+        Assert.Equal("45.23", F.txt_IPtot.Text)
     End Sub
 
     <Fact>
