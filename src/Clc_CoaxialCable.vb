@@ -94,8 +94,8 @@ Public Class Clc_CoaxialCable
 
     ''' <summary>
     ''' Reads only the text boxes, never the scrollbars, so each caller must update its text box
-    ''' first. The defaults D = 10, d = 1, permittivity 1 and 30 MHz give 138.00 Ohm, 7.35 pF/m,
-    ''' 140.40 nH/m, 0.68 GHz, 1.00 and 2.50 m.
+    ''' first. The defaults D = 10, d = 1, permittivity 1 and 30 MHz give 138.00 Ohm, 24.16 pF/m,
+    ''' 460.50 nH/m, 17.36 GHz, 1.00 and 2.50 m.
     ''' </summary>
     Private Sub Calculate_Coaxial()
         Dim Epsilon As Double, inner As Double, outer As Double, Zo As Double
@@ -106,10 +106,10 @@ Public Class Clc_CoaxialCable
         ' the smaller.
         Zo = 138 * (Math.Log10(Val(txt_InnerDia.Text) / Val(txt_OuterDia.Text))) / (Math.Sqrt(Val(txt_Epsilon.Text)))
         txt_Z.Text = Format(Zo, "0.00")
-        txt_Cap.Text = Format((7.354 * Val(txt_Epsilon.Text)) / (Math.Log10(Val(txt_InnerDia.Text) / txt_OuterDia.Text)), "0.00")
-        txt_Ind.Text = Format(140.4 * Math.Log10(Val(txt_InnerDia.Text) / txt_OuterDia.Text), "0.00")
-        ' Cut-off uses the mean of D and d in mm, e.g. 11.8 / (π × 5.5) = 0.68 GHz.
-        txt_COf.Text = Format(11.8 / (Math.Sqrt(Epsilon) * Math.PI * ((inner + outer) / 2)), "0.00")
+        txt_Cap.Text = Format((24.16 * Val(txt_Epsilon.Text)) / (Math.Log10(Val(txt_InnerDia.Text) / txt_OuterDia.Text)), "0.00")
+        txt_Ind.Text = Format(460.5 * Math.Log10(Val(txt_InnerDia.Text) / txt_OuterDia.Text), "0.00")
+        ' Cut-off uses the mean of D and d in mm, e.g. 300 / (π × 5.5) = 17.36 GHz.
+        txt_COf.Text = Format(300 / (Math.Sqrt(Epsilon) * Math.PI * ((inner + outer) / 2)), "0.00")
         txt_Veloc.Text = Format(1 / Math.Sqrt(Epsilon), "0.00")
         ' Uses the two-decimal velocity factor already written to txt_Veloc, so that line must run
         ' first. 300 divided by the frequency in MHz is the wavelength in metres, e.g. 300/30 ×
