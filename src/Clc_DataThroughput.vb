@@ -101,9 +101,9 @@ Public Class Clc_DataThroughput
         Dim aBPS As Double
         Dim aCalc As Double
 
-        aCalc = SNR
-        ' Shannon–Hartley capacity C = B * log2(1 + S/N), with SNR used directly as the ratio.
-        ' Example: 10,000,000 Hz and SNR 10 give 10e6 * log2(11) ≈ 34,590,000 bps, shown as 34.59.
+        aCalc = 10 ^ (SNR / 10)
+        ' Shannon–Hartley capacity C = B * log2(1 + S/N), with the SNR in dB turned into the ratio.
+        ' Example: 10,000,000 Hz and SNR 10 dB give 10e6 * log2(11) ≈ 34,590,000 bps, shown as 34.59.
         aBPS = BandWidth * Math.Log(1 + aCalc, 2)
         ' The "#.00" format shows no leading zero, so 0.5 Mbps appears as ".50".
         Me.txt_Mbps.Text = Format(aBPS / 1000000, "#.00")

@@ -154,8 +154,8 @@ Public Class GeneralRFTests
         Dim F = OpenBy(Of Clc_DataThroughput)(OpenBy(Of Clc_NoiseCalculators)(SWB.btn_KTB).btn_Mbps)
         F.cbo_BW.SelectedIndex = 2
         Assert.Equal("34.59", F.txt_Mbps.Text)
-        ScrollTo(F.hs_SNR, 3)
-        Assert.Equal("20.00", F.txt_Mbps.Text)
+        ScrollTo(F.hs_SNR, 20)                          ' 10 MHz · log2(1 + 10^(20/10))
+        Assert.Equal("66.58", F.txt_Mbps.Text)
     End Sub
 
     <Fact>
