@@ -31,7 +31,7 @@ Public Class Clc_PCBL_Spiral
         ' This fires SelectedIndexChanged, which sets K1 and K2 before the Calculate call below.
         ' That handler's own Calculate call exits because Loaded is still False.
         Me.cbo_LayOutType.SelectedIndex = 0
-        Mu0 = 4 * Math.PI
+        Mu0 = 0.4 * Math.PI
 
         ' Designer-set values raise ValueChanged before the form loads. Calculate ignores them
         ' until Mu0 and the layout factors are set here.
@@ -106,7 +106,7 @@ Public Class Clc_PCBL_Spiral
         Phi = (D1 - D2) / (D1 + D2)
 
         ' Worked example with the Square factors (K1 2.34, K2 2.75), N 2, D 10 and d 5: Davg 7.5,
-        ' Phi 0.333, so L = 2.34 * 4π * 4 * 7.5 / 1.917 ≈ 460.20.
+        ' Phi 0.333, so L = 2.34 * 0.4π * 4 * 7.5 / 1.917 ≈ 46.03.
         L = K1 * Mu0 * (N ^ 2 * Davg) / (1 + K2 * Phi)
 
 

@@ -185,7 +185,7 @@ Public Class GeneralRFTests
         Assert.Equal("37.037", M.txt_L.Text)
         Dim S = OpenBy(Of Clc_PCBL_Spiral)(P.btn_Spiral)
         S.cbo_LayOutType.SelectedIndex = 0 : S.ud_N.Value = 2 : S.ud_D_Big.Value = 10 : S.ud_D_Small.Value = 5
-        Assert.Equal("460.26", S.txt_L.Text)
+        Assert.Equal("46.03", S.txt_L.Text)             ' µ0 = 0.4π nH/mm
     End Sub
 
     <Fact>
