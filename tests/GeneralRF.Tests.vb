@@ -15,6 +15,12 @@ Public Class GeneralRFTests
         F.ud_NF1.Value = 3 : F.ud_G1.Value = 10 : F.ud_NF2.Value = 10 : F.ud_G2.Value = 20
         Assert.Equal("4.62", F.txt_NFtot.Text)
         Assert.Equal("30.00", F.txt_Gtot.Text)
+        ' Output IP3 = 1/(1/(IP1·G2) + 1/IP2) in mW: G 20/10 dB, OIP3 30/40 dBm give 5000 mW
+        F.ud_G1.Value = 20 : F.ud_G2.Value = 10 : F.ud_IP1.Value = 30 : F.ud_IP2.Value = 40
+        Assert.Equal("36.99", F.txt_IPtot.Text)
+        ' A third stage of 10 dB, 50 dBm: 1/(1/(IP1·G2·G3) + 1/(IP2·G3) + 1/IP3) = 1/3E-5 mW
+        F.cbo_Stages.SelectedIndex = 1
+        Assert.Equal("45.23", F.txt_IPtot.Text)
     End Sub
 
     <Fact>
@@ -78,6 +84,9 @@ Public Class GeneralRFTests
         Assert.Equal("72.16", F.txt_Z.Text)
         ScrollTo(F.hscrl_InnerDiam, 25)
         Assert.Equal({"25", "24", "2.45"}, {F.txt_InnerDia.Text, F.txt_OuterDia.Text, F.txt_Z.Text})
+        ' D 10, d 3 mm, er 2.3: 24.16·2.3/log(10/3) pF/m, 460.5·log(10/3) nH/m, 300/(√2.3·π·6.5) GHz
+        ScrollTo(F.hscrl_InnerDiam, 10) : ScrollTo(F.hscrl_OuterDiam, 3) : ScrollTo(F.hscrl_Epsilon, 23)
+        Assert.Equal({"106.27", "240.79", "9.69"}, {F.txt_Cap.Text, F.txt_Ind.Text, F.txt_COf.Text})
     End Sub
 
     <Fact>
@@ -145,8 +154,8 @@ Public Class GeneralRFTests
         Dim F = OpenBy(Of Clc_DataThroughput)(OpenBy(Of Clc_NoiseCalculators)(SWB.btn_KTB).btn_Mbps)
         F.cbo_BW.SelectedIndex = 2
         Assert.Equal("34.59", F.txt_Mbps.Text)
-        ScrollTo(F.hs_SNR, 3)
-        Assert.Equal("20.00", F.txt_Mbps.Text)
+        ScrollTo(F.hs_SNR, 20)                          ' 10 MHz · log2(1 + 10^(20/10))
+        Assert.Equal("66.58", F.txt_Mbps.Text)
     End Sub
 
     <Fact>
@@ -176,7 +185,7 @@ Public Class GeneralRFTests
         Assert.Equal("37.037", M.txt_L.Text)
         Dim S = OpenBy(Of Clc_PCBL_Spiral)(P.btn_Spiral)
         S.cbo_LayOutType.SelectedIndex = 0 : S.ud_N.Value = 2 : S.ud_D_Big.Value = 10 : S.ud_D_Small.Value = 5
-        Assert.Equal("460.26", S.txt_L.Text)
+        Assert.Equal("46.03", S.txt_L.Text)             ' µ0 = 0.4π nH/mm
     End Sub
 
     <Fact>
