@@ -92,9 +92,9 @@ Public Class Clc_UnitConvAntennaGain
 
         ' The field values read the gain back from the rounded Gnum text, so they use only two
         ' decimals of it.
-        txt_Field3M.Text = Format(Math.Sqrt((30 * RFPower) * Val(txt_Gnum.Text) / 3), "0.00")
-        txt_Field5M.Text = Format(Math.Sqrt((30 * RFPower) * Val(txt_Gnum.Text) / 5), "0.00")
-        txt_Field10M.Text = Format(Math.Sqrt((30 * RFPower) * Val(txt_Gnum.Text) / 10), "0.00")
+        txt_Field3M.Text = Format(Math.Sqrt((30 * RFPower) * Val(txt_Gnum.Text)) / 3, "0.00")
+        txt_Field5M.Text = Format(Math.Sqrt((30 * RFPower) * Val(txt_Gnum.Text)) / 5, "0.00")
+        txt_Field10M.Text = Format(Math.Sqrt((30 * RFPower) * Val(txt_Gnum.Text)) / 10, "0.00")
 
     End Sub
 

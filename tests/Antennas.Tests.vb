@@ -38,7 +38,8 @@ Public Class AntennasTests
     Public Sub AntennaFactorAndFieldFromGain()
         Dim F = OpenBy(Of Clc_UnitConvAntennaGain)(SWB.btn_GainField)
         F.txt_FreqMhz.Text = "100" : F.ud_AntGaindB.Value = 7
-        Assert.Equal({"5.01", "3.220", "70.78"}, {F.txt_Gnum.Text, F.txt_AntFactor.Text, F.txt_Field3M.Text})
+        ' 100 W: E = sqrt(30 P G) / r at 3, 5 and 10 m.
+        Assert.Equal({"5.01", "3.220", "40.87", "24.52", "12.26"}, {F.txt_Gnum.Text, F.txt_AntFactor.Text, F.txt_Field3M.Text, F.txt_Field5M.Text, F.txt_Field10M.Text})
     End Sub
 
     <Fact>
