@@ -59,10 +59,11 @@ Public Class Clc_AntennaFieldRegions
                 ' With f in GHz, the same 300/f gives millimetres, e.g. 10 GHz gives 30.00 mm.
                 txt_WaveLength.Text = Format(300 / ud_Frequency.Value, "0.00")
         End Select
+        Dim D = ud_AntennaDiam.Value * 1000 ^ (cbo_HzRange.SelectedIndex - cbo_AntDiamRange.SelectedIndex)
         ' r1 = 0.62·√(D³/λ), using λ as rounded in the text box. D = 1, λ = 3.00 gives 0.36.
-        txt_R1.Text = Format(0.62 * Math.Sqrt((ud_AntennaDiam.Value ^ 3) / Val(txt_WaveLength.Text)), "0.00")
+        txt_R1.Text = Format(0.62 * Math.Sqrt((D ^ 3) / Val(txt_WaveLength.Text)), "0.00")
         ' r2 = 2·D²/λ; D = 1, λ = 3.00 gives 0.67.
-        txt_R2.Text = Format((2 * ud_AntennaDiam.Value ^ 2) / Val(txt_WaveLength.Text), "0.00")
+        txt_R2.Text = Format((2 * D ^ 2) / Val(txt_WaveLength.Text), "0.00")
     End Sub
 
     Private Sub ud_Frequency_ValueChanged(sender As Object, e As EventArgs) Handles ud_Frequency.ValueChanged

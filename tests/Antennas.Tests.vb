@@ -48,6 +48,9 @@ Public Class AntennasTests
         F.ud_Frequency.Value = 100 : F.ud_AntennaDiam.Value = 10
         Assert.Equal("11.32", F.txt_R1.Text)
         Assert.Equal("66.67", F.txt_R2.Text)
+        ' D 500 mm at 100 MHz: r2 = 2 x 0.5^2 / 3 = 0.17 m.
+        F.cbo_AntDiamRange.SelectedIndex = 1 : F.ud_AntennaDiam.Value = 500
+        Assert.Equal({"0.13", "0.17"}, {F.txt_R1.Text, F.txt_R2.Text})
     End Sub
 
     <Fact>
