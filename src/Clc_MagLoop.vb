@@ -194,7 +194,7 @@ Public Class Clc_MagLoop
                 ' value, e.g. 10 ft gives 7.96 sq ft.
                 A = S ^ 2 / (4 * Math.PI)
             Case "Octagon"
-                A = 0.87 * S ^ 2 / (4 * Math.PI)
+                A = 0.948 * S ^ 2 / (4 * Math.PI)
             Case "Square"
                 A = 0.78 * S ^ 2 / (4 * Math.PI)
         End Select
@@ -215,8 +215,8 @@ Public Class Clc_MagLoop
         txt_LossRes.Text = Format(Rl, "0.000")
 
         ' Loop current
-        Il = Sqrt(Ptx / Rl)
-        ' Current comes from Ptx and Rl only, e.g. 100 W and 0.04 Ohm give 50 A.
+        Il = Sqrt(Ptx / (Rr + Rl))
+        ' Current comes from Ptx and Rr + Rl, e.g. 100 W and 0.114 Ohm give 29.6 A.
         txt_LoopCurrent.Text = Format(Il, "0.000")
         Debug.Print("Il " & Il)
 

@@ -64,14 +64,18 @@ Public Class AntennasTests
     Public Sub MagneticLoopAndItsTuningCapacitor()
         Dim F = OpenBy(Of Clc_MagLoop)(SWB.btn_TXhloop)
         F.ud_HighFreq.Value = 10
-        Assert.Equal({"24.61", "48.18", "0.785", "0.078", "6.903", "433.73", "251.54", "4.67"},
-                     {F.txt_LoopCircumFt.Text, F.txt_LoopAreaSqFt.Text, F.txt_RadRes.Text, F.txt_LossRes.Text, F.txt_LoopInductance.Text, F.txt_LoopReactance.Text, F.txt_QF.Text, F.txt_VcapPk.Text})
+        ' I = sqrt(P / (Rr + Rl)).
+        Assert.Equal({"24.61", "48.18", "0.785", "0.078", "10.770", "6.903", "433.73", "251.54", "4.67"},
+                     {F.txt_LoopCircumFt.Text, F.txt_LoopAreaSqFt.Text, F.txt_RadRes.Text, F.txt_LossRes.Text, F.txt_LoopCurrent.Text, F.txt_LoopInductance.Text, F.txt_LoopReactance.Text, F.txt_QF.Text, F.txt_VcapPk.Text})
         Assert.Equal(36, F.HS_Cap.Value)
         F.btn_Cmax.PerformClick()
         Dim C = OpenBy(Of Clc_Plate_Capacitor)(F.btn_CapCalc)
         F.ud_Ptx.Value = 200
         Assert.Equal({6.61D, 10.1D, 36D}, {C.ud_Vpeak.Value, C.ud_Freq.Value, C.ud_Capacitance.Value})
         Assert.Equal("2.75", C.txt_MinGap.Text)
+        ' An octagon holds 0.948 of the circle's area, so Rr is 0.948^2 of it.
+        F.cbo_Shape.SelectedIndex = 1
+        Assert.Equal("0.705", F.txt_RadRes.Text)
     End Sub
 
     <Fact>
