@@ -137,13 +137,13 @@ Public Class Clc_TransmissionLines
 
 
     ''' <summary>
-    ''' Z0 = 138·log10(4W·tanh(πD/W))/√εr. For example, W = 20 and D = 10 give tanh(π/2) ≈ 0.917 and
-    ''' about 257.4 Ω.
+    ''' Z0 = 138·log10(4W·tanh(πD/W)/(πd))/√εr. For example, W = 20, D = 10 and d = 1 give
+    ''' tanh(π/2) ≈ 0.917 and about 188.8 Ω.
     ''' </summary>
     Private Sub CalcB1()
         Dim Z0 As Double
         Try
-            Z0 = 138 * Math.Log10(4 * CDec(ud_B1_Width.Value) * (Math.Tanh(ud_B1_Height.Value * Math.PI / ud_B1_Width.Value))) / Math.Sqrt((ud_Permitivity.Value))
+            Z0 = 138 * Math.Log10(4 * CDec(ud_B1_Width.Value) * (Math.Tanh(ud_B1_Height.Value * Math.PI / ud_B1_Width.Value)) / Math.PI / ud_B1_Diam.Value) / Math.Sqrt((ud_Permitivity.Value))
             txt_B1_Z.Text = Format(Z0, "0.00")
         Catch Ex As Exception
             ud_B1_Height.Value = 10
@@ -160,12 +160,12 @@ Public Class Clc_TransmissionLines
     Private Sub CalcB2()
         Dim Z0 As Double
         Try
-            Z0 = 138 * Math.Log10(CDec(ud_B2_Distance.Value / ud_B2_Diam.Value)) / Math.Sqrt((ud_Permitivity.Value)) / Math.Sqrt((ud_Permitivity.Value))
+            Z0 = 138 * Math.Log10(CDec(ud_B2_Distance.Value / ud_B2_Diam.Value)) / Math.Sqrt((ud_Permitivity.Value))
             txt_B2_Z.Text = Format(Z0, "0.00")
         Catch Ex As Exception
             ud_B2_Distance.Value = 10
             ud_B2_Diam.Value = 1
-            Z0 = 138 * Math.Log10(CDec(ud_B2_Distance.Value / ud_B2_Diam.Value)) / Math.Sqrt((ud_Permitivity.Value)) / Math.Sqrt((ud_Permitivity.Value))
+            Z0 = 138 * Math.Log10(CDec(ud_B2_Distance.Value / ud_B2_Diam.Value)) / Math.Sqrt((ud_Permitivity.Value))
             txt_B2_Z.Text = Format(Z0, "0.00")
         End Try
     End Sub
@@ -273,7 +273,7 @@ Public Class Clc_TransmissionLines
         CalcA4()
     End Sub
 
-    Private Sub ud_B1_Width_ValueChanged(sender As Object, e As EventArgs) Handles ud_B1_Width.ValueChanged
+    Private Sub ud_B1_Width_ValueChanged(sender As Object, e As EventArgs) Handles ud_B1_Width.ValueChanged, ud_B1_Diam.ValueChanged
         If ud_B1_Width.Value < 10 * ud_B1_Diam.Value Then
             lbl_B1.BackColor = Color.Red
         Else

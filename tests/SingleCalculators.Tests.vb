@@ -49,6 +49,13 @@ Public Class SingleCalculatorsTests
         Assert.Equal("138.00", F.txt_A2_Z.Text)
         F.ud_A2_Distance.Value = 100
         Assert.Equal("276.00", F.txt_A2_Z.Text)
+        ' B1, wire in a trough: 138 log(4W tanh(pi D/W) / (pi d)), W 20, D 10: d 1 gives 188.84, d 2 gives 147.29.
+        Assert.Equal("188.84", F.txt_B1_Z.Text)
+        F.ud_B1_Diam.Value = 2
+        Assert.Equal("147.29", F.txt_B1_Z.Text)
+        ' B2: 138 log(D/d) / sqrt(er), D/d 3.5 in er 2.25 gives 50.05.
+        F.ud_B2_Distance.Value = 3.5D : F.ud_Permitivity.Value = 2.25D
+        Assert.Equal("50.05", F.txt_B2_Z.Text)
     End Sub
 
     <Fact>
