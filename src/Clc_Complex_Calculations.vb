@@ -44,27 +44,11 @@ Public Class Clc_Complex_Calculations
         txt_MagnRexp.Text = txt_MagnR.Text
         '----------------------------------------------------------------
         '  Calculate angle for entry A
-        If AtanDeg(Ai / Ar) < 0 Then
-            ' Math.Atan gives between -90 and 90 degrees, and adding 180 to a negative result puts
-            ' every displayed angle between 0 and 180. Example: -1 + 1j gives atan(-1) = -45,
-            ' shown as 135.00. When Ar is 0 the ratio is infinite and the angle shows 90. When
-            ' both parts are 0 the ratio is NaN, the test is false and NaN is shown.
-            txt_AngleA.Text = Format(AtanDeg((Ai / Ar)) + 180, "0.00" & Chr(248))
-        Else
-            txt_AngleA.Text = Format(AtanDeg((Ai / Ar)), "0.00" & Chr(248))
-        End If
+        txt_AngleA.Text = Format(Math.Atan2(Ai, Ar) * 180 / Math.PI, "0.00" & Chr(248))
         '  Calculate angle for entry B
-        If AtanDeg(Bi / Br) < 0 Then
-            txt_AngleB.Text = Format(AtanDeg((Bi / Br)) + 180, "0.00" & Chr(248))
-        Else
-            txt_AngleB.Text = Format(AtanDeg((Bi / Br)), "0.00" & Chr(248))
-        End If
+        txt_AngleB.Text = Format(Math.Atan2(Bi, Br) * 180 / Math.PI, "0.00" & Chr(248))
         '  Calculate angle for the result (sum) R
-        If AtanDeg(Ri / Rr) < 0 Then
-            txt_AngleR.Text = Format(AtanDeg((Ri / Rr)) + 180, "0.00" & Chr(248))
-        Else
-            txt_AngleR.Text = Format(AtanDeg((Ri / Rr)), "0.00" & Chr(248))
-        End If
+        txt_AngleR.Text = Format(Math.Atan2(Ri, Rr) * 180 / Math.PI, "0.00" & Chr(248))
         '----------------------------------------------------------------------------------------------
         '  Convert entries to Exponential (e^j-angle) form and display
         txt_AngleAexp.Text = "i" & Format(((AtanDeg((Ai / Ar))) / 360) * (2 * Math.PI), "0.00")
@@ -102,23 +86,11 @@ Public Class Clc_Complex_Calculations
         txt_MagnR.Text = Format(Math.Sqrt(Rr ^ 2 + Ri ^ 2), "0.00")
         '----------------------------------------------------------------
         '  Calculate angle for entry A
-        If AtanDeg(Ai / Ar) < 0 Then
-            txt_AngleA.Text = Format(AtanDeg((Ai / Ar)) + 180, "0.00" & Chr(248))
-        Else
-            txt_AngleA.Text = Format(AtanDeg((Ai / Ar)), "0.00" & Chr(248))
-        End If
+        txt_AngleA.Text = Format(Math.Atan2(Ai, Ar) * 180 / Math.PI, "0.00" & Chr(248))
         '  Calculate angle for entry B
-        If AtanDeg(Bi / Br) < 0 Then
-            txt_AngleB.Text = Format(AtanDeg((Bi / Br)) + 180, "0.00" & Chr(248))
-        Else
-            txt_AngleB.Text = Format(AtanDeg((Bi / Br)), "0.00" & Chr(248))
-        End If
+        txt_AngleB.Text = Format(Math.Atan2(Bi, Br) * 180 / Math.PI, "0.00" & Chr(248))
         '  Calculate angle for the result R
-        If AtanDeg(Ri / Rr) < 0 Then
-            txt_AngleR.Text = Format(AtanDeg((Ri / Rr)) + 180, "0.00" & Chr(248))
-        Else
-            txt_AngleR.Text = Format(AtanDeg((Ri / Rr)), "0.00" & Chr(248))
-        End If
+        txt_AngleR.Text = Format(Math.Atan2(Ri, Rr) * 180 / Math.PI, "0.00" & Chr(248))
         '----------------------------------------------------------------------------------------------
         '  Convert entries to Exponential (e^j-angle) form and display
         txt_AngleAexp.Text = "i" & Format(((AtanDeg((Ai / Ar))) / 360) * (2 * Math.PI), "0.00")
@@ -167,23 +139,11 @@ Public Class Clc_Complex_Calculations
         txt_MagnR.Text = Format(Math.Sqrt(Rr ^ 2 + Ri ^ 2), "0.00")
         '----------------------------------------------------------------
         '  Calculate angle for entry A
-        If AtanDeg(Ai / Ar) < 0 Then
-            txt_AngleA.Text = Format(AtanDeg((Ai / Ar)) + 180, "0.00" & Chr(248))
-        Else
-            txt_AngleA.Text = Format(AtanDeg((Ai / Ar)), "0.00" & Chr(248))
-        End If
+        txt_AngleA.Text = Format(Math.Atan2(Ai, Ar) * 180 / Math.PI, "0.00" & Chr(248))
         '  Calculate angle for entry B
-        If AtanDeg(Bi / Br) < 0 Then
-            txt_AngleB.Text = Format(AtanDeg((Bi / Br)) + 180, "0.00" & Chr(248))
-        Else
-            txt_AngleB.Text = Format(AtanDeg((Bi / Br)), "0.00" & Chr(248))
-        End If
+        txt_AngleB.Text = Format(Math.Atan2(Bi, Br) * 180 / Math.PI, "0.00" & Chr(248))
         '  Calculate angle for the result R
-        If AtanDeg(Ri / Rr) < 0 Then
-            txt_AngleR.Text = Format(AtanDeg((Ri / Rr)) + 180, "0.00" & Chr(248))
-        Else
-            txt_AngleR.Text = Format(AtanDeg((Ri / Rr)), "0.00" & Chr(248))
-        End If
+        txt_AngleR.Text = Format(Math.Atan2(Ri, Rr) * 180 / Math.PI, "0.00" & Chr(248))
         '----------------------------------------------------------------------------------------------
         '  Convert entries to Exponential (e^j-angle) form and display
         txt_AngleAexp.Text = "i" & Format(((AtanDeg((Ai / Ar))) / 360) * (2 * Math.PI), "0.00")
@@ -223,23 +183,11 @@ Public Class Clc_Complex_Calculations
         txt_MagnR.Text = Format(Math.Sqrt(Rr ^ 2 + Ri ^ 2), "0.00")
         '----------------------------------------------------------------
         '  Calculate angle for entry A
-        If AtanDeg(Ai / Ar) < 0 Then
-            txt_AngleA.Text = Format(AtanDeg((Ai / Ar)) + 180, "0.00" & Chr(248))
-        Else
-            txt_AngleA.Text = Format(AtanDeg((Ai / Ar)), "0.00" & Chr(248))
-        End If
+        txt_AngleA.Text = Format(Math.Atan2(Ai, Ar) * 180 / Math.PI, "0.00" & Chr(248))
         '  Calculate angle for entry B
-        If AtanDeg(Bi / Br) < 0 Then
-            txt_AngleB.Text = Format(AtanDeg((Bi / Br)) + 180, "0.00" & Chr(248))
-        Else
-            txt_AngleB.Text = Format(AtanDeg((Bi / Br)), "0.00" & Chr(248))
-        End If
+        txt_AngleB.Text = Format(Math.Atan2(Bi, Br) * 180 / Math.PI, "0.00" & Chr(248))
         '  Calculate angle for the result R
-        If AtanDeg(Ri / Rr) < 0 Then
-            txt_AngleR.Text = Format(AtanDeg((Ri / Rr)) + 180, "0.00" & Chr(248))
-        Else
-            txt_AngleR.Text = Format(AtanDeg((Ri / Rr)), "0.00" & Chr(248))
-        End If
+        txt_AngleR.Text = Format(Math.Atan2(Ri, Rr) * 180 / Math.PI, "0.00" & Chr(248))
         '----------------------------------------------------------------------------------------------
         '  Convert entries to Exponential (e^j-angle) form and display
         txt_AngleAexp.Text = "i" & Format(((AtanDeg((Ai / Ar))) / 360) * (2 * Math.PI), "0.00")

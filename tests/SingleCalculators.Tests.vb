@@ -17,6 +17,10 @@ Public Class SingleCalculatorsTests
         Assert.StartsWith("53.13", F.txt_AngleA.Text)
         Assert.Equal("4", F.txt_ResultReal.Text)
         Assert.Equal("3", F.txt_ResultImag.Text)
+        ' The angle of a + bj is Atan2(b, a): 3 - 4j at -53.13, -5j at -90, the sum 3 - 9j at -71.57.
+        F.txt_ImagA.Text = "-4" : F.txt_RealB.Text = "0" : F.txt_ImagB.Text = "-5"
+        F.btn_Add.PerformClick()
+        Assert.Equal({"-53.13", "-90.00", "-71.57"}, {F.txt_AngleA.Text.Substring(0, 6), F.txt_AngleB.Text.Substring(0, 6), F.txt_AngleR.Text.Substring(0, 6)})
     End Sub
 
     <Fact>
