@@ -524,7 +524,7 @@ Partial Class Clc_VolPowCur
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(23, 13)
         Me.Label19.TabIndex = 68
-        Me.Label19.Text = "mH"
+        Me.Label19.Text = "H"
         '
         'Label20
         '

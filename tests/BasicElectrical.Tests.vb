@@ -30,6 +30,7 @@ Public Class BasicElectricalTests
         Assert.Equal("6.000", F.txt_Ires.Text)
         Assert.Equal("1440.00", F.txt_RealPower.Text)
         Assert.Equal("4.71", F.txt_XL.Text)
+        Assert.Equal("H", F.Label19.Text)
         F.ud_Resistor.Value = 60
         Assert.Equal("4.000", F.txt_Ires.Text)
         Assert.Equal("960.00", F.txt_RealPower.Text)
