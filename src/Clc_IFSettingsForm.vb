@@ -61,6 +61,21 @@ Public Class Clc_IFSettingsForm
                 Txt_IF1rejectbw.Text = SetSpur.IFrejtbw1
                 Txt_IF1rejection.Text = SetSpur.IFrejtdb1
 
+                Txt_IF2cf.Text = SetSpur.IFcntrf2
+                Txt_IF2passbw.Text = SetSpur.IFpassbw2
+                Txt_IF2rejectbw.Text = SetSpur.IFrejtbw2
+                Txt_IF2rejection.Text = SetSpur.IFrejtdb2
+
+                Txt_IF3cf.Text = SetSpur.IFcntrf3
+                Txt_IF3passbw.Text = SetSpur.IFpassbw3
+                Txt_IF3rejectbw.Text = SetSpur.IFrejtbw3
+                Txt_IF3rejection.Text = SetSpur.IFrejtdb3
+
+                Txt_IF4cf.Text = SetSpur.IFcntrf4
+                Txt_IF4passbw.Text = SetSpur.IFpassbw4
+                Txt_IF4rejectbw.Text = SetSpur.IFrejtbw4
+                Txt_IF4rejection.Text = SetSpur.IFrejtdb4
+
             End If
             'Feedback
             WebReply = TT.DataToElravo("[OF]", MyRandomNumber.ToString(), Me.Name, WebReplyMsg, InternetIsOn)

@@ -64,11 +64,14 @@ Public Class MixerSpursTests
         Dim S = OpenBy(Of Clc_IFSettingsForm)(F.IFSettingsToolStripMenuItem)
         S.Txt_IF1cf.Text = "1100"
         S.Txt_IF1passbw.Text = "20"
+        S.Txt_IF2cf.Text = "100"
+        S.Txt_IF2passbw.Text = "10"
         S.Button1.PerformClick()
         Application.DoEvents()
         S = OpenBy(Of Clc_IFSettingsForm)(F.IFSettingsToolStripMenuItem)
         Assert.Equal("1100", S.Txt_IF1cf.Text)
         Assert.Equal("20", S.Txt_IF1passbw.Text)
+        Assert.Equal({"100", "10"}, {S.Txt_IF2cf.Text, S.Txt_IF2passbw.Text})
         Assert.True(S.Group_IF1.Enabled)
     End Sub
 
