@@ -38,7 +38,8 @@ Public Class AntennasTests
     Public Sub AntennaFactorAndFieldFromGain()
         Dim F = OpenBy(Of Clc_UnitConvAntennaGain)(SWB.btn_GainField)
         F.txt_FreqMhz.Text = "100" : F.ud_AntGaindB.Value = 7
-        Assert.Equal({"5.01", "3.220", "70.78"}, {F.txt_Gnum.Text, F.txt_AntFactor.Text, F.txt_Field3M.Text})
+        ' 100 W: E = sqrt(30 P G) / r at 3, 5 and 10 m.
+        Assert.Equal({"5.01", "3.220", "40.87", "24.52", "12.26"}, {F.txt_Gnum.Text, F.txt_AntFactor.Text, F.txt_Field3M.Text, F.txt_Field5M.Text, F.txt_Field10M.Text})
     End Sub
 
     <Fact>
@@ -47,6 +48,9 @@ Public Class AntennasTests
         F.ud_Frequency.Value = 100 : F.ud_AntennaDiam.Value = 10
         Assert.Equal("11.32", F.txt_R1.Text)
         Assert.Equal("66.67", F.txt_R2.Text)
+        ' D 500 mm at 100 MHz: r2 = 2 x 0.5^2 / 3 = 0.17 m.
+        F.cbo_AntDiamRange.SelectedIndex = 1 : F.ud_AntennaDiam.Value = 500
+        Assert.Equal({"0.13", "0.17"}, {F.txt_R1.Text, F.txt_R2.Text})
     End Sub
 
     <Fact>
@@ -60,14 +64,18 @@ Public Class AntennasTests
     Public Sub MagneticLoopAndItsTuningCapacitor()
         Dim F = OpenBy(Of Clc_MagLoop)(SWB.btn_TXhloop)
         F.ud_HighFreq.Value = 10
-        Assert.Equal({"24.61", "48.18", "0.785", "0.078", "6.903", "433.73", "251.54", "4.67"},
-                     {F.txt_LoopCircumFt.Text, F.txt_LoopAreaSqFt.Text, F.txt_RadRes.Text, F.txt_LossRes.Text, F.txt_LoopInductance.Text, F.txt_LoopReactance.Text, F.txt_QF.Text, F.txt_VcapPk.Text})
+        ' I = sqrt(P / (Rr + Rl)).
+        Assert.Equal({"24.61", "48.18", "0.785", "0.078", "10.770", "6.903", "433.73", "251.54", "4.67"},
+                     {F.txt_LoopCircumFt.Text, F.txt_LoopAreaSqFt.Text, F.txt_RadRes.Text, F.txt_LossRes.Text, F.txt_LoopCurrent.Text, F.txt_LoopInductance.Text, F.txt_LoopReactance.Text, F.txt_QF.Text, F.txt_VcapPk.Text})
         Assert.Equal(36, F.HS_Cap.Value)
         F.btn_Cmax.PerformClick()
         Dim C = OpenBy(Of Clc_Plate_Capacitor)(F.btn_CapCalc)
         F.ud_Ptx.Value = 200
         Assert.Equal({6.61D, 10.1D, 36D}, {C.ud_Vpeak.Value, C.ud_Freq.Value, C.ud_Capacitance.Value})
         Assert.Equal("2.75", C.txt_MinGap.Text)
+        ' An octagon holds 0.948 of the circle's area, so Rr is 0.948^2 of it.
+        F.cbo_Shape.SelectedIndex = 1
+        Assert.Equal("0.705", F.txt_RadRes.Text)
     End Sub
 
     <Fact>

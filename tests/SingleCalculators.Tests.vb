@@ -17,6 +17,10 @@ Public Class SingleCalculatorsTests
         Assert.StartsWith("53.13", F.txt_AngleA.Text)
         Assert.Equal("4", F.txt_ResultReal.Text)
         Assert.Equal("3", F.txt_ResultImag.Text)
+        ' The angle of a + bj is Atan2(b, a): 3 - 4j at -53.13, -5j at -90, the sum 3 - 9j at -71.57.
+        F.txt_ImagA.Text = "-4" : F.txt_RealB.Text = "0" : F.txt_ImagB.Text = "-5"
+        F.btn_Add.PerformClick()
+        Assert.Equal({"-53.13", "-90.00", "-71.57"}, {F.txt_AngleA.Text.Substring(0, 6), F.txt_AngleB.Text.Substring(0, 6), F.txt_AngleR.Text.Substring(0, 6)})
     End Sub
 
     <Fact>
@@ -49,6 +53,13 @@ Public Class SingleCalculatorsTests
         Assert.Equal("138.00", F.txt_A2_Z.Text)
         F.ud_A2_Distance.Value = 100
         Assert.Equal("276.00", F.txt_A2_Z.Text)
+        ' B1, wire in a trough: 138 log(4W tanh(pi D/W) / (pi d)), W 20, D 10: d 1 gives 188.84, d 2 gives 147.29.
+        Assert.Equal("188.84", F.txt_B1_Z.Text)
+        F.ud_B1_Diam.Value = 2
+        Assert.Equal("147.29", F.txt_B1_Z.Text)
+        ' B2: 138 log(D/d) / sqrt(er), D/d 3.5 in er 2.25 gives 50.05.
+        F.ud_B2_Distance.Value = 3.5D : F.ud_Permitivity.Value = 2.25D
+        Assert.Equal("50.05", F.txt_B2_Z.Text)
     End Sub
 
     <Fact>
