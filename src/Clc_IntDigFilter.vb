@@ -50,21 +50,21 @@ Public Class Clc_IntDigFilter
         L_end_elem = 299.792458 / (4 * FZGC) / If(SizeUnitCM, 10, 25.4)
         L_interior_elem = L_end_elem
         ' Potential coefficient of a rod midway between the ground planes, ln coth(πD/4H), and of
-        ' two rods S apart, ln coth(πS/2H): their ratio is the coupling k = W/√(g(k)g(k+1)).
+        ' two rods S apart, ln coth(πS/2H): their ratio is the line coupling c = sin(πk/4), k = W/√(g(k)g(k+1)).
         Dim L0 As Double = Math.Log(1 / Math.Tanh(Math.PI * D / (4 * H)))
         ReDim ResonatorPositionData(elements - 1)
         ResonatorPositionData(0) = H                ' end rods one H from the side walls
         For k = 1 To elements - 1
             RK(k) = W / Math.Sqrt(G(k) * G(k + 1))
-            Dim x As Double = Math.Exp(-RK(k) * L0)
+            Dim x As Double = Math.Exp(-Math.Sin(Math.PI * RK(k) / 4) * L0)
             AK(k) = 2 / Math.PI * 0.5 * Math.Log((1 + x) / (1 - x))     ' S/H = (2/π) atanh(x)
             A(k) = AK(k) * H
             ResonatorPositionData(k) = ResonatorPositionData(k - 1) + A(k)
         Next
-        ' Tap on each end rod for Qe = g0 g1 / W, Qe = (π/4)(Zrod/R) / sin²(2π l/λ)
+        ' Tap on each end rod for Qe = g0 g1 / W, Qe = (π/4)(R/Zrod) / sin²(2π l/λ)
         Dim Zrod As Double = 60 * L0
         Dim Qe As Double = G(0) * G(1) / W
-        Dim Tap As Double = L_end_elem * 2 / Math.PI * Math.Asin(Math.Sqrt(Math.PI * Zrod / (4 * R * Qe)))
+        Dim Tap As Double = L_end_elem * 2 / Math.PI * Math.Asin(Math.Sqrt(Math.PI * R / (4 * Zrod * Qe)))
         Wbox = ResonatorPositionData(elements - 1) + H
         Hbox = L_end_elem + H
         Tbox = H

@@ -24,7 +24,7 @@ Module LCLadder
 
     ''' <summary>
     ''' Chebyshev prototype g(0..N+1) for a pass-band ripple in dB; an even order ends in a load
-    ''' of g(N+1).
+    ''' conductance of g(N+1).
     ''' </summary>
     Public Function ChebyshevG(N As Integer, RippledB As Double) As Double()
         Dim g(N + 1) As Double
@@ -99,7 +99,7 @@ Module LCLadder
             If C(k) > 0 Then Line &= "   C" & k & " = " & Eng(C(k), "F")
             lst.Items.Add(Line)
         Next
-        Dim RL As Double = Z0 * g(N + 1)
+        Dim RL As Double = If(N Mod 2 = 1, Z0 * g(N + 1), Z0 / g(N + 1))
         lst.Items.Add("g" & (N + 1) & " = " & Format(g(N + 1), "0.0000") & "   load " & Format(RL, "0.00") & " Ω")
 
         ' |S21| from the ABCD chain of the ladder between Z0 and RL

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The Filters switchboard and the LC ladder calculators behind it. Hand values: Butterworth
 ''' g(k) = 2 sin((2k-1)π/2N); Chebyshev 0.5 dB tables N=3: 1.5963, 1.0967, 1.5963; N=2: 1.4029,
-''' 0.7071, load 1.9841. LP: C = g/(ωc Z0), L = g Z0/ωc; HP: L = Z0/(ωc g), C = 1/(ωc g Z0);
+''' 0.7071, load conductance 1.9841 (an even order ends in a series element). LP: C = g/(ωc Z0), L = g Z0/ωc; HP: L = Z0/(ωc g), C = 1/(ωc g Z0);
 ''' BP (ω0² = ω1 ω2, B = ω2-ω1): shunt C = g/(Z0 B), L = Z0 B/(ω0² g), series L = g Z0/B,
 ''' C = B/(ω0² g Z0); BS: shunt L = Z0/(g B), C = g B/(Z0 ω0²), series L = g Z0 B/ω0²,
 ''' C = 1/(g Z0 B).
@@ -73,6 +73,12 @@ Public Class FiltersTests
         Assert.Equal("g4 = 1.0000   load 50.00 Ω", F.lst_Result.Items(3))
         ' At 3 fc: -10 log(1 + (10^0.05 - 1)·T3(3)²), T3(3) = 99: -30.78 dB
         Assert.Equal(-30.78, LastS21(F.ZG_S21), 2)
+        ' N = 4, 1 dB: g5 = 2.6599 is a conductance, load 50/2.6599 = 18.80 Ω; at 3 fc
+        ' -10 log(1 + (10^0.1 - 1)·T4(3)²), T4(3) = 577: -49.36 dB
+        F.ud_Order.Value = 4
+        F.ud_Ripple.Value = 1
+        Assert.Equal("g5 = 2.6599   load 18.80 Ω", F.lst_Result.Items(4))
+        Assert.Equal(-49.36, LastS21(F.ZG_S21), 2)
     End Sub
 
     <Fact>
@@ -88,7 +94,7 @@ Public Class FiltersTests
         F.ud_Order.Value = 2
         Assert.Equal("g1 = 1.4029  shunt    L1 = 5.157 nH   C1 = 446.571 pF", F.lst_Result.Items(0))
         Assert.Equal("g2 = 0.7071  series   L2 = 562.680 nH   C2 = 4.092 pF", F.lst_Result.Items(1))
-        Assert.Equal("g3 = 1.9841   load 99.21 Ω", F.lst_Result.Items(2))
+        Assert.Equal("g3 = 1.9841   load 25.20 Ω", F.lst_Result.Items(2))
     End Sub
 
     <Fact>
@@ -99,16 +105,18 @@ Public Class FiltersTests
     End Sub
 
     ''' Interdigital, 5 rods, 0.1 dB (g = 1.1468, 1.3712, 1.9750, ...), 1 GHz, 50 MHz (W = 0.05), H 1 in,
-    ''' D 0.375 in: ln coth(πD/4H) = 1.2507, k12 = W/√(g1 g2) = 0.0399, S = (2H/π) atanh(e^(-k·1.2507))
-    ''' = 1.175 in; λ/4 = 2.951 in; Zrod = 60·1.2507 = 75.0 Ω; tap (2L/π) asin√(π·75.0/(4·50·g1/W)) = 0.430 in.
+    ''' D 0.375 in: ln coth(πD/4H) = 1.2507, k12 = W/√(g1 g2) = 0.0399, line coupling c = sin(πk/4)
+    ''' = 0.03131, S = (2H/π) atanh(e^(-c·1.2507)) = 1.252 in (k23 = 0.0304: 1.338 in); λ/4 = 2.951 in;
+    ''' Zrod = 60·1.2507 = 75.0 Ω; Qe = g1/W, tap (2L/π) asin√(π·50/(4·75.0·Qe)) = 0.285 in.
     <Fact>
     Public Sub InterdigitalFilterWithItsResponseAndBox()
         Dim F = OpenBy(Of Clc_IntDigFilter)(Opened(New Clc_SWB_Filters).btn_InterDigital)
         Assert.Equal("Rod 1:  g = 1.1468   position 1.000 in", F.lst_Result.Items(0))
-        Assert.Equal("k12 = 0.0399   spacing 1.175 in", F.lst_Result.Items(5))
+        Assert.Equal("k12 = 0.0399   spacing 1.252 in", F.lst_Result.Items(5))
+        Assert.Equal("k23 = 0.0304   spacing 1.338 in", F.lst_Result.Items(6))
         Assert.Equal("Rod length 2.951 in, rod impedance 75.0 Ω", F.lst_Result.Items(9))
-        Assert.Equal("Tap 0.430 in from the grounded end", F.lst_Result.Items(10))
-        Assert.Equal("Box 6.873 x 3.951 x 1.000 in", F.lst_Result.Items(11))
+        Assert.Equal("Tap 0.285 in from the grounded end", F.lst_Result.Items(10))
+        Assert.Equal("Box 7.181 x 3.951 x 1.000 in", F.lst_Result.Items(11))
         Dim Graph = OpenBy(Of Clc_Graph_IDF)(F.btn_Graph)
         ' 0 dB at F0; at 1100 MHz Ω = 20(1.1 - 1/1.1) = 3.818, -10 log(1 + 0.0233 T5(3.818)²) = -65.18 dB
         Assert.Equal(0, Graph.ZG_Filter.GraphPane.CurveList(0).Points(100).Y, 3)
