@@ -10,7 +10,6 @@ Public Class ZoomFFTDemo
     Private Calc As New FIRcalculations
     Private ZCalc As New ZoomComputations
     Private Const N As Integer = 1024       ' FFT points
-    Private Const M As Integer = 101        ' filter taps
 
     Private Sub ZoomFFTDemo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         pict_TopBar.BackColor = TopBarColor
@@ -33,6 +32,7 @@ Public Class ZoomFFTDemo
     Private Sub Calculate(sender As Object, e As EventArgs) Handles ud_Fs.ValueChanged, ud_F1.ValueChanged, ud_F2.ValueChanged, ud_Centre.ValueChanged, cbo_Zoom.SelectedIndexChanged
         If cbo_Zoom.Text = "" Then Exit Sub
         Dim Zoom As Integer = CInt(cbo_Zoom.Text)
+        Dim M As Integer = 64 * Zoom + 1        ' filter taps: a transition band 0.057 of the zoomed rate
         Dim Fs As Double = ud_Fs.Value, Fc As Double = ud_Centre.Value
         ZoomBufferLength = N * Zoom + M
         ZoomedSampleRate = Fs / Zoom
@@ -50,8 +50,8 @@ Public Class ZoomFFTDemo
             FFTList.Add(i * Fs / N, 2 * Math.Sqrt(Re(i) ^ 2 + Im(i) ^ 2) / N)
         Next
 
-        ' Mix down by Fc, low-pass to half the zoomed rate, keep every Zoom-th output
-        Dim h() As Object = ZCalc.CalculateFilter(Fs, 0, ZoomedSampleRate / 2, M, 60, True)
+        ' Mix down by Fc, low-pass stopping 60 dB at half the zoomed rate, keep every Zoom-th output
+        Dim h() As Object = ZCalc.CalculateFilter(Fs, 0, 0.47 * ZoomedSampleRate, M, 60, True)
         Dim ZRe(N - 1), ZIm(N - 1) As Double
         For k = 0 To N - 1
             For j = 0 To M - 1

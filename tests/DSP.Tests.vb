@@ -68,12 +68,19 @@ Public Class DSPTests
     End Sub
 
     ''' Tones 10000 and 10020 Hz at 40960 Hz: 1024 points give 40 Hz bins, too coarse; zoomed 16
-    ''' times about 10000 Hz the bins are 2.5 Hz and both tones stand alone at amplitude 1.
+    ''' times about 10000 Hz the bins are 2.5 Hz and both tones stand alone at amplitude 1. The window
+    ''' is 10000 ± 1280 Hz: a tone at +1000 Hz reads 1, one at +1500 Hz, outside it, would alias to
+    ''' 11500 - 2560 = 8940 Hz and must be filtered out before the decimation.
     <Fact>
     Public Sub ZoomFFTSeparatesTwoCloseTones()
         Dim F = Opened(New ZoomFFTDemo)
         Assert.Equal("FFT resolution 40.000 Hz, zoomed 2.500 Hz", F.lbl_Resolution.Text)
         Assert.Equal({"10000.0 Hz   1.00", "10020.0 Hz   1.00"}, F.lst_Peaks.Items.Cast(Of String))
+        F.ud_F1.Value = 11000
+        F.ud_F2.Value = 11500
+        Assert.Equal({"11000.0 Hz   1.00"}, F.lst_Peaks.Items.Cast(Of String))
+        Dim AliasPoint = F.ZG_Zoom.GraphPane.CurveList(0).Points(88)
+        Assert.Equal({8940.0, 0.0}, {AliasPoint.X, Math.Round(AliasPoint.Y, 2)})
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
