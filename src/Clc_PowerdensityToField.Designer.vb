@@ -122,7 +122,7 @@ Partial Class Clc_PowerdensityToField
         '
         Me.ud_PowerDensity.DecimalPlaces = 3
         Me.ud_PowerDensity.Location = New System.Drawing.Point(160, 38)
-        Me.ud_PowerDensity.Maximum = New Decimal(New Integer() {2652519, 0, 0, 196608})
+        Me.ud_PowerDensity.Maximum = New Decimal(New Integer() {265252, 0, 0, 131072})
         Me.ud_PowerDensity.Name = "ud_PowerDensity"
         Me.ud_PowerDensity.Size = New System.Drawing.Size(100, 20)
         Me.ud_PowerDensity.TabIndex = 4

@@ -24,7 +24,7 @@ Public Class Clc_PowerdensityToField
     End Sub
 
     ' Each box writes the other; Busy keeps that write from coming back. The maxima match
-    ' (1000 V/m is 2652.519 W/m²), and the results are rounded to the boxes' three decimals.
+    ' (1000 V/m is 2652.52 W/m²), and the results are rounded to the boxes' three decimals.
     Private Sub ud_PowerDensity_ValueChanged(sender As Object, e As EventArgs) Handles ud_PowerDensity.ValueChanged
         If Busy Then Exit Sub
         Busy = True

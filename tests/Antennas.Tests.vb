@@ -16,6 +16,11 @@ Public Class AntennasTests
         Assert.Equal(61.4D, F.ud_EField.Value)
         F.ud_EField.Value = 100
         Assert.Equal(26.525D, F.ud_PowerDensity.Value)
+        ' 1000²/377 = 2652.5199, rounded 2652.520: the maximum of the box; the form goes on converting
+        F.ud_EField.Value = 1000
+        Assert.Equal(2652.52D, F.ud_PowerDensity.Value)
+        F.ud_PowerDensity.Value = 10
+        Assert.Equal(61.4D, F.ud_EField.Value)
     End Sub
 
     <Fact>
