@@ -111,8 +111,8 @@ Public Class Clc_MixerSpurs
         DwgUpdate()
         Select Case If(Stage = 1, LO_conv1_controls, LO_conv2_controls)
             Case "conversion2" : If Stage = 1 Then Conversion2.Txt_ActualLO.Text = Txt_ActualLO.Text
-            Case "conversion3" : Conversion3.Txt_ActualLO.Text = Txt_ActualLO.Text
-            Case "conversion4" : Conversion4.Txt_ActualLO.Text = Txt_ActualLO.Text
+            Case "conversion3" : Conversion3.Txt_ActualLO.Text = Txt_ActualLO.Text : Conversion3.DwgUpdate()
+            Case "conversion4" : Conversion4.Txt_ActualLO.Text = Txt_ActualLO.Text : Conversion4.DwgUpdate()
         End Select
         If Stage = 1 AndAlso Conversion4.Check_CoupleToLO1.Checked Then Conversion4.Txt_ActualLO.Text = Txt_ActualLO.Text
     End Sub
@@ -185,11 +185,7 @@ Public Class Clc_MixerSpurs
         Combo_LOisolation.Text = LO_Iso
         Lbl_Mousedb.Text = ""
         Lbl_MouseFreq.Text = ""
-        AddHandler Sweep.Chk_SwpRF.CheckedChanged, AddressOf Chk_SwpRF_CheckedChanged
-        AddHandler Sweep.Chk_SwpLO.CheckedChanged, AddressOf Chk_SwpLO_CheckedChanged
-        AddHandler Sweep.Btn_FillMatrix.Click, AddressOf Sweep_Buttons_Click
-        AddHandler Sweep.Btn_ShwMatrix.Click, AddressOf Sweep_Buttons_Click
-        AddHandler Sweep.Btn_SingleSweep.Click, AddressOf Sweep_Buttons_Click
+        If Sweep.Visible Then SweepHandlers() 'else the Sweep window calls it when it opens
         If Stage = 2 Then 'the RF of a later stage is the product handed on by the stage before
             Name = "Conversion2"
             Text = "Conversion2"
@@ -207,6 +203,9 @@ Public Class Clc_MixerSpurs
             End If
         End If
         WebReply = TT.DataToRodem("[OF]", MyRandomNumber.ToString, Me.Name, WebReplyMsg, InternetIsOn)
+    End Sub
+    Friend Sub SweepHandlers() 'joins this stage to the Sweep window (see Sweep.Join)
+        Sweep.Join(AddressOf Chk_SwpRF_CheckedChanged, AddressOf Chk_SwpLO_CheckedChanged, AddressOf Sweep_Buttons_Click, Scrl_LO.Enabled)
     End Sub
     Private Sub FillMatrix() 'Calculate the mixing products
         Dim kRF As Double = 0.0

@@ -29,7 +29,7 @@ Public Class Conversion3
     ''' Order matters: the axes are drawn first, then the products are computed, then they are
     ''' plotted over them.
     ''' </summary>
-    Private Sub DwgUpdate() 'update screen with the values in the matrix
+    Friend Sub DwgUpdate() 'update screen with the values in the matrix
         ReDrawGraph()
         FillMatrix()
         PlotMatrix()
@@ -158,17 +158,16 @@ Public Class Conversion3
         Ymin = GH.GetYmin(PB, GrphMarginV)
         Lbl_Mousedb.Text = ""
         Lbl_MouseFreq.Text = ""
-        AddHandler Sweep.Chk_SwpRF.CheckedChanged, AddressOf Chk_SwpRF_CheckedChanged
-        AddHandler Sweep.Chk_SwpLO.CheckedChanged, AddressOf Chk_SwpLO_CheckedChanged
-        AddHandler Sweep.Btn_FillMatrix.Click, AddressOf Sweep_Buttons_Click
-        AddHandler Sweep.Btn_ShwMatrix.Click, AddressOf Sweep_Buttons_Click
-        AddHandler Sweep.Btn_SingleSweep.Click, AddressOf Sweep_Buttons_Click
+        If Sweep.Visible Then SweepHandlers() 'else the Sweep window calls it when it opens
         ' When another conversion stage drives this LO, the manual LO range controls are hidden.
         If LO_conv1_controls = "conversion3" Or LO_conv2_controls = "conversion3" Then
             Txt_LOlow.Visible = False
             Txt_LOHi.Visible = False
             Scrl_LO.Visible = False
         End If
+    End Sub
+    Friend Sub SweepHandlers() 'joins this stage to the Sweep window (see Sweep.Join)
+        Sweep.Join(AddressOf Chk_SwpRF_CheckedChanged, AddressOf Chk_SwpLO_CheckedChanged, AddressOf Sweep_Buttons_Click, Scrl_LO.Enabled)
     End Sub
     ''' <summary>
     ''' The Sweep form's buttons act on every stage that is open: fill or plot the matrix, or step

@@ -27,7 +27,7 @@ Public Class Conversion4
     ''' FillMatrix must run before PlotMatrix. PlotMatrix indexes the arrays up to the current
     ''' harmonic orders, and arrays sized for a lower order would throw out of range.
     ''' </summary>
-    Private Sub DwgUpdate()
+    Friend Sub DwgUpdate()
         ReDrawGraph()
         FillMatrix()
         PlotMatrix()
@@ -160,11 +160,7 @@ Public Class Conversion4
         Ymin = GH.GetYmin(PB, GrphMarginV)
         Lbl_Mousedb.Text = ""
         Lbl_MouseFreq.Text = ""
-        AddHandler Sweep.Chk_SwpRF.CheckedChanged, AddressOf Chk_SwpRF_CheckedChanged
-        AddHandler Sweep.Chk_SwpLO.CheckedChanged, AddressOf Chk_SwpLO_CheckedChanged
-        AddHandler Sweep.Btn_FillMatrix.Click, AddressOf Sweep_Buttons_Click
-        AddHandler Sweep.Btn_ShwMatrix.Click, AddressOf Sweep_Buttons_Click
-        AddHandler Sweep.Btn_SingleSweep.Click, AddressOf Sweep_Buttons_Click
+        If Sweep.Visible Then SweepHandlers() 'else the Sweep window calls it when it opens
         ' Option Compare Text makes these matches case-insensitive. While another conversion
         ' controls this LO, the local LO range inputs are hidden.
         If LO_conv1_controls = "conversion4" Or LO_conv2_controls = "conversion4" Then
@@ -172,6 +168,9 @@ Public Class Conversion4
             Txt_LOHi.Visible = False
             Scrl_LO.Visible = False
         End If
+    End Sub
+    Friend Sub SweepHandlers() 'joins this stage to the Sweep window (see Sweep.Join)
+        Sweep.Join(AddressOf Chk_SwpRF_CheckedChanged, AddressOf Chk_SwpLO_CheckedChanged, AddressOf Sweep_Buttons_Click, Scrl_LO.Enabled)
     End Sub
     ''' <summary>
     ''' The Sweep form's buttons act on every stage that is open: fill or plot the matrix, or step

@@ -94,6 +94,24 @@ Public Class MixerSpursTests
         C2.ValidateChildren()
         Application.DoEvents()
         Assert.Equal("100", C3.Txt_ActualRF.Text)
+        ' With the first LO coupled to Conversion3, LO 2000 + 100·20/100 = 2020 there, mixed with its 100 MHz: 2120.
+        OpenBy(Of LOcoupling)(F.LOcouplingToolStripMenuItem).Combo_LOconv1Controls.Text = "conversion3"
+        ScrollTo(F.Scrl_LO, 20)
+        Assert.Equal("2020", C3.Txt_ActualLO.Text)
+        Assert.Equal(2120.0, MixedAddMatrix3(1, 1))
+    End Sub
+
+    <Fact>
+    Public Sub ASweepWindowOpenedAgainStepsTheLOOfEveryOpenStage()
+        Dim F = OpenedMixer()
+        Dim C3 = OpenBy(Of Conversion3)(F.Conversion3ToolStripMenuItem)
+        Dim C4 = OpenBy(Of Conversion4)(F.Conversion4ToolStripMenuItem)
+        EnterPlan(F, "900", "1000", "2000", "2100")
+        C3.Txt_LOlow.Text = "1000" : C3.Txt_LOHi.Text = "1010" : C3.ValidateChildren()
+        C4.Txt_LOlow.Text = "500" : C4.Txt_LOHi.Text = "600" : C4.ValidateChildren()
+        OpenBy(Of Sweep)(F.SweepToolStripMenuItem).Close()
+        OpenBy(Of Sweep)(F.SweepToolStripMenuItem).Btn_SingleSweep.PerformClick()
+        Assert.Equal({"2100", "1010", "600"}, {F.Txt_ActualLO.Text, C3.Txt_ActualLO.Text, C4.Txt_ActualLO.Text})
     End Sub
 
     <Fact>
@@ -105,6 +123,7 @@ Public Class MixerSpursTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        LO_conv1_controls = "none"
         CloseAll()
     End Sub
 End Class
