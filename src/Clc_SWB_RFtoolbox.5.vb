@@ -23,15 +23,20 @@ Partial Public Class Clc_SWB_RFtoolbox
         End If
 
         ReadINI()
-        MyRandomNumber = CInt(ProgSet.RandomUserNumber)
-        MyID = ProgSet.RandomUserNumber.ToString
-        StartUpPrint("User ID " & MyID)
-        If ProgSet.UserIsKnown Then Exit Sub
+        Try
+            MyRandomNumber = CInt(ProgSet.RandomUserNumber)
+            MyID = ProgSet.RandomUserNumber.ToString
+            StartUpPrint("User ID " & MyID)
+            If ProgSet.UserIsKnown Then Exit Sub
 
-        CodeStr = "|SC|" & Trim(ProgSet.YourFirstName) & "|" & Trim(ProgSet.YourLastName) & "|" & Trim(ProgSet.YourEmail) & "|" & MyID & "|"
-        Answer = InputBox("Please enter the start code you received for your request" & vbCrLf & vbCrLf & CodeStr, "Start-up code " & MyID, "")
-        StartCode = CInt(Val(Answer))
-        StartCodefrmID = CInt(Mid(MyID, 1, 5) ^ 2 + CInt(Mid(MyID, 3, 2)) - CInt(Mid(MyID, 5, 2)) + CInt(Mid(MyID, 7, 2)) - CInt(Mid(MyID, 9, 2)) + CInt(Mid(Replace(ThisVersion, ".", ""), 1, 4)))
+            CodeStr = "|SC|" & Trim(ProgSet.YourFirstName) & "|" & Trim(ProgSet.YourLastName) & "|" & Trim(ProgSet.YourEmail) & "|" & MyID & "|"
+            Answer = InputBox("Please enter the start code you received for your request" & vbCrLf & vbCrLf & CodeStr, "Start-up code " & MyID, "")
+            StartCode = CInt(Val(Answer))
+            StartCodefrmID = CInt(Mid(MyID, 1, 5) ^ 2 + CInt(Mid(MyID, 3, 2)) - CInt(Mid(MyID, 5, 2)) + CInt(Mid(MyID, 7, 2)) - CInt(Mid(MyID, 9, 2)) + CInt(Mid(Replace(ThisVersion, ".", ""), 1, 4)))
+        Catch
+            ' A user ID or code that cannot be read or worked out counts as a code that does not match.
+            StartCodefrmID = Not StartCode
+        End Try
         If StartCode <> StartCodefrmID Then
             DR = MessageBox.Show("The start code is not valid for user ID " & MyID & "." & vbCrLf & vbCrLf & "WinRFCalc closes.", "Start-up code", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End

@@ -11,13 +11,14 @@ Namespace My
             Me.IsSingleInstance = False
             Me.EnableVisualStyles = True
             Me.SaveMySettingsOnExit = True
-            ' Starter shows the main window and closes itself; the program lives on until the last form closes.
-            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterAllFormsClose
+            ' Starter shows the main window and closes itself, passing the main form on to it (OnCreateMainForm): the program ends when the main window closes.
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.WinRFCalc.Starter
+            AddHandler Me.MainForm.FormClosing, Sub() Me.MainForm = If(Global.System.Windows.Forms.Application.OpenForms.OfType(Of Global.WinRFCalc.Clc_SWB_RFtoolbox)().FirstOrDefault(), Me.MainForm)
         End Sub
     End Class
 
