@@ -80,6 +80,70 @@ Public Class MainWindowTests
         Assert.False(ProgSet.UserIsKnown)
     End Sub
 
+    ' A start code that cannot be worked out (an 11-digit one, or one for the "0" of an empty
+    ' settings file) must end the program as a wrong code does, before the main window is of use.
+    ' Its End would end this test run too, so each case runs this test again in a run of its own,
+    ' with the case in WINRFCALC_CASE (also what it types as the start code); that run ends after
+    ' the start-code message or fails.
+    <Fact>
+    Public Sub AStartCodeThatCannotBeWorkedOutEndsTheProgramAsAWrongCode()
+        Dim StartCase = Environment.GetEnvironmentVariable("WINRFCALC_CASE")
+        If StartCase Is Nothing Then
+            For Each StartCase In {"12345678901", "empty settings file"}
+                Dim Run As New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" -noshadow -method {2}.{3}", Environment.GetCommandLineArgs()(0), GetType(MainWindowTests).Assembly.Location, GetType(MainWindowTests).FullName, NameOf(AStartCodeThatCannotBeWorkedOutEndsTheProgramAsAWrongCode))) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+                Run.EnvironmentVariables("WINRFCALC_CASE") = StartCase
+                Using P = Process.Start(Run)
+                    If Not P.WaitForExit(60000) Then P.Kill()
+                    Dim Output = P.StandardOutput.ReadToEnd()
+                    Assert.True(P.ExitCode = 0 And Output.Contains("Message: Start-up code"), StartCase & ": " & Output)
+                End Using
+            Next
+            Exit Sub
+        End If
+        IO.Directory.CreateDirectory(MyRootDirectory & "\WinRFCalc\Settings")
+        If StartCase = "empty settings file" Then
+            IO.File.WriteAllBytes(RFTfileName, {})
+        Else
+            ProgSet.RandomUserNumber = 1234567890
+            Dim N As Integer = FreeFile()
+            FileOpen(N, RFTfileName, OpenMode.Random, , , RecLenProgSet)
+            FilePut(N, ProgSet, 1)
+            FileClose(N)
+        End If
+        Dim T As New Timer With {.Interval = 100}
+        AddHandler T.Tick, Sub()
+                               For Each F In Application.OpenForms.Cast(Of Form).ToList()
+                                   If F.GetType() Is GetType(Form) Then F.Controls.OfType(Of TextBox)().Single().Text = StartCase : F.AcceptButton.PerformClick()
+                                   If F.GetType().Name = "MessageBoxForm" Then Console.WriteLine("Message: " & F.Text) : F.Close()
+                               Next
+                           End Sub
+        T.Start()
+        Opened(New Clc_SWB_RFtoolbox)
+        Assert.Fail("The start-up went on past the start code")
+    End Sub
+
+    ' Welcome's OK without a trial closes the main window: the program, started by its own Main,
+    ' must end with it, with no window of the start left open.
+    <Fact>
+    Public Sub WelcomesOKWithoutATrialEndsTheProgram()
+        If IO.File.Exists(RFTfileName) Then IO.File.Delete(RFTfileName)
+        Dim Until = Now.AddSeconds(40)
+        Dim T As New Timer With {.Interval = 200}
+        AddHandler T.Tick, Sub()
+                               If Now > Until Then Application.OpenForms.Cast(Of Form).ToList().ForEach(Sub(F) F.Dispose()) ' it ran on: end it here
+                               Dim W = Application.OpenForms.OfType(Of Welcome)().SingleOrDefault()
+                               If W Is Nothing Or Application.OpenForms.OfType(Of Starter)().Any() Then Exit Sub
+                               W.cbo_HowFound.SelectedIndex = 0
+                               LeaveWelcome()
+                               W.btn_OK.PerformClick()
+                           End Sub
+        T.Start()
+        Dim Captions = MessageCaptions(Sub() GetType(Starter).Assembly.EntryPoint.Invoke(Nothing, {New String() {}}))
+        T.Stop()
+        Assert.Equal({"New installation."}, Captions)
+        Assert.True(Now < Until, "The program ran on after its main window had closed")
+    End Sub
+
     <Fact>
     Public Sub WithNoLicencePageServedTheLicenceCheckRefusesWithCode400()
         Dim F = MainWindow()

@@ -40,9 +40,10 @@ Public Module TestTools
         Next
     End Sub
 
-    ''' <summary>Closes every open form, so that the next test starts from none.</summary>
+    ''' <summary>Closes every open form, so that the next test starts from none (Mono does not close a disabled one).</summary>
     Public Sub CloseAll()
         For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
+            F.Enabled = True
             F.Close()
         Next
         Application.DoEvents()
