@@ -113,12 +113,11 @@ Public Class MainWindowTests
         Dim T As New Timer With {.Interval = 100}
         AddHandler T.Tick, Sub()
                                For Each F In Application.OpenForms.Cast(Of Form).ToList()
-                                   If F.GetType() Is GetType(Form) Then F.Controls.OfType(Of TextBox)().Single().Text = StartCase : F.AcceptButton.PerformClick()
                                    If F.GetType().Name = "MessageBoxForm" Then Console.WriteLine("Message: " & F.Text) : F.Close()
                                Next
                            End Sub
         T.Start()
-        Opened(New Clc_SWB_RFtoolbox)
+        Answering({StartCase}, Sub() Opened(New Clc_SWB_RFtoolbox))
         Assert.Fail("The start-up went on past the start code")
     End Sub
 
