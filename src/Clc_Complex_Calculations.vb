@@ -51,9 +51,9 @@ Public Class Clc_Complex_Calculations
         txt_AngleR.Text = Format(Math.Atan2(Ri, Rr) * 180 / Math.PI, "0.00" & Chr(248))
         '----------------------------------------------------------------------------------------------
         '  Convert entries to Exponential (e^j-angle) form and display
-        txt_AngleAexp.Text = "i" & Format(((AtanDeg((Ai / Ar))) / 360) * (2 * Math.PI), "0.00")
-        txt_AngleBexp.Text = "i" & Format(((AtanDeg((Bi / Br))) / 360) * (2 * Math.PI), "0.00")
-        txt_AngleRexp.Text = "i" & Format(((AtanDeg((Ri / Rr))) / 360) * (2 * Math.PI), "0.00")
+        txt_AngleAexp.Text = "i" & Format(Math.Atan2(Ai, Ar), "0.00")
+        txt_AngleBexp.Text = "i" & Format(Math.Atan2(Bi, Br), "0.00")
+        txt_AngleRexp.Text = "i" & Format(Math.Atan2(Ri, Rr), "0.00")
         '----------------------------------------------------------------------------------------------
         txt_PolarRealA.Text = Format(Math.Sqrt(Ar ^ 2 + Ai ^ 2), "0.00")
         txt_PolarRealB.Text = Format(Math.Sqrt(Br ^ 2 + Bi ^ 2), "0.00")
@@ -93,9 +93,9 @@ Public Class Clc_Complex_Calculations
         txt_AngleR.Text = Format(Math.Atan2(Ri, Rr) * 180 / Math.PI, "0.00" & Chr(248))
         '----------------------------------------------------------------------------------------------
         '  Convert entries to Exponential (e^j-angle) form and display
-        txt_AngleAexp.Text = "i" & Format(((AtanDeg((Ai / Ar))) / 360) * (2 * Math.PI), "0.00")
-        txt_AngleBexp.Text = "i" & Format(((AtanDeg((Bi / Br))) / 360) * (2 * Math.PI), "0.00")
-        txt_AngleRexp.Text = "i" & Format(((AtanDeg((Ri / Rr))) / 360) * (2 * Math.PI), "0.00")
+        txt_AngleAexp.Text = "i" & Format(Math.Atan2(Ai, Ar), "0.00")
+        txt_AngleBexp.Text = "i" & Format(Math.Atan2(Bi, Br), "0.00")
+        txt_AngleRexp.Text = "i" & Format(Math.Atan2(Ri, Rr), "0.00")
         '----------------------------------------------------------------------------------------------
         txt_CosA.Text = "cos " & Format(AtanDeg((Ai / Ar)), "0.00" & Chr(248))
         txt_CosB.Text = "cos " & Format(AtanDeg((Bi / Br)), "0.00" & Chr(248))
@@ -106,9 +106,9 @@ Public Class Clc_Complex_Calculations
         txt_SinR.Text = "i*sin " & Format(AtanDeg((Ri / Rr)), "0.00" & Chr(248))
         '----------------------------------------------------------------------------------------------
         '  Convert entries to Exponential (e^j-angle) form and display
-        txt_AngleAexp.Text = "i" & Format(((AtanDeg((Ai / Ar))) / 360) * (2 * Math.PI), "0.00")
-        txt_AngleBexp.Text = "i" & Format(((AtanDeg((Bi / Br))) / 360) * (2 * Math.PI), "0.00")
-        txt_AngleRexp.Text = "i" & Format(((AtanDeg((Ri / Rr))) / 360) * (2 * Math.PI), "0.00")
+        txt_AngleAexp.Text = "i" & Format(Math.Atan2(Ai, Ar), "0.00")
+        txt_AngleBexp.Text = "i" & Format(Math.Atan2(Bi, Br), "0.00")
+        txt_AngleRexp.Text = "i" & Format(Math.Atan2(Ri, Rr), "0.00")
         '----------------------------------------------------------------
         txt_CosA.Text = "cos " & Format(txt_AngleA.Text & Chr(248), "")
         txt_CosB.Text = "cos " & Format(txt_AngleB.Text & Chr(248), "")
@@ -146,9 +146,9 @@ Public Class Clc_Complex_Calculations
         txt_AngleR.Text = Format(Math.Atan2(Ri, Rr) * 180 / Math.PI, "0.00" & Chr(248))
         '----------------------------------------------------------------------------------------------
         '  Convert entries to Exponential (e^j-angle) form and display
-        txt_AngleAexp.Text = "i" & Format(((AtanDeg((Ai / Ar))) / 360) * (2 * Math.PI), "0.00")
-        txt_AngleBexp.Text = "i" & Format(((AtanDeg((Bi / Br))) / 360) * (2 * Math.PI), "0.00")
-        txt_AngleRexp.Text = "i" & Format(((AtanDeg((Ri / Rr))) / 360) * (2 * Math.PI), "0.00")
+        txt_AngleAexp.Text = "i" & Format(Math.Atan2(Ai, Ar), "0.00")
+        txt_AngleBexp.Text = "i" & Format(Math.Atan2(Bi, Br), "0.00")
+        txt_AngleRexp.Text = "i" & Format(Math.Atan2(Ri, Rr), "0.00")
         '----------------------------------------------------------------
         txt_CosA.Text = "cos " & Format(txt_AngleA.Text & Chr(248), "")
         txt_CosB.Text = "cos " & Format(txt_AngleB.Text & Chr(248), "")
@@ -190,9 +190,9 @@ Public Class Clc_Complex_Calculations
         txt_AngleR.Text = Format(Math.Atan2(Ri, Rr) * 180 / Math.PI, "0.00" & Chr(248))
         '----------------------------------------------------------------------------------------------
         '  Convert entries to Exponential (e^j-angle) form and display
-        txt_AngleAexp.Text = "i" & Format(((AtanDeg((Ai / Ar))) / 360) * (2 * Math.PI), "0.00")
-        txt_AngleBexp.Text = "i" & Format(((AtanDeg((Bi / Br))) / 360) * (2 * Math.PI), "0.00")
-        txt_AngleRexp.Text = "i" & Format(((AtanDeg((Ri / Rr))) / 360) * (2 * Math.PI), "0.00")
+        txt_AngleAexp.Text = "i" & Format(Math.Atan2(Ai, Ar), "0.00")
+        txt_AngleBexp.Text = "i" & Format(Math.Atan2(Bi, Br), "0.00")
+        txt_AngleRexp.Text = "i" & Format(Math.Atan2(Ri, Rr), "0.00")
         '----------------------------------------------------------------
         txt_CosA.Text = "cos " & Format(txt_AngleA.Text & Chr(248), "")
         txt_CosB.Text = "cos " & Format(txt_AngleB.Text & Chr(248), "")

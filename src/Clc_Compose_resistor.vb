@@ -50,7 +50,7 @@ Public Class Clc_Compose_Resistor
         TextBox1.Text = If(Sum > 0, Format(1 / Sum, "0.000"), "")
     End Sub
 
-    Private Sub Inputs_ValueChanged(sender As Object, e As EventArgs) Handles cbo_E12_A.SelectedIndexChanged, ComboBox15.SelectedIndexChanged, ComboBox14.SelectedIndexChanged, ComboBox13.SelectedIndexChanged, NumericUpDown23.ValueChanged, NumericUpDown22.ValueChanged, NumericUpDown21.ValueChanged, NumericUpDown20.ValueChanged
+    Private Sub Inputs_ValueChanged(sender As Object, e As EventArgs) Handles cbo_E12_A.TextChanged, ComboBox15.TextChanged, ComboBox14.TextChanged, ComboBox13.TextChanged, NumericUpDown23.ValueChanged, NumericUpDown22.ValueChanged, NumericUpDown21.ValueChanged, NumericUpDown20.ValueChanged
         Calculate()
     End Sub
 

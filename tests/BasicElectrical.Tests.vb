@@ -50,6 +50,9 @@ Public Class BasicElectricalTests
         F.ComboBox23.SelectedItem = "E48"
         F.ComboBox15.SelectedItem = "10.5"
         Assert.Equal("8.678", F.TextBox1.Text)
+        ' A typed value counts as a chosen one: 50 ohm in place of 10.5 gives 1 / (2/100 + 1/50) = 25 ohm.
+        F.ComboBox15.Text = "50"
+        Assert.Equal("25.000", F.TextBox1.Text)
     End Sub
 
     <Fact>

@@ -21,6 +21,10 @@ Public Class SingleCalculatorsTests
         F.txt_ImagA.Text = "-4" : F.txt_RealB.Text = "0" : F.txt_ImagB.Text = "-5"
         F.btn_Add.PerformClick()
         Assert.Equal({"-53.13", "-90.00", "-71.57"}, {F.txt_AngleA.Text.Substring(0, 6), F.txt_AngleB.Text.Substring(0, 6), F.txt_AngleR.Text.Substring(0, 6)})
+        ' The exponential form gives the same angle in radians: -3 + 4j at i2.21, the sum -3 - 1j at i-2.82.
+        F.txt_RealA.Text = "-3" : F.txt_ImagA.Text = "4"
+        F.btn_Add.PerformClick()
+        Assert.Equal({"i2.21", "i-2.82"}, {F.txt_AngleAexp.Text, F.txt_AngleRexp.Text})
     End Sub
 
     <Fact>
