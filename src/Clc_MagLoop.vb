@@ -159,9 +159,6 @@ Public Class Clc_MagLoop
         If Loaded = False Then Exit Sub
 
         If FreqMode = "FMAX" Then FreqMHz = ud_HighFreq.Value
-        ' In tuning mode the frequency comes from the resonance box, read before this pass
-        ' rewrites it.
-        If FreqMode = "CTUNE" Then FreqMHz = CDbl(txt_Resonance.Text)
 
         Ptx = ud_Ptx.Value
         WaveLength = 300 / ud_HighFreq.Value
@@ -173,6 +170,8 @@ Public Class Clc_MagLoop
         ' previous call.
         Fres = 1 / (2 * Math.PI * Math.Sqrt(HS_Cap.Value * 0.000000000001 * L)) / 1000000
         txt_Resonance.Text = Format(Fres, "0.00")
+        ' In tuning mode the frequency is the capacitor's resonance, as this pass writes it.
+        If FreqMode = "CTUNE" Then FreqMHz = CDbl(txt_Resonance.Text)
         Debug.Print("Freq " & FreqMHz)
 
         ' mm divided by 10 gives cm, and by 2.54 gives inches, e.g. 25.4 mm to 1.00 in.
@@ -471,7 +470,7 @@ Public Class Clc_MagLoop
                 UpdateVariables()
                 Me.Refresh()
                 ReportGen.RTB.SelectionFont = New Font("Calibri", 7, FontStyle.Regular)
-                ReportGen.RTB.AppendText(Format(mCap, "0.0") & " pF" & vbTab & Format(Fres, "0.0") & " M" & vbTab & Format(BW, "0.0") & " k" & vbTab & Format(Il, "0.0") & " A" & vbTab & Format(Q, "0.0") & vbTab & Format(Vc / 1000, "0.0") & " kV" & vbTab & Format(Nu, "0.0") & " %" & vbTab & Format(10 * Math.Log10(Nu), "0.0") & "dB" & vbCrLf)
+                ReportGen.RTB.AppendText(Format(mCap, "0.0") & " pF" & vbTab & Format(Fres, "0.0") & " M" & vbTab & Format(BW, "0.0") & " k" & vbTab & Format(Il, "0.0") & " A" & vbTab & Format(Q, "0.0") & vbTab & Format(Vc / 1000, "0.0") & " kV" & vbTab & Format(Nu * 100, "0.0") & " %" & vbTab & Format(10 * Math.Log10(Nu), "0.0") & "dB" & vbCrLf)
                 ' 10 percent steps until 1.05 times Cmax, e.g. Cmin 20 and Cmax 100 give 18 rows.
                 mCap = mCap * 1.1
                 Me.Refresh()

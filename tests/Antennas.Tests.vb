@@ -87,12 +87,19 @@ Public Class AntennasTests
     Public Sub TheMagneticLoopReportHoldsItsSweep()
         CheckExist_ReportsDir() : CheckExist_PNGDir()   ' as the start leaves them
         Dim F = OpenBy(Of Clc_MagLoop)(SWB.btn_TXhloop)
-        ScrollTo(F.HS_Cap, 20) : F.btn_cMin.PerformClick()
-        ScrollTo(F.HS_Cap, 30) : F.btn_Cmax.PerformClick()
+        ScrollTo(F.HS_Cap, 40) : F.btn_cMin.PerformClick()
+        ScrollTo(F.HS_Cap, 150) : F.btn_Cmax.PerformClick()
         Opened(F).ReportToolStripMenuItem.PerformClick()
-        Dim Report As String = IO.File.ReadAllText(reportFileName)
-        Assert.Contains("Magnetic Loop Transmit antenna with a highest frequency of " & F.ud_HighFreq.Value & " MHz with a tuning capacitor ranging from 20 pF to 30 pF.", Report)
-        Assert.Contains("29.3 pF", Report)   ' 20 pF up in 10 % steps to below 1.05 * 30 pF
+        Dim RTB As New RichTextBox
+        RTB.LoadFile(reportFileName)
+        Dim Report As String = RTB.Text
+        Assert.Contains("Magnetic Loop Transmit antenna with a highest frequency of " & F.ud_HighFreq.Value & " MHz with a tuning capacitor ranging from 40 pF to 150 pF.", Report)
+        ' 40 pF up in 10 % steps to below 1.05 * 150 pF; each row holds its own values (the form
+        ' at 44 pF: 35.48 kHz, 7.518 A, Q 169.68) and the efficiency in percent.
+        Assert.Contains(Join({"40.0 pF", "6.3 M", "42.6 k", "6.9 A", "148.2", ""}, vbTab), Report)
+        Assert.Contains(Join({"44.0 pF", "6.0 M", "35.5 k", "7.5 A", "169.7", ""}, vbTab), Report)
+        Assert.Contains(vbTab & "94.2 %" & vbTab, Report)
+        Assert.Contains("151.9 pF", Report)
     End Sub
 
     <Fact>
