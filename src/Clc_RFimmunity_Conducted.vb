@@ -228,6 +228,7 @@ Public Class Clc_RFimmunity_Conducted
         Dim Zline As Integer = CDbl(cbo_Zline.Text)
 
         Con_ImmDataTable.clear()
+        DGV.DataSource = Nothing
         DGV.Refresh()
 
 

@@ -665,6 +665,7 @@ Public Class Clc_RFimmunity_Radiated
         ' Removes the rows but keeps the columns, so the table can be filled again without
         ' redefining it; the redraw on an empty table clears the curves.
         Rad_ImmDataTable.clear()
+        DGV.DataSource = Nothing
         DGV.Refresh()
         UpdateGraphPoints(Rad_ImmDataTable, PP1dB, PPFixedGen, PPFixedField, SG_FixGen, SG_FixFld)
 
@@ -766,6 +767,7 @@ Public Class Clc_RFimmunity_Radiated
 
         '***** Clear existing table data
         Rad_ImmDataTable.clear()
+        DGV.DataSource = Nothing
         Using openFD As New OpenFileDialog()
             openFD.InitialDirectory = MyRootDirectory & "\WinRFCalc\supportfiles\RFimmunity\Radiated"
             openFD.Filter = "Immunity files (*.rfi)|*.rfi|All files (*.*)|*.*"

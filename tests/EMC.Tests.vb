@@ -84,6 +84,23 @@ Public Class EMCTests
             Application.DoEvents()
             Assert.Equal({163.16, 205.4}, Values(C.DGV, "P1dB"))
             Assert.Equal(2, C.ZG_BCI_atP1dB.GraphPane.CurveList(0).Points.Count)
+            ' A second Set on the same forms shows every row of the new table.
+            Answering({"80", "400", "10", "10", "20", "50", "10", "10"}, Sub() C.btn_Set.PerformClick())
+            Application.DoEvents()
+            Assert.Equal({163.16, 205.4}, Values(C.DGV, "P1dB"))
+            ' After Reset, choosing 3 m enables Set again: a third of the field at 1 m.
+            R.btn_Reset.PerformClick()
+            R.cbo_Testdistance.SelectedIndex = 1
+            Answering({"80", "1000", "100", "1", "2", "50", "47", "2", "46", "2"}, Sub() R.btn_Set.PerformClick())
+            Application.DoEvents()
+            Assert.Equal({11.53, 9.16}, Values(R.DGV, "E @P1dB"))
+            ' The setup saved and opened again on the same form fills its grid and graph.
+            Dim Setup As String = IO.Path.GetTempFileName() & ".rfi"
+            ChoosingFile(Setup, Sub() Opened(R).SaveToolStripMenuItem.PerformClick())
+            ChoosingFile(Setup, Sub() Opened(R).OpenToolStripMenuItem.PerformClick())
+            Application.DoEvents()
+            Assert.Equal({11.53, 9.16}, Values(R.DGV, "E @P1dB"))
+            Assert.Equal(2, R.ZG_P1dBlevel.GraphPane.CurveList(0).Points.Count)
         Finally
             ProVersion = False
         End Try

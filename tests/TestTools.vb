@@ -49,18 +49,21 @@ Public Module TestTools
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Runs the action, closing each message box it shows; returns their captions.</summary>
-    Public Function MessageCaptions(Action As Action) As List(Of String)
-        Dim Captions As New List(Of String)
+    ''' <summary>Runs the action, handing each open form to Answer every 100 ms, as a user at the screen answers the boxes it shows.</summary>
+    Private Sub WhileAnswering(Answer As Action(Of Form), Action As Action)
         Dim T As New Timer With {.Interval = 100}
-        AddHandler T.Tick, Sub()
-                               For Each F In Application.OpenForms.Cast(Of Form).ToList()
-                                   If F.GetType().Name = "MessageBoxForm" Then Captions.Add(F.Text) : F.Close()
-                               Next
-                           End Sub
+        AddHandler T.Tick, Sub() Application.OpenForms.Cast(Of Form).ToList().ForEach(Answer)
         T.Start()
         Action()
         T.Stop()
+    End Sub
+
+    ''' <summary>Runs the action, closing each message box it shows; returns their captions.</summary>
+    Public Function MessageCaptions(Action As Action) As List(Of String)
+        Dim Captions As New List(Of String)
+        WhileAnswering(Sub(F)
+                           If F.GetType().Name = "MessageBoxForm" Then Captions.Add(F.Text) : F.Close()
+                       End Sub, Action)
         Return Captions
     End Function
 
@@ -82,16 +85,19 @@ Public Module TestTools
     ''' <summary>Runs the action, answering each input box it shows (a dialog with a text box) with the next answer, OK.</summary>
     Public Sub Answering(Answers As String(), Action As Action)
         Dim Queue As New Queue(Of String)(Answers)
-        Dim T As New Timer With {.Interval = 100}
-        AddHandler T.Tick, Sub()
-                               For Each F In Application.OpenForms.Cast(Of Form).Where(Function(D) D.Modal).ToList()
-                                   Dim Box = F.Controls.OfType(Of TextBox).FirstOrDefault()
-                                   If Box IsNot Nothing AndAlso Queue.Count > 0 Then Box.Text = Queue.Dequeue() : F.DialogResult = DialogResult.OK
-                               Next
-                           End Sub
-        T.Start()
-        Action()
-        T.Stop()
+        WhileAnswering(Sub(F)
+                           Dim Box = F.Controls.OfType(Of TextBox).FirstOrDefault()
+                           If F.Modal AndAlso Box IsNot Nothing AndAlso Queue.Count > 0 Then Box.Text = Queue.Dequeue() : F.DialogResult = DialogResult.OK
+                       End Sub, Action)
+    End Sub
+
+    ''' <summary>Runs the action, answering the file dialog it shows as a user does: the path typed as the file name, then Open or Save.</summary>
+    Public Sub ChoosingFile(Path As String, Action As Action)
+        WhileAnswering(Sub(F)
+                           If Not F.Modal Then Return
+                           F.Controls.OfType(Of ComboBox).First(Function(C) C.DropDownStyle = ComboBoxStyle.DropDown).Text = Path
+                           CType(F.AcceptButton, Button).PerformClick()
+                       End Sub, Action)
     End Sub
 
     ''' <summary>Moves the scroll bar as a user drags it: the value, then its Scroll event.</summary>
