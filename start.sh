@@ -11,6 +11,8 @@ mkdir -p /WinRFCalc
 cp -r Supportfiles Reports /WinRFCalc/
 # Windows finds \WinRFCalc\supportfiles\... (lower case, as parts of the program write it) in the same folder.
 [ -e /WinRFCalc/supportfiles ] || ln -s Supportfiles /WinRFCalc/supportfiles
+# The folders that the file dialogs start in and that nothing else creates.
+mkdir -p /WinRFCalc/Supportfiles/RFimmunity/Radiated /WinRFCalc/Supportfiles/DSP/FIRcoef /WinRFCalc/Supportfiles/DSP/FIRdesigns
 grep -q " time.nist.gov" /etc/hosts || echo "127.0.0.1 time.nist.gov" >> /etc/hosts
 pgrep -f TimeServer.exe > /dev/null || (mono stubs/TimeServer/bin/Debug/net48/TimeServer.exe > /dev/null 2>&1 &)
 if [ "$1" != prepare ]; then

@@ -450,6 +450,7 @@ Public Class Clc_RFimmunity_Conducted
         Dim Zline As Integer = CDbl(cbo_Zline.Text)
 
         Con_ImmDataTable.clear()
+        DGV.DataSource = Nothing
         DGV.Refresh()
 
         BCIprobecalfile = MyRootDirectory & "\WinRFCalc\Supportfiles\Instrumentation\CalFiles\" & cbo_Probes.Text & ".txt"

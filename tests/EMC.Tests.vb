@@ -54,6 +54,21 @@ Public Class EMCTests
         F.radio_PreDefined.Checked = True
         Assert.False(F.btn_Set.Enabled)
         Assert.True(F.cbo_Probes.Enabled)
+        ' Two probes' calibration files: points, start and stop MHz, then MHz,injection loss dB.
+        Dim Dir As String = MyRootDirectory & "\WinRFCalc\Supportfiles\Instrumentation\CalFiles\"
+        IO.Directory.CreateDirectory(Dir)
+        IO.File.WriteAllLines(Dir & "F-120-6A.txt", {"5", "2", "400", "2,10", "100,11", "201,12", "300,13", "400,14"})
+        IO.File.WriteAllLines(Dir & "F-120-7B.txt", {"2", "2", "230", "2,20", "230,25"})
+        ' 10 m of cable at 1 and 10 dB/100m: the cable loss runs from 0.1 dB at 2 MHz to 1 dB at 400 MHz.
+        Answering({"10", "1", "10"}, Sub() F.cbo_Probes.SelectedIndex = 0)
+        Application.DoEvents()
+        Assert.Equal({69.2, 91.6, 121.6, 161.0, 213.8}, Values(F.DGV, "P1dB"))
+        ' The next probe's table replaces the first in the grid, every row of it.
+        Answering({"20", "2", "8"}, Sub() F.cbo_Probes.SelectedIndex = 1)
+        Application.DoEvents()
+        Assert.Equal({691.7, 2343.9}, Values(F.DGV, "P1dB"))
+        IO.File.Delete(Dir & "F-120-6A.txt")
+        IO.File.Delete(Dir & "F-120-7B.txt")
         Opened(F).ShowDiagramToolStripMenuItem.PerformClick()
         Assert.True(Application.OpenForms.OfType(Of Clc_CIimmDiagram).Single.Visible)
     End Sub
