@@ -75,7 +75,7 @@ Public NotInheritable Class AboutBox
 
     Private Sub pb_AutoClose_Click(sender As Object, e As EventArgs) Handles pb_AutoClose.Click
         Select Case Me.Timer2.Enabled
-            Case 1
+            Case True
                 Me.Timer2.Enabled = False
                 Me.Timer1.Enabled = False
                 Exit Sub
