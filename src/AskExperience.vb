@@ -201,23 +201,23 @@ Public Class AskExperience
     End Sub
 
     ''' <summary>
-    ''' Handles Click, not TextChanged. It clears the box on every click, including text the user
-    ''' typed.
+    ''' Handles Click, not TextChanged. It clears the box on a click only while the user has not
+    ''' typed in it.
     ''' </summary>
     Private Sub txt_Website_TextChanged(sender As Object, e As EventArgs) Handles txt_Website.Click
-        txt_Website.Text = ""
+        If Not txt_Website.Modified Then txt_Website.Text = ""
     End Sub
 
     Private Sub txt_Install_TextChanged(sender As Object, e As EventArgs) Handles txt_Install.Click
-        txt_Install.Text = ""
+        If Not txt_Install.Modified Then txt_Install.Text = ""
     End Sub
 
     Private Sub text_CalcQual_TextChanged(sender As Object, e As EventArgs) Handles txt_CalcQual.Click
-        txt_CalcQual.Text = ""
+        If Not txt_CalcQual.Modified Then txt_CalcQual.Text = ""
     End Sub
 
     Private Sub txt_PricePerf_TextChanged(sender As Object, e As EventArgs) Handles txt_PricePerf.Click
-        txt_PricePerf.Text = ""
+        If Not txt_PricePerf.Modified Then txt_PricePerf.Text = ""
     End Sub
 
     ''' <summary>
