@@ -74,13 +74,13 @@ Public Class Bin_Calc
     End Function
 
     Private Function DecimalToOctal(n As Integer) As String
-        Dim Octal As String = ""
+        Dim Octal As String = If(n < 0, "-", "")
         ' An Integer has at most 11 octal digits, so 100 slots are never filled.
         Dim Rem_ainder As Double() = New Double(99) {}
         Dim i As Integer = 0
 
         While n <> 0
-            Rem_ainder(i) = n Mod 8
+            Rem_ainder(i) = Math.Abs(n Mod 8)
 
             n = n \ 8
             i = i + 1
