@@ -352,7 +352,7 @@ Partial Class Clc_VolPowCur
         Me.ud_Freq.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.ud_Freq.Location = New System.Drawing.Point(39, 214)
         Me.ud_Freq.Maximum = New Decimal(New Integer() {360, 0, 0, 0})
-        Me.ud_Freq.Minimum = New Decimal(New Integer() {360, 0, 0, -2147483648})
+        Me.ud_Freq.Minimum = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.ud_Freq.Name = "ud_Freq"
         Me.ud_Freq.Size = New System.Drawing.Size(45, 20)
         Me.ud_Freq.TabIndex = 55
