@@ -49,6 +49,7 @@ Public Class Clc_VolPowCur
         WebURI = New System.Uri(newURL)
 
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Function Radians(ByVal Angle As Double) As Double
@@ -103,17 +104,21 @@ Public Class Clc_VolPowCur
         txt_ImagPower.Text = Format(Pimag, "0.00")
 
         ' Built from the displayed, rounded P and Q rather than from the raw doubles.
-        Papp = Sqrt(Val(txt_RealPower.Text) ^ 2 + _
-                    Val(txt_ImagPower.Text) ^ 2)
+        Papp = Sqrt(CDbl(txt_RealPower.Text) ^ 2 + _
+                    CDbl(txt_ImagPower.Text) ^ 2)
         txt_AppearantPower.Text = Format(Papp, "0.00")
 
         txt_XL.Text = Format(Xl, "0.00")
-        txt_Xc.Text = Format(Xc, "0.00")
+        If chk_Compensate.Checked = True Then
+            txt_Xc.Text = Format(Xc, "0.00")
+        Else
+            txt_Xc.Text = "n.a."
+        End If
 
         ' Angle in degrees from Q/P. With 240 V, 40 ohm and 4.71 ohm this is atan(12223/1440) ≈
         ' 83.28°, giving a cosine of 0.12.
         txt_Phi.Text = Format(Atan(Pimag / Preal) / PI * 180, "0.00")
-        txt_CosPhi.Text = Format(Cos(Val(txt_Phi.Text) * PI / 180), "0.00")
+        txt_CosPhi.Text = Format(Cos(CDbl(txt_Phi.Text) * PI / 180), "0.00")
 
         ' Runs last so the capacitor current replaces the value written inside the compensated
         ' branch.
@@ -164,6 +169,7 @@ Public Class Clc_VolPowCur
         WebURI = New System.Uri(newURL)
 
         WebSite.Show()
+        Me.Cursor = Cursors.Default
         'end Yes
     End Sub
 
