@@ -88,7 +88,7 @@ Public Class Clc_AttenuationMatching
         T0 = R1 * (R2 + Zout + R2 * R3 + R3 * Zout) / (R3 * Zout + (R2 + R1) * (Zout * R3))
         ' The comparison uses the minimum already rounded to two decimals, read back from the text
         ' box.
-        If Convert.ToDouble(ud_Att.Value) < Val(txt_AttMin.Text) Then
+        If Convert.ToDouble(ud_Att.Value) < Convert.ToDouble(txt_AttMin.Text) Then
             lbl_Warning.Visible = True
         Else
             lbl_Warning.Visible = False
@@ -123,7 +123,7 @@ Public Class Clc_AttenuationMatching
         txt_PwrR2.Text = Format((Vout_rms - Vin_rms) ^ 2 / R2, "0.000")
         txt_PwrR3.Text = Format((Vout_rms ^ 2 / R3), "0.000")
         ' The total is summed from the three-decimal figures shown, not from the unrounded values.
-        txt_TotAttDissipation.Text = Format(Val(txt_PwrR1.Text) + Val(txt_PwrR2.Text) + Val(txt_PwrR3.Text), "0.000")
+        txt_TotAttDissipation.Text = Format(Convert.ToDouble(txt_PwrR1.Text) + Convert.ToDouble(txt_PwrR2.Text) + Convert.ToDouble(txt_PwrR3.Text), "0.000")
     End Sub
     Private Sub FeedbackToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FeedbackToolStripMenuItem.Click
         Me.Cursor = Cursors.AppStarting
