@@ -84,9 +84,9 @@ Public Class Clc_AttenuationVSWR
         ' attenuation. With 6 dB and RL 6.02 this gives 18.02 dB.
         RLimpr = 2 * Att + RL
         txt_ImprRL.Text = Format(RLimpr, "0.00")
-        ' Converts back from return loss to VSWR: 10^(18.02/20) = 7.96, and (7.96+1)/(7.96-1) =
+        ' Converts back from return loss to VSWR: 10^(-18.02/20) = 0.126, and (1+0.126)/(1-0.126) =
         ' 1.29.
-        ImprVSWR = (10 ^ (RLimpr / 20) + 1) / (10 ^ (RLimpr / 20) - 1)
+        ImprVSWR = (1 + 10 ^ (-RLimpr / 20)) / (1 - 10 ^ (-RLimpr / 20))
         txt_ImprovedVSWR.Text = Format(ImprVSWR, "0.00")
     End Sub
 
