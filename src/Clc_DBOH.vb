@@ -52,7 +52,7 @@ Public Class Clc_DBOH
             ' the Catch as an overflow.
             Dim a(99) As Double
             Dim i As Integer = 0
-            ' Zero skips the loop and returns an empty string. Example: 100 gives digits 4, 4, 1,
+            ' Zero skips the loop and returns "0". Example: 100 gives digits 4, 4, 1,
             ' read back as "144".
             While n <> 0
                 a(i) = n Mod 8
@@ -64,8 +64,9 @@ Public Class Clc_DBOH
             For j = i - 1 To 0 Step -1
                 Octal = Octal & a(j)
             Next
+            If i = 0 Then Octal = "0"
         Catch ex As Exception
-            txt_Octal.Text = "error"
+            Octal = "error"
             MsgBox("Overflow in Decimal to Octal conversion")
         End Try
         Return Octal
@@ -75,7 +76,7 @@ Public Class Clc_DBOH
         Try
             HexaDecimal = Hex(n)
         Catch ex As Exception
-            txt_Hexadecimal.Text = "error"
+            HexaDecimal = "error"
             MsgBox("Overflow in Decimal to Hexadecimal conversion")
         End Try
         Return HexaDecimal
