@@ -33,7 +33,7 @@ Public Class Clc_DataThroughput
 
         ' Setting the index raises cbo_BW_SelectedIndexChanged, which runs Calculate with the
         ' designer value of hs_BW; the defaults below then overwrite that result.
-        Me.cbo_BW.SelectedIndex = 0
+        Me.cbo_BW.SelectedIndex = If(Globals.ProVersion, 2, 0)
 
         'Set the Defaults and calculate.
         Me.hs_BW.Value = 10
@@ -78,6 +78,7 @@ Public Class Clc_DataThroughput
         Globals.WebURI = New Uri(aURL)
         'Show the feedback form.
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 
@@ -94,6 +95,7 @@ Public Class Clc_DataThroughput
         Globals.WebURI = New Uri(aURL)
         'Show the feedback form.
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub Calculate()
