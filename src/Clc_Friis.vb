@@ -35,7 +35,7 @@ Public Class Clc_Friis
         Txt_RXpower.Text = Format(10 * Math.Log10(PrxAbs), "0.00")
         ' Uses the rounded Prx text, so path loss has two-decimal precision. It includes both
         ' antenna gains, giving 10 - (-22.44) = 32.44 dB with the defaults.
-        txt_FSTL.Text = Format(CDbl(ud_RadarTXpower.Value) - Val(Txt_RXpower.Text), "0.00")
+        txt_FSTL.Text = Format(CDbl(ud_RadarTXpower.Value) - CDbl(Txt_RXpower.Text), "0.00")
     End Sub
 
     Private Sub Friis_Load(sender As Object, e As EventArgs) Handles MyBase.Load
