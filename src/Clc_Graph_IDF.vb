@@ -75,6 +75,7 @@ Public Class Clc_Graph_IDF
         Dim FeedbackUrl As String = "https://feedback.example/Contact/"
         WebURI = New Uri(FeedbackUrl)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub OnTopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OnTopToolStripMenuItem.Click
