@@ -142,10 +142,10 @@ Public Class Clc_IDF_Mechanical
         For i = 0 To ResonatorPositionData.Length - 1
             If ResonatorOrientation = "U" Then
                 ' With PPIH 60, position 1.5 and diameter 0.25, the rod starts 90 - Int(7.5) = 83
-                ' pixels right of the inner left wall and is 7 pixels wide.
+                ' pixels right of the inner left wall and is 15 pixels wide.
                 rectangle.X = InnerLBottom.X + Int(PPIH * ResonatorPositionData(i) - Int(PPIH * ResonatorDiam / 2))
                 rectangle.Y = InnerLBottom.Y - Int(PPIV * L_end_elem)
-                rectangle.Width = Int(PPIH * ResonatorDiam / 2)
+                rectangle.Width = Int(PPIH * ResonatorDiam)
                 rectangle.Height = Int(PPIV * L_end_elem) - 1
                 g.FillRectangle(ResonatorColor, rectangle)
                 ResonatorOrientation = "D"
@@ -161,7 +161,7 @@ Public Class Clc_IDF_Mechanical
             Else
                 rectangle.X = InnerLTop.X + Int(PPIH * ResonatorPositionData(i) - Int(PPIH * ResonatorDiam / 2))
                 rectangle.Y = InnerLTop.Y
-                rectangle.Width = Int(PPIH * ResonatorDiam / 2)
+                rectangle.Width = Int(PPIH * ResonatorDiam)
                 rectangle.Height = Int(PPIV * L_end_elem) - 1
                 g.FillRectangle(ResonatorColor, rectangle)
                 ResonatorOrientation = "U"
@@ -174,6 +174,10 @@ Public Class Clc_IDF_Mechanical
             End If
 
         Next
+
+        TmpFontDim.Dispose()
+        TmpBrushDim.Dispose()
+        g.Dispose()
 
     End Sub
 
