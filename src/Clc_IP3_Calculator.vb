@@ -51,6 +51,7 @@ Public Class Clc_IP3_Calculator
     End Sub
 
     Private Sub ud_Fundamental_ValueChanged(sender As Object, e As EventArgs) Handles ud_Fundamental.ValueChanged
+        If ud_IM3.Value > ud_Fundamental.Value Then ud_IM3.Value = ud_Fundamental.Value
         Calculate()
     End Sub
 
