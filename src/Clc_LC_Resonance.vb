@@ -155,6 +155,7 @@ Public Class Clc_LC_Resonance
         URL = "https://en.wikipedia.org/wiki/LC_circuit"
         WebURI = New Uri(URL)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
 End Class
