@@ -46,6 +46,7 @@ Public Class Clc_PCBL_Meander
         Dim WebString As String = "https://inductor-tools.example/Contact/"
         WebURI = New Uri(WebString)
         WebSite.Show()                                     ' use the modeless one, that's fine.
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -57,6 +58,7 @@ Public Class Clc_PCBL_Meander
         Dim WebString As String = "https://inductor-tools.example/"
         WebURI = New Uri(WebString)
         WebSite.Show()                                     ' use the modeless one, that's fine.
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
