@@ -71,6 +71,7 @@ Public Class Clc_PCBL_Spiral
         WebURI = New Uri(TMP)
 
         WebSite.Show()
+        Me.Cursor = System.Windows.Forms.Cursors.Default
 
     End Sub
     Private Sub WikipediaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -85,6 +86,7 @@ Public Class Clc_PCBL_Spiral
         WebURI = New Uri(TMP)
 
         WebSite.Show()
+        Me.Cursor = System.Windows.Forms.Cursors.Default
 
     End Sub
 
