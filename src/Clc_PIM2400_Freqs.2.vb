@@ -111,7 +111,7 @@ Partial Public Class Clc_PIM2400_Freqs
             Else
                 Clc_PIM2400.lst_TXFreq.Items.Add("0  " & Chr(9) & PS.TX0 & Chr(9) & EnaS)
             End If
-        Else
+        ElseIf PIM_Channels <> 1 Then
             P_SineTX0 = Nothing
         End If
         If chk_TX1.Checked = True And PIM_Channels >= 2 Then
@@ -121,7 +121,7 @@ Partial Public Class Clc_PIM2400_Freqs
             Else
                 Clc_PIM2400.lst_TXFreq.Items.Add("1  " & Chr(9) & PS.TX1 & Chr(9) & EnaS)
             End If
-        Else
+        ElseIf PIM_Channels <> 1 Then
             P_SineTX1 = Nothing
         End If
         ' Transmit channels use the same PIM_Channels steps as the receive channels.
