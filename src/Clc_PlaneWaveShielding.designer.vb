@@ -376,7 +376,7 @@ Partial Class Clc_PlaneWaveShielding
         'Label17
         '
         Me.Label17.AutoSize = True
-        Me.Label17.Location = New System.Drawing.Point(678, 204)
+        Me.Label17.Location = New System.Drawing.Point(616, 204)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(20, 13)
         Me.Label17.TabIndex = 78
