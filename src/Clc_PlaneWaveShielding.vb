@@ -86,17 +86,18 @@ Public Class Clc_PlaneWaveShielding
             Exit Sub
         End If
 
-        Frequency = CDbl(txt_frequency.Text)
+        If Not Double.TryParse(txt_frequency.Text, Frequency) Then Exit Sub
         CalculateSkin()
+        Calculate()
     End Sub
 
     Private Sub txt_frequency_TextChanged_1(sender As Object, e As EventArgs) Handles txt_frequency.TextChanged
         cbo_Material.Enabled = True
         If txt_frequency.Text = "" Then Exit Sub
-        Frequency = CDbl(txt_frequency.Text)
+        If Not Double.TryParse(txt_frequency.Text, Frequency) Then Exit Sub
         CalculateSkin()
-        ' CalculateSkin must run first, because Calculate reads the skin depth back from the
-        ' rounded txt_Skindepth text.
+        ' CalculateSkin must run first, because Calculate reads the skin depth SkinD that
+        ' CalculateSkin sets.
         Calculate()
     End Sub
 
@@ -120,29 +121,31 @@ Public Class Clc_PlaneWaveShielding
     Private Sub Calculate()
         Dim ax As Double
         Dim thickness_um As Double = 0
+        Dim t As Double = 0
         ' When no unit is picked, thickness stays 0, so absorption is 0 and only reflection
         ' counts.
         If cbo_ThickNessUnits.Text <> "" AndAlso txt_Thickness.Text = "" Then Exit Sub
+        If cbo_ThickNessUnits.Text <> "" AndAlso Not Double.TryParse(txt_Thickness.Text, t) Then Exit Sub
         Select Case cbo_ThickNessUnits.Text
             Case Is = "mil"
                 ' One mil is 25.4 um.
-                thickness_um = CDbl(txt_Thickness.Text) * 25.4
+                thickness_um = t * 25.4
             Case Is = "um"
-                thickness_um = CDbl(txt_Thickness.Text)
+                thickness_um = t
             Case Is = "mm"
-                thickness_um = CDbl(txt_Thickness.Text) * 1000
+                thickness_um = t * 1000
             Case Else
         End Select
 
         'Get shielding A
-        ax = thickness_um / (Val(txt_Skindepth.Text) * 1000000)
+        ax = thickness_um / (SkinD * 1000000)
         ' Absorption loss is about 8.7 dB for each skin depth of thickness. For example, 35 um of
         ' copper at 100 MHz is 35 / 6.52 ≈ 5.37 depths, giving about 46.7 dB.
         Shielding_A = 8.7 * ax
         txt_A.Text = Format(Shielding_A, "0.00")
 
         'Get shielding R
-        Dim x As Double = Math.Sqrt(2 * Math.PI * Val(txt_frequency.Text) * 1000000 * RelPermeability * Uo / Sigma)
+        Dim x As Double = Math.Sqrt(2 * Math.PI * Frequency * 1000000 * RelPermeability * Uo / Sigma)
         ' Reflection loss is 20·log10(377 / (4·Zs)), where 377 ohms is free-space impedance. For
         ' copper at 100 MHz, x ≈ 3.72E-03 ohm, giving about 88.1 dB.
         Shielding_R = 20 * Math.Log10(377 / (4 * x))

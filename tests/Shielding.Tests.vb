@@ -45,9 +45,15 @@ Public Class ShieldingTests
         F.cbo_ThickNessUnits.Text = "um"
         F.txt_Thickness.Text = "35"
         Assert.Equal("6.52", F.txt_SkinDepth_um.Text)
-        Assert.Equal("46.70", F.txt_A.Text)                         '8.7 * 35 / 6.52
+        Assert.Equal("46.71", F.txt_A.Text)                         '8.7 * 35 / 6.519
         Assert.Equal("88.07", F.txt_R.Text)                         '20*log10(377 / (4 * 3.72E-3))
-        Assert.Equal("134.77", F.txt_SE.Text)
+        Assert.Equal("134.78", F.txt_SE.Text)
+        ' Another material recalculates every result; a lone minus in the frequency waits for digits.
+        F.cbo_Material.SelectedIndex = 1                            'Aluminium
+        Assert.Equal("8.20", F.txt_SkinDepth_um.Text)
+        Assert.Equal("37.14", F.txt_A.Text)                         '8.7 * 35 / 8.20
+        F.txt_frequency.Text = "-"
+        Assert.Equal("37.14", F.txt_A.Text)
     End Sub
 
     <Fact>
