@@ -151,8 +151,8 @@ Public Class Clc_RFimmunity_Conducted
         myPane.Y2Axis.Scale.Min = 0
         myPane.Y2Axis.Scale.Max = 250
 
-        myPane.XAxis.Scale.Min = Val(txt_StartFreq.Text)
-        myPane.XAxis.Scale.Max = Val(txt_StopFreq.Text)
+        myPane.XAxis.Scale.Min = Val(txt_StartFreq.Text) * 1000000
+        myPane.XAxis.Scale.Max = Val(txt_StopFreq.Text) * 1000000
 
         myPane.Title.Text = "BCI injected current and P1dB Watts"
         myPane.Title.FontSpec.Size = Ftstemp
@@ -279,9 +279,10 @@ Public Class Clc_RFimmunity_Conducted
             FstartMHz = ""
 
         Catch ex As Exception
-            ' An unparsable start or stop frequency lands here. Values not yet assigned stay 0,
-            ' and the row loop below still runs with them.
+            ' An unparsable start or stop frequency lands here and ends the procedure.
             WebReply = TT.DataToElravo("[DB]", MyRandomNumber, Me.Name, "Error in btn_Set input procedure Conducted Immunity.", InternetIsOn)
+            TT.MB("Please enter valid data")
+            Exit Sub
         End Try
 
         'enter gain value of amplifier
@@ -396,9 +397,9 @@ Public Class Clc_RFimmunity_Conducted
     Private Sub ProcessNewData()
         Dim IP_mA As Double = Val(mtxt_AMPeakCurrentmA.Text) / 1000 ' current
         Dim NewP1dBpW As Double
-        ' Fixed at 50 ohm whatever cbo_Zline shows. Only the row holding the current cell is
+        ' Taken from cbo_Zline. Only the row holding the current cell is
         ' recalculated, using the same formula as btn_Set_Click.
-        Dim Zline As Double = 50
+        Dim Zline As Double = CDbl(cbo_Zline.Text)
         Dim ImpSquare As Double = (IP_mA ^ 2) * Zline * 2
 
         Dim rowView As DataRowView = DirectCast(DGV.Rows(DGV.CurrentCell.RowIndex).DataBoundItem, DataRowView)
@@ -473,14 +474,17 @@ Public Class Clc_RFimmunity_Conducted
 
 
         Answer = InputBox("What is the length of the cable to the injection probe?", "BCI-setup", "10")
+        If Answer = "" Then Exit Sub
         CableLength = CDbl(Answer)
 
         Answer = InputBox("What is the loss per 100 meter at " & Fstart.ToString & " MHz", "BCI-setup", "1")
-        ' Stored as the entered figure divided by the length; the defaults 1 and 10 give 0.1 dB.
-        CabLossLow = CDbl(Answer) / CableLength
+        If Answer = "" Then Exit Sub
+        ' Stored as the entered figure scaled to the length; the defaults 1 and 10 give 0.1 dB.
+        CabLossLow = CDbl(Answer) * CableLength / 100
 
         Answer = InputBox("What is the loss per 100 meter at " & Fstop.ToString & " MHz", "BCI-setup", "10")
-        CabLossHigh = CDbl(Answer) / CableLength
+        If Answer = "" Then Exit Sub
+        CabLossHigh = CDbl(Answer) * CableLength / 100
 
         PW = (Val(mtxt_AMPeakCurrentmA.Text) / 1000) ^ 2 * Zline * 2 'Peak power
 
@@ -495,9 +499,8 @@ Public Class Clc_RFimmunity_Conducted
                         Dim ArrayLoss(CInt(Myterm)) As Double
                     Case 2
                         txt_StartFreq.Text = Myterm
-                        ' The interpolation below uses 2 MHz as its lower anchor, whatever the
-                        ' file's second line says.
-                        Fstart = 2 ' in MHz
+                        ' The interpolation below uses the file's second line as its lower anchor.
+                        Fstart = CDbl(Myterm) ' in MHz
                     Case 3
                         txt_StopFreq.Text = Myterm
                         Fstop = CDbl(Myterm)
@@ -566,7 +569,7 @@ Public Class Clc_RFimmunity_Conducted
 
                     Case 2
                         txt_StartFreq.Text = Myterm
-                        Fstart = 2 ' in MHz
+                        Fstart = CDbl(Myterm) ' in MHz
 
                     Case 3
                         txt_StopFreq.Text = Myterm
@@ -608,7 +611,7 @@ Public Class Clc_RFimmunity_Conducted
     End Sub
 
     Private Sub CableLossFstartToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CableLossFstartToolStripMenuItem.Click
-        CabLossLow = CDbl(InputBox("Enter the cable loss per 100m length at " & txt_StartFreq.Text, "Edit cable loss", "", )) / 100
+        CabLossLow = CDbl(InputBox("Enter the cable loss per 100m length at " & txt_StartFreq.Text, "Edit cable loss", "", )) * CableLength / 100
 
         Dim rowView As DataRowView = DirectCast(DGV.Rows(5).DataBoundItem, DataRowView)
 
@@ -619,7 +622,7 @@ Public Class Clc_RFimmunity_Conducted
     End Sub
 
     Private Sub CableLossFstapToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CableLossFstapToolStripMenuItem.Click
-        CabLossHigh = CDbl(InputBox("Enter the cable loss per 100m length at " & mtxt_StopFreq.Text, "Edit cable loss", "", ))
+        CabLossHigh = CDbl(InputBox("Enter the cable loss per 100m length at " & mtxt_StopFreq.Text, "Edit cable loss", "", )) * CableLength / 100
 
     End Sub
 

@@ -58,15 +58,16 @@ Public Class EMCTests
         Dim Dir As String = MyRootDirectory & "\WinRFCalc\Supportfiles\Instrumentation\CalFiles\"
         IO.Directory.CreateDirectory(Dir)
         IO.File.WriteAllLines(Dir & "F-120-6A.txt", {"5", "2", "400", "2,10", "100,11", "201,12", "300,13", "400,14"})
-        IO.File.WriteAllLines(Dir & "F-120-7B.txt", {"2", "2", "230", "2,20", "230,25"})
+        IO.File.WriteAllLines(Dir & "F-120-7B.txt", {"2", "10", "230", "10,20", "230,25"})
         ' 10 m of cable at 1 and 10 dB/100m: the cable loss runs from 0.1 dB at 2 MHz to 1 dB at 400 MHz.
         Answering({"10", "1", "10"}, Sub() F.cbo_Probes.SelectedIndex = 0)
         Application.DoEvents()
         Assert.Equal({69.2, 91.6, 121.6, 161.0, 213.8}, Values(F.DGV, "P1dB"))
-        ' The next probe's table replaces the first in the grid, every row of it.
+        ' The next probe's table replaces the first in the grid, every row of it. 20 m at 2 and
+        ' 8 dB/100m: 0.4 dB at the file's start of 10 MHz to 1.6 dB at 230 MHz.
         Answering({"20", "2", "8"}, Sub() F.cbo_Probes.SelectedIndex = 1)
         Application.DoEvents()
-        Assert.Equal({691.7, 2343.9}, Values(F.DGV, "P1dB"))
+        Assert.Equal({741.2, 3089.9}, Values(F.DGV, "P1dB"))
         IO.File.Delete(Dir & "F-120-6A.txt")
         IO.File.Delete(Dir & "F-120-7B.txt")
         Opened(F).ShowDiagramToolStripMenuItem.PerformClick()
