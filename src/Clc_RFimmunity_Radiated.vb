@@ -251,6 +251,8 @@ Public Class Clc_RFimmunity_Radiated
 
             InputString = InputBox("Enter the STOP frequency in MHz of the test.", "RF radiated immunity configuration", CStr(1000))
             endFreq = CDbl(InputString)
+            txt_StartFreq.Text = CStr(startFreq)
+            txt_StopFreq.Text = CStr(endFreq)
 
             ' Spacing of the frequency points. Example: 80 to 1000 MHz with 5 points gives 230 MHz
             ' steps: 80, 310, 540, 770, 1000. The point lists hold no value below 2, so the
@@ -287,6 +289,8 @@ Public Class Clc_RFimmunity_Radiated
             InputString = ""
         Catch ex As Exception
             WebReply = TT.DataToElravo("[DB]", CStr(MyRandomNumber), Me.Name, "Error in btn_Set input procedure Radiated Immunity.", InternetIsOn)
+            TT.MB("Please enter valid data. You need to start again!")
+            Exit Sub
         End Try
 
         Try
@@ -313,7 +317,7 @@ Public Class Clc_RFimmunity_Radiated
             Row("SigGen dBm") = 0
             Row("AmpGain dB") = AmpGain
 
-            Do While InputString = ""
+            Do While Not IsNumeric(InputString)
                 InputString = InputBox("Enter the amplifier 1dB output compression power level in dBm at " & Format(ampFreq, "#.00") & " MHz", "RF radiated immunity configuration")
             Loop
 
@@ -321,9 +325,9 @@ Public Class Clc_RFimmunity_Radiated
             Row("P1dB dBm") = Format(CDbl(InputString), "#.00")
             ampP1dB_dBm = CDbl(Row("P1dB dBm"))
             TestDouble = ampP1dB_dBm.ToString
-            ' Compares the typed text with the value after a format-and-parse round trip; on a
+            ' Compares the typed text, read with a point as decimal separator, with the value after a format-and-parse round trip; on a
             ' mismatch End terminates the whole application, not only this form.
-            If TestString <> TestDouble Then
+            If Format(Val(TestString), "#.00") <> Format(ampP1dB_dBm, "#.00") Then
                 Answer = MessageBox.Show("The system uses a COMMA(,) as decimal-seperator. Please change this to a POINT(.)" & vbCrLf & vbCrLf & "A restart of the software is required! Please change the decimal seperator first!", "Error detected and input procedure aborted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End
                 Exit Sub
@@ -341,12 +345,12 @@ Public Class Clc_RFimmunity_Radiated
             Select Case radio_NumGain.Checked
                 Case False
                     Row("Ant Gain Type") = "WpV"
-                    Do While InputString = ""
+                    Do While Not IsNumeric(InputString)
                         InputString = InputBox("Enter the V/m level at " & Format(ampFreq, "#.00") & " MHz for " & cbo_Testdistance.Text & " mtrs distance", "RF radiated immunity configuration")
                     Loop
                     AntGain = CDbl(InputString)
                     InputString = ""
-                    Do While InputString = ""
+                    Do While Not IsNumeric(InputString)
                         InputString = InputBox("Enter the number of Watts for " & Format(AntGain, "#.00") & " V/m " & Format(ampFreq, "#.00") & " MHz for " & cbo_Testdistance.Text & " mtrs distance", "RF radiated immunity configuration")
                     Loop
                     AntGainValue = CDbl(InputString)
@@ -357,7 +361,7 @@ Public Class Clc_RFimmunity_Radiated
 
                 Case True
                     Row("Ant Gain Type") = "Num"
-                    Do While InputString = ""
+                    Do While Not IsNumeric(InputString)
                         InputString = InputBox("Enter the NUMERICAL antenna-gain at " & Format(ampFreq, "#.00") & " MHz for " & cbo_Testdistance.Text & " mtrs distance", "RF radiated immunity configuration")
                     Loop
                     Row("Ant Gain Value") = CDbl(InputString)
@@ -555,7 +559,7 @@ Public Class Clc_RFimmunity_Radiated
 
         GraphPoints1 = ZG_P1dBlevel.GraphPane.AddCurve("Amplifier P1dB", PA_P1DB, Color.Blue, SymbolType.None)
         ZG_P1dBlevel.GraphPane.Y2Axis.IsVisible = True
-        GraphPoints1.IsX2Axis = True
+        GraphPoints1.IsY2Axis = True
 
         ZG_P1dBlevel.GraphPane.AxisChange()
         ZG_P1dBlevel.Refresh()
@@ -777,6 +781,7 @@ Public Class Clc_RFimmunity_Radiated
                 Filename = openFD.FileName
                 Dim file As IO.StreamReader
                 file = IO.File.OpenText(Filename)
+                Try
                 '***** Fetch all data
                 Line = file.ReadLine
                 cbo_Testdistance.Text = Line
@@ -789,7 +794,7 @@ Public Class Clc_RFimmunity_Radiated
                     Case "1"
                         CalcWithNumGain = True
                 End Select
-                radio_NumGain.Checked = True
+                If CalcWithNumGain Then radio_NumGain.Checked = True Else radio_FieldPerWatt.Checked = True
                 Line = file.ReadLine
                 txt_StartFreq.Text = Line
                 Line = file.ReadLine
@@ -856,6 +861,11 @@ Public Class Clc_RFimmunity_Radiated
 
                 '**** We are loading a file. Enabled changed row detection again
                 LoadingFile = False
+                Catch ex As Exception
+                    MessageBox.Show("Error in OpenToolStripMenuItem procedure", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Finally
+                    file.Close()
+                End Try
             End If
 
         End Using
@@ -887,12 +897,12 @@ Public Class Clc_RFimmunity_Radiated
             Dim Field1dB As Double = 0.0
             Select Case radio_NumGain.Checked
                 Case False
-                    Field1dB = Row.Item("E @P1dB") = Format(DGV.Rows(Ptr).Cells("Ant Gain Value").Value * 10 ^ ((DGV.Rows(Ptr).Cells("P1dB dBm").Value - DGV.Rows(Ptr).Cells("Cable Loss dB").Value - 30) / 10) * CFU, "#.00")
+                    Field1dB = CDbl(Format(DGV.Rows(Ptr).Cells("Ant Gain Value").Value * 10 ^ ((DGV.Rows(Ptr).Cells("P1dB dBm").Value - DGV.Rows(Ptr).Cells("Cable Loss dB").Value - 30) / 10) * CFU, "#.00"))
                     If Ptr = 0 Then MinFieldP1dB = Field1dB
                     If Field1dB > MaxFieldP1dB Then
                         MaxFieldP1dB = Field1dB
                     End If
-                    If Field1dB < MaxFieldP1dB Then
+                    If Field1dB < MinFieldP1dB Then
                         MinFieldP1dB = Field1dB
                     End If
                     DGV.Rows(Ptr).Cells("E @P1dB").Value = Field1dB
