@@ -60,9 +60,9 @@ Public Class Clc_RX_Sens_Noise
         ToolTip1.ReshowDelay = 10
 
         cbo_TempUnit.SelectedIndex = 0 'Celcius
-        ' This runs after the handler fired by the line above, so -273 replaces the -272 set
-        ' there. At -273 Kelvin becomes 0.
-        hs_Temp.Minimum = -273
+        ' This runs after the handler fired by the line above and keeps its -272, so Kelvin
+        ' stays above 0.
+        hs_Temp.Minimum = -272
         hs_Temp.Maximum = 100
         hs_Temp.Value = 0
         txt_Temp.Text = hs_Temp.Value
@@ -127,7 +127,7 @@ Public Class Clc_RX_Sens_Noise
             NF = RXsense - 10 * Math.Log10(Boltzmann * Kelvin * BandWidth / 0.001) - SNR
             ' A negative NF means the chosen sensitivity beats the thermal floor plus SNR. ud_NF
             ' keeps its old value, because its Minimum is the default 0.
-            If NF >= 0 Then
+            If NF >= 0 AndAlso NF <= ud_NF.Maximum Then
                 ' Truncates to 0.1 dB, so 3.47 shows as 3.4. The write re-enters Calculate through
                 ' ud_NF_ValueChanged, and the value it writes back is the same.
                 ud_NF.Value = Int(NF * 10) / 10
@@ -163,6 +163,7 @@ Public Class Clc_RX_Sens_Noise
                 hs_Temp.Value = 273
                 txt_Temp.Text = hs_Temp.Value
         End Select
+        Calculate()
     End Sub
 
     Private Sub cbo_BW_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_BW.SelectedIndexChanged
