@@ -107,7 +107,7 @@ Partial Class Clc_SWB_Filters
         Me.btn_3dBHybrid.Name = "btn_3dBHybrid"
         Me.btn_3dBHybrid.Size = New System.Drawing.Size(60, 60)
         Me.btn_3dBHybrid.TabIndex = 32
-        Me.ToolTip1.SetToolTip(Me.btn_3dBHybrid, "Impedance L-matching")
+        Me.ToolTip1.SetToolTip(Me.btn_3dBHybrid, "3dB hybrid")
         Me.btn_3dBHybrid.UseVisualStyleBackColor = True
         '
         'btn_impMatch
