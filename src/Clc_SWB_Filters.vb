@@ -52,6 +52,7 @@ Public Class Clc_SWB_Filters
         URL = "https://feedback-portal.example/Contact/"    'feedback contact page
         WebURI = New Uri(URL)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub btn_impMatch_Click(sender As Object, e As EventArgs) Handles btn_impMatch.Click
