@@ -230,9 +230,11 @@ Partial Public Class Clc_SWB_RFtoolbox
         sntpData(0) = &H1B             ' LI = 0, VN = 3, Mode = 3
 
         Dim ispAddresses As IPAddress() = Dns.GetHostEntry(_tsName).AddressList
-        Dim IPEndPoint As New IPEndPoint(ispAddresses(0), 123) ' NTP service is running on port 123
+        Dim tsAddress As IPAddress = Array.Find(ispAddresses, Function(a) a.AddressFamily = AddressFamily.InterNetwork)
+        If tsAddress Is Nothing Then tsAddress = ispAddresses(0)
+        Dim IPEndPoint As New IPEndPoint(tsAddress, 123) ' NTP service is running on port 123
 
-        Using soc As New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp)
+        Using soc As New Socket(IPEndPoint.AddressFamily, SocketType.Dgram, ProtocolType.Udp)
             soc.Connect(IPEndPoint)
             ' Set the timeout for receiving data to 1 second
             soc.ReceiveTimeout = 1000
