@@ -233,6 +233,7 @@ Partial Public Class Clc_SWB_RFtoolbox
             FileGet(FileNumber, ProgSet, 1)
             FileClose(FileNumber)
         Catch ex As Exception
+            FileClose(FileNumber)
             ' On any read error ProgSet keeps the values it already had, and the only trace is the
             ' event-log entry.
             TT.AddToEventLog("Form: " + Me.Name + " Read INI file error")
@@ -248,6 +249,7 @@ Partial Public Class Clc_SWB_RFtoolbox
             FilePut(FileNumber, ProgSet, 1)
             FileClose(FileNumber)
         Catch ex As Exception
+            FileClose(FileNumber)
             TT.AddToEventLog("Form: " + Me.Name + " Write to INI file error")
         End Try
     End Sub
@@ -467,6 +469,7 @@ Partial Public Class Clc_SWB_RFtoolbox
         'http://en.kioskea.net/faq/919-vb-get-the-date-and-time-utc-with-the-time-server-nist
         Dim strCommunicate As String = "time.nist.gov"
         Dim NISTReader As StreamReader
+        Dim NISTClient As Net.Sockets.TcpClient
         Dim strNISTContents As String
         Dim intMJD As Integer
         Dim intYear As Integer
@@ -481,8 +484,11 @@ Partial Public Class Clc_SWB_RFtoolbox
         Try
             ' Any failure to connect to or read from the time server ends the whole program at
             ' once through End, with no message shown.
-            NISTReader = New StreamReader((New Net.Sockets.TcpClient(strCommunicate, 13)).GetStream())
+            NISTClient = New Net.Sockets.TcpClient(strCommunicate, 13)
+            NISTReader = New StreamReader(NISTClient.GetStream())
             strNISTContents = NISTReader.ReadToEnd
+            NISTReader.Close()
+            NISTClient.Close()
             ' Trim and LTrim remove only spaces, so a leading line break in the reply stays and
             ' the fixed columns below count it as column 1.
             strNISTContents = Trim(LTrim(strNISTContents))
