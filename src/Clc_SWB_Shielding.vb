@@ -31,8 +31,8 @@ Public Class Clc_SWB_Shielding
         'HELP TOOL+ TIP
         ToolTip1.AutomaticDelay = 500
         ' AutomaticDelay also resets the other tooltip delays, so these overrides must come after
-        ' it. 60000 ms keeps a tip visible for a minute.
-        ToolTip1.AutoPopDelay = 60000
+        ' it. 32767 ms is the longest time the native tooltip keeps a tip visible.
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
     End Sub
 
@@ -79,6 +79,7 @@ Public Class Clc_SWB_Shielding
         Dim url As String = "https://feedback.example/Contact/"
         WebURI = New System.Uri(url)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub OnTopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OnTopToolStripMenuItem.Click
