@@ -233,6 +233,14 @@ Public Class Clc_UnitConvPower
                 ' Writes into txt_mW from the other handlers stop here, so only a value typed into
                 ' the active field is converted. The same guard in all eight handlers stops each
                 ' handler's writes from converting back into its source.
+                ' Typed here with no field clicked: this field is held as active while converting,
+                ' so the other handlers do not write back into it.
+                If focussedControl Is Nothing AndAlso txt_mW.Focused Then
+                    focussedControl = "mW"
+                    txt_mW_TextChanged(sender, e)
+                    focussedControl = Nothing
+                    Exit Sub
+                End If
                 If focussedControl = "W" Or
                     focussedControl = "dBm" Or
                     focussedControl = "dBW" Or
@@ -629,8 +637,7 @@ Public Class Clc_UnitConvPower
         End Try
     End Sub
     Private Sub txt_dBuV_TextChanged(sender As Object, e As EventArgs) Handles txt_dBuV.TextChanged
-        ' This handler has no Try, so empty text must leave before the Double conversion below,
-        ' which throws on an empty string.
+        ' This handler has no Try, so empty text leaves here before the Double conversion below.
         If txt_dBuV.Text = "" Then
             Exit Sub
         End If
@@ -647,7 +654,7 @@ Public Class Clc_UnitConvPower
                     focussedControl = "mV" Or
                     focussedControl = "dBmV" Then Exit Sub
 
-            dBuV = txt_dBuV.Text
+            If Not Double.TryParse(txt_dBuV.Text, dBuV) Then Exit Sub
             ' Inverse of 20·log10: 107 dBµV gives about 223872 µV, close to 0 dBm at 50 ohms.
             uV = 10 ^ (dBuV / 20)
             mV = uV / 1000
@@ -698,7 +705,7 @@ Public Class Clc_UnitConvPower
                     focussedControl = "mV" Or
                     focussedControl = "dBuV" Then Exit Sub
 
-            dBmV = txt_dBmV.Text
+            If Not Double.TryParse(txt_dBmV.Text, dBmV) Then Exit Sub
             ' 0 dBmV is 1 mV and 60 dBµV. At 50 ohms that is 0.00002 mW, which the three-decimal
             ' format shows as 0, while dBm reads -46.99.
             mV = 10 ^ (dBmV / 20)
@@ -802,7 +809,7 @@ Public Class Clc_UnitConvPower
     ''' <summary>
     ''' Recomputes the other fields from the active field's displayed text at the new impedance. Val
     ''' gives 0 for empty text instead of throwing. Later lines in each case read back fields
-    ''' written earlier, so each step starts from rounded display text and the order of lines within
+    ''' written earlier, so most steps start from rounded display text and the order of lines within
     ''' a case matters.
     ''' </summary>
     Private Sub ud_Impedance_ValueChanged(sender As Object, e As EventArgs) Handles ud_Impedance.ValueChanged
@@ -826,19 +833,19 @@ Public Class Clc_UnitConvPower
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.##")
                 txt_dBmV.Text = Format(20 * Math.Log10(Val(txt_mV.Text)), "0.##")
             Case "dBm"
-                txt_mW.Text = Format(10 ^ (txt_dBm.Text / 10), "0.###")
+                txt_mW.Text = Format(10 ^ (Val(txt_dBm.Text) / 10), "0.###")
                 txt_W.Text = Format(Val(txt_mW.Text) / 1000, "0.###")
                 txt_dBW.Text = Format(Val(txt_dBm.Text) - 30, "0.###")
-                txt_uV.Text = Format(Math.Sqrt(Val(txt_mW.Text) * 1000 * Impedance) * 1000, "0.#")
-                txt_mV.Text = Format(Math.Sqrt(Val(txt_mW.Text) * 1000 * Impedance), "0.##")
+                txt_uV.Text = Format(Math.Sqrt(10 ^ (Val(txt_dBm.Text) / 10) * 1000 * Impedance) * 1000, "0.#")
+                txt_mV.Text = Format(Math.Sqrt(10 ^ (Val(txt_dBm.Text) / 10) * 1000 * Impedance), "0.##")
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.##")
                 txt_dBmV.Text = Format(20 * Math.Log10(Val(txt_mV.Text)), "0.##")
             Case "dBW"
                 txt_dBm.Text = Format(Val(txt_dBW.Text) + 30, "0.###")
                 txt_mW.Text = Format(10 ^ (txt_dBm.Text / 10), "0.###")
                 txt_W.Text = Format(Val(txt_mW.Text) / 1000, "0.###")
-                txt_uV.Text = Format(Math.Sqrt(Val(txt_mW.Text) * 1000 * Impedance) * 1000, "0.#")
-                txt_mV.Text = Format(Math.Sqrt(Val(txt_mW.Text) * 1000 * Impedance), "0.##")
+                txt_uV.Text = Format(Math.Sqrt(10 ^ (Val(txt_dBm.Text) / 10) * 1000 * Impedance) * 1000, "0.#")
+                txt_mV.Text = Format(Math.Sqrt(10 ^ (Val(txt_dBm.Text) / 10) * 1000 * Impedance), "0.##")
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.##")
                 txt_dBmV.Text = Format(20 * Math.Log10(Val(txt_mV.Text)), "0.##")
             Case "mV"
@@ -858,9 +865,9 @@ Public Class Clc_UnitConvPower
                 txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.##")
                 txt_dBmV.Text = Format(20 * Math.Log10(Val(txt_mV.Text)), "0.##")
             Case "dBuV"
-                txt_mV.Text = Format(10 ^ (Val(txt_dBmV.Text) / 20), "0.##")
-                txt_uV.Text = Format(Val(txt_mV.Text) * 1000, "0.#")
-                txt_dBuV.Text = Format(20 * Math.Log10(Val(txt_uV.Text)), "0.##")
+                txt_mV.Text = Format(10 ^ (Val(txt_dBuV.Text) / 20) / 1000, "0.##")
+                txt_uV.Text = Format(10 ^ (Val(txt_dBuV.Text) / 20), "0.#")
+                txt_dBmV.Text = Format(Val(txt_dBuV.Text) - 60, "0.##")
                 txt_W.Text = Format(((Val(txt_mV.Text) / 1000) ^ 2) / Impedance, "0.###")
                 txt_mW.Text = Format(Val(txt_W.Text) * 1000, "0.###")
                 txt_dBm.Text = Format(10 * Math.Log10(Val(txt_mW.Text)), "0.###")
