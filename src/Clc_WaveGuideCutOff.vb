@@ -22,8 +22,8 @@ Public Class Clc_WaveGuideCutOff
         ToolStripStatusLabel1.Text = " | " & String.Format("Version {0}" & VersionExtension, My.Application.Info.Version.ToString()) & " | "
         WebReply = TT.DataToRodem("[OF]", MyRandomNumber.ToString, Me.Name, WebReplyMsg, InternetIsOn)
         ToolTip1.AutomaticDelay = 500
-        ' Delays are in milliseconds, so the tooltip stays visible for 60 s.
-        ToolTip1.AutoPopDelay = 60000
+        ' Delays are in milliseconds, so the tooltip stays visible for about 32.8 s, the longest the native tooltip allows.
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
         ' Fills both result boxes for the starting values, since otherwise they stay blank until a
         ' spinner changes.
