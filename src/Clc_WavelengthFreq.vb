@@ -108,6 +108,7 @@ Public Class Clc_WavelengthFreq
                 lbl_WLunit.Text = "cm."
         End Select
 
+        lbl_FreqValue.Text = hs_Freq.Value.ToString
         Calculate_Wavelength()
 
     End Sub
@@ -177,6 +178,7 @@ Public Class Clc_WavelengthFreq
                 lbl_FreqUnit.Text = "MHz"
         End Select
 
+        lbl_Wl_Value.Text = hs_Wl.Value.ToString
         Calculate_Frequency()
 
     End Sub
