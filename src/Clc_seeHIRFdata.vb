@@ -114,6 +114,7 @@ Public Class Clc_seeHIRFdata
         StartPosition = 1
         ' ..extract requested field
         If FieldNr = 1 Then 'Return the first substring
+            If InStr(Line, ",") = 0 Then Return Line
             LineSplit = Mid(Line, 1, InStr(Line, ",") - 1)
             Return LineSplit
         End If
