@@ -16,9 +16,9 @@ Public Class ClearMessages
                 PB.Minimum = 0
                 PB.Value = 0
                 Line = MyReader.ReadLine()
-                ' Nothing equals an empty string here, so reading stops at the first blank line or
-                ' at end of file; both passes stop alike, keeping PB.Value within PB.Maximum.
-                While Line <> Nothing
+                ' Reading stops only at end of file, blank lines included;
+                ' both passes stop alike, keeping PB.Value within PB.Maximum.
+                While Line IsNot Nothing
                     PB.Maximum = PB.Maximum + 1
                     Application.DoEvents()
                     Debug.Print(CStr(PB.Maximum))
@@ -28,7 +28,7 @@ Public Class ClearMessages
             Application.DoEvents()
             Using MyReader As New System.IO.StreamReader(MyRootDirectory & "\WinRFCalc\Settings\Msg.txt")
                 Line = MyReader.ReadLine()
-                While Line <> Nothing
+                While Line IsNot Nothing
                     MsgTmp = TT.MsgLinesToRodem(Line, InternetIsOn)
                     PB.Value = PB.Value + 1
                     Debug.Print(CStr(PB.Value))
