@@ -38,14 +38,15 @@ Public Class Design_HIRF
         Dim openFileDialog As New System.Windows.Forms.OpenFileDialog
         Dim NumberOfLines As Integer = 0
         ' Loaded is cleared so cbo_FieldType_SelectedIndexChanged returns early while the type is
-        ' switched to CW. The spec files are not reread here.
+        ' switched to CW. The spec files for CW are reread here.
         Loaded = False
         cbo_FieldType.SelectedIndex = 0
         Loaded = True
+        ReadFieldSpecFile(cbo_Std.Text, "C")
+        ReadAreaFile("C")
         openFileDialog.InitialDirectory = MyRootDirectory + "\WinRFCalc\Supportfiles\HIRF"
         openFileDialog.Filter = "All files (*_data_cw*.csv)|*_data_cw*.csv"
         openFileDialog.Title = "Open a CW HIRF data file"
-        HIRFcwFileName = openFileDialog.FileName
         If openFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ToolStripStatusLabel2.Text = openFileDialog.FileName
             HIRFcwFileName = openFileDialog.FileName
@@ -78,14 +79,15 @@ Public Class Design_HIRF
     Private Sub OpenPulsedFileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenPulsedFileToolStripMenuItem.Click
         Dim openFileDialog As New System.Windows.Forms.OpenFileDialog
         Dim NumberOfLines As Integer = 0
-        ' Same as the CW handler, switching the type to Pulsed without rereading the spec files.
+        ' Same as the CW handler, switching the type to Pulsed and rereading the Pulsed spec files.
         Loaded = False
         cbo_FieldType.SelectedIndex = 1
         Loaded = True
+        ReadFieldSpecFile(cbo_Std.Text, "P")
+        ReadAreaFile("P")
         openFileDialog.InitialDirectory = MyRootDirectory + "\WinRFCalc\Supportfiles\HIRF"
         openFileDialog.Filter = "All files (*_data_pulsed*.csv)|*_data_pulsed*.csv"
         openFileDialog.Title = "Open a Pulsed HIRF data file"
-        HIRFpulsedFileName = openFileDialog.FileName
         If openFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ToolStripStatusLabel2.Text = openFileDialog.FileName
             HIRFpulsedFileName = openFileDialog.FileName
@@ -151,6 +153,7 @@ Public Class Design_HIRF
         Dim Line As String
         ReDim HIRFcw(L)
         cReader = My.Computer.FileSystem.OpenTextFileReader(F)
+        Try
         Do
             Line = cReader.ReadLine() 'But do only if it is not marked by "M"
             If Mid(Line, 1, 1) <> "M" Then
@@ -161,7 +164,9 @@ Public Class Design_HIRF
                 LC = LC + 1
             End If
         Loop Until Line Is Nothing
-        cReader.Close()
+        Finally
+            cReader.Close()
+        End Try
         cReader = Nothing
         C_HIRFfileLoaded = True
     End Sub
@@ -175,6 +180,7 @@ Public Class Design_HIRF
         Dim Line As String
         ReDim HIRFpulsed(L)
         cReader = My.Computer.FileSystem.OpenTextFileReader(F)
+        Try
         Do
             Line = cReader.ReadLine() 'But do only if it is not marked by "M"
             If Mid(Line, 1, 1) <> "M" Then
@@ -185,7 +191,9 @@ Public Class Design_HIRF
                 LC = LC + 1
             End If
         Loop Until Line Is Nothing
-        cReader.Close()
+        Finally
+            cReader.Close()
+        End Try
         cReader = Nothing
         P_HIRFfileLoaded = True
     End Sub
@@ -503,14 +511,14 @@ Public Class Design_HIRF
             ' the cbo_Std items.
             Select Case Mid(cbo_Std.Text, 1, 2)
                 Case "MI"
-                    .XAxis.Scale.Min = 0.01
-                    .XAxis.Scale.Max = 50000
+                    ud_GrphFstart.Value = 0.01D
+                    ud_GrphFstop.Value = 50000
                 Case "SA"
-                    .XAxis.Scale.Min = 0.01
-                    .XAxis.Scale.Max = 40000
+                    ud_GrphFstart.Value = 0.01D
+                    ud_GrphFstop.Value = 40000
                 Case "DO"
-                    .XAxis.Scale.Min = 100
-                    .XAxis.Scale.Max = 18000
+                    ud_GrphFstart.Value = 100
+                    ud_GrphFstop.Value = 18000
             End Select
         End With
 
