@@ -176,19 +176,25 @@ Public Class EMIfilters
         Dim Zin_Plus_R As Double
         Dim Zin_Minus_R As Double
         Dim Gamma As Double
+        Dim ZinReal As Double
+        Dim ZinImag As Double
 
         Do
             W = f * 2 * Math.PI
             ReactanceL1 = W * L1
-            Zin = ReactanceL1 + ReactanceC1
-            Zin_Minus_R = Zin - R
-            Zin_Plus_R = Zin + R
+            ReactanceC1 = 1 / (W * C1)
+            ' L1 in series with C1, and C1 in parallel with R. Zin is the magnitude.
+            ZinReal = R / (1 + (R / ReactanceC1) ^ 2)
+            ZinImag = ReactanceL1 - R * (R / ReactanceC1) / (1 + (R / ReactanceC1) ^ 2)
+            Zin = Math.Sqrt(ZinReal ^ 2 + ZinImag ^ 2)
+            Zin_Minus_R = Math.Sqrt((ZinReal - R) ^ 2 + ZinImag ^ 2)
+            Zin_Plus_R = Math.Sqrt((ZinReal + R) ^ 2 + ZinImag ^ 2)
             ' Gamma is the reflection against R. Zin equal to R gives Gamma 0 and VSWR 1.
             Gamma = Zin_Minus_R / Zin_Plus_R
             VSWR = (1 + Gamma) / (1 - Gamma)
             ' Worked numbers for the defaults (1 uH, 1 nF, 50 Ohm) at 1 MHz: W*L1 = 6.28 and
-            ' W^2*L1*C1 = 0.039, so AttFactor = 50 / 56.32 = 0.888, about -1.0 dB.
-            AttFactor = R / (R + W * L1 + (W ^ 2) * L1 * C1)
+            ' W^2*L1*C1 = 0.039, so AttFactor = 50 / Sqrt(48.03^2 + 6.28^2) = 1.032, about +0.3 dB.
+            AttFactor = R / Math.Sqrt((R - (W ^ 2) * L1 * C1 * R) ^ 2 + (W * L1) ^ 2)
             PP_Amp.Add(f, 20 * Math.Log10(AttFactor))
             PP_Zin.Add(f, Zin)
             PP_VSWR.Add(f, VSWR)
@@ -198,7 +204,7 @@ Public Class EMIfilters
             ' zero, since f only grows by multiplying. The loop always plots Fstart once and stops
             ' before reaching Fstop.
             f = f * 1.05
-        Loop Until f >= Fstop
+        Loop Until f >= Fstop Or f <= 0
 
         ' Old curves are removed so that only the current sweep is shown.
         ZG_Amplitude_Phase.GraphPane.CurveList.Clear()
