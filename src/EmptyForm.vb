@@ -59,6 +59,7 @@ Public Class EmptyForm
     WebURI = New Uri(myUri)
 
     WebSite.Show()
+    Cursor = Cursors.Default
   End Sub
 
   Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -74,6 +75,7 @@ Public Class EmptyForm
     WebURI = New Uri(myUri)
 
     WebSite.Show()
+    Cursor = Cursors.Default
   End Sub
 
   Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
