@@ -16,7 +16,6 @@ Public Class Feedback
     End Sub
 
     Public Sub SetIcon()
-        InitializeComponent()
         Me.Icon = System.Drawing.Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly.Location)
     End Sub
 
@@ -35,8 +34,7 @@ Public Class Feedback
 
         Try
 
-            Dim SmtpServer As New SmtpClient()
-            Dim mail As New MailMessage()
+            Using SmtpServer As New SmtpClient(), mail As New MailMessage()
 
             SmtpServer.UseDefaultCredentials = False
             SmtpServer.Credentials = New Net.NetworkCredential("feedback@mail.example", "<SMTP_PASSWORD>")
@@ -45,15 +43,15 @@ Public Class Feedback
             SmtpServer.EnableSsl = True
             SmtpServer.Host = "smtp-mail.outlook.com"
 
-            mail = New MailMessage()
             mail.From = New MailAddress("feedback@mail.example")
             mail.To.Add("feedback@mail.example")
-            mail.Subject = "Feedback from WinRFCalc user: "
+            mail.Subject = "Feedback from WinRFCalc user: " & FeedBackFromForm
             mail.IsBodyHtml = False
             ' Text drops the rich-text formatting, matching IsBodyHtml = False.
-            mail.Body = txt_RTB.Text
+            mail.Body = PreText & txt_RTB.Text
 
             SmtpServer.Send(mail)
+            End Using
 
             Me.Close()
 
@@ -62,9 +60,6 @@ Public Class Feedback
             TT.MB("Mail error " & ex.ToString)
 
         End Try
-
-        ' Also reached after the error message, so the window closes either way.
-        Me.Close()
 
     End Sub
 
