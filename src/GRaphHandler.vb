@@ -116,7 +116,10 @@ Public Class GraphHandler
         Loop While PdB > -100
 
         'Display heading'
-        myGraph.DrawString("Spectral view harmonics and mixer intermodulation products", New Font("Arial", 12), New SolidBrush(Color.White), New Point(30, 15))
+        Using headFont As New Font("Arial", 12)
+            myGraph.DrawString("Spectral view harmonics and mixer intermodulation products", headFont, System.Drawing.Brushes.White, New Point(30, 15))
+        End Using
+        myGraph.Dispose()
 
     End Sub
 
@@ -136,6 +139,7 @@ Public Class GraphHandler
         Dim Rectan As New Rectangle(location, size)
 
         myGraph.DrawRectangle(GreenPen, Rectan)
+        myGraph.Dispose()
 
     End Sub
     Public Sub DrawIFCurve(ByRef P As PictureBox, Fmin As Integer, Fmax As Integer, IFC As Integer, IFPBW As Integer, IFRBW As Integer, Rejection As Integer, Xmin As Integer, Xmax As Integer, Ymin As Integer, Ymax As Integer)
@@ -160,6 +164,7 @@ Public Class GraphHandler
         myGraph.DrawLine(FuchsiaPen, Pt3, Pt4)
         myGraph.DrawLine(FuchsiaPen, Pt4, Pt5)
         myGraph.DrawLine(FuchsiaPen, Pt5, Pt6)
+        myGraph.Dispose()
 
 
     End Sub
@@ -251,6 +256,7 @@ Public Class GraphHandler
         LightBluePen.Dispose()
         LightCyanPen.Dispose()
         IMPen.Dispose()
+        myGraph.Dispose()
 
     End Function
 
@@ -308,6 +314,7 @@ Public Class GraphHandler
         LinSolid.Dispose()
         LinSolidLO1.Dispose()
         LinSolidLO2.Dispose()
+        myGraph.Dispose()
 
     End Sub
     Public Function MouseFreq(MouseX As Integer, Fmin As Integer, Fmax As Integer, Xmin As Integer, Xmax As Integer, Ymin As Integer, Ymax As Integer) As String
@@ -352,12 +359,15 @@ Public Class GraphHandler
 
         ' A count of 1 or less draws the text grey; above 1 it turns red and beeps if IFErrorBeep
         ' is set.
+        Dim errFont As New Font("Arial", 8)
         If N <= 1 Then
-            myGraph.DrawString("IF ERROR", New Font("Arial", 8), New SolidBrush(Color.DarkGray), New Point(3, 260))
+            myGraph.DrawString("IF ERROR", errFont, System.Drawing.Brushes.DarkGray, New Point(3, 260))
         Else
-            myGraph.DrawString("IF ERROR", New Font("Arial", 8), New SolidBrush(Color.Red), New Point(3, 260))
+            myGraph.DrawString("IF ERROR", errFont, System.Drawing.Brushes.Red, New Point(3, 260))
             If IFErrorBeep Then Beep()
         End If
+        errFont.Dispose()
+        myGraph.Dispose()
 
     End Sub
 End Class
