@@ -1,6 +1,6 @@
 Option Compare Text
 ''' <summary>
-''' Draws chart axes straight onto a PictureBox surface. One instance keeps its pens, font and
+''' Draws chart axes straight onto a PictureBox surface. One instance keeps its pens, fonts and
 ''' brushes for every call.
 ''' </summary>
 Public Class HIRFgraphs
@@ -10,6 +10,7 @@ Public Class HIRFgraphs
     Dim RedPen As New Pen(Brushes.Red, 1)
     Dim FuchsiaPen As New Pen(Brushes.Fuchsia, 1)
     Dim drawFont As System.Drawing.Font = New System.Drawing.Font("Arial", 8)
+    Dim drawFontSmall As System.Drawing.Font = New System.Drawing.Font("Arial", 7)
     Dim drawBrushBlack As New SolidBrush(Color.Black)
     Dim drawBrushBlue As New SolidBrush(Color.Blue)
     ''' <summary>
@@ -35,12 +36,11 @@ Public Class HIRFgraphs
         DeltaYAxis = Ymin - Ymax
         DeltaXAxis = Xmax - Xmin
         ' Assigning to an Integer rounds to even: a 500 px axis gives 12.5, which becomes 12, so
-        ' 40 steps may not end exactly at Xmax. Xmax - Xmin must be at least 21, because a smaller
-        ' width rounds the step to 0 and the linear tick loop never advances.
+        ' 40 steps may not end exactly at Xmax.
         IncrementX = DeltaXAxis / 40
         IncrementY = DeltaYAxis / 10
         Dim DivI As Double                     'Will hold the value to be substracted for the increment of new hor. points
-        Dim DeltaF As Integer
+        Dim DeltaF As Double
         Dim NbreOrdersY1 As Integer            'How many orders are in the Y axe
         'here is the way we find the number of Frequencies and to which magnitude
         DeltaF = Fmax - Fmin
@@ -81,7 +81,7 @@ Public Class HIRFgraphs
         P.Refresh()
         Application.DoEvents()
         ' The title is placed 220 px left of the right edge, so it follows the box width.
-        g.DrawString(T, New Font("Arial", 7), New SolidBrush(Color.Blue), New Point(P.Width - 220, 10))
+        g.DrawString(T, drawFontSmall, drawBrushBlue, New Point(P.Width - 220, 10))
         'Draw X axe with main index marks
         g.DrawLine(BlackPen, New Point(Xmin, Ymin), New Point(Xmin, Ymax))   'Y axe vertival line
         g.DrawLine(BlackPen, New Point(Xmin, Ymin), New Point(Xmax, Ymin))     'X axe horizontal line
@@ -103,7 +103,7 @@ Public Class HIRFgraphs
                     X = X + IncrementX
                     K = K + 1
                     Application.DoEvents()
-                Loop Until X > Xmax + IncrementX
+                Loop Until K > 40 Or X > Xmax
                 ' X has moved one step past the last tick, so X - IncrementX puts MHz beside that
                 ' tick.
                 g.DrawString("MHz", drawFont, drawBrushBlue, New Point(X - IncrementX + 5, Ymin - 10))             'writes the units of the frequency scale and at inmediate value
@@ -146,7 +146,7 @@ Public Class HIRFgraphs
                 Loop Until DC > 10
                 DC = 2
                 Do                       'this Do...loop is to draw the middle secondary grid marks
-                    g.DrawLine(BlackPen, New Point(Xmin + DeltaXAxis * 7 / 7 + Math.Log10(DC) * DeltaXAxis / 7, Ymin), New Point(Xmin + DeltaXAxis * 7 / 7 + Math.Log10(DC) * DeltaXAxis / 7, Ymin - 5)) 'draws the Log value marks
+                    If Xmin + DeltaXAxis * 7 / 7 + Math.Log10(DC) * DeltaXAxis / 7 <= Xmax Then g.DrawLine(BlackPen, New Point(Xmin + DeltaXAxis * 7 / 7 + Math.Log10(DC) * DeltaXAxis / 7, Ymin), New Point(Xmin + DeltaXAxis * 7 / 7 + Math.Log10(DC) * DeltaXAxis / 7, Ymin - 5)) 'draws the Log value marks
                     DC = DC + 1
                 Loop Until DC > 10
         End Select
@@ -161,7 +161,7 @@ Public Class HIRFgraphs
                 DC = 0                                    'Will be the Y coordinate of the lineal scale
                 Do
                     g.DrawLine(BlackPen, New Point(Xmin, Ymax + DC * IncrementY), New Point(Xmin + 5, Ymax + DC * IncrementY))
-                    g.DrawString(Format(ValS, "0"), New Font("Arial", 7), New SolidBrush(Color.Blue), New Point(1, Ymax + DC * IncrementY - 6))
+                    g.DrawString(Format(ValS, "0"), drawFontSmall, drawBrushBlue, New Point(1, Ymax + DC * IncrementY - 6))
                     ValS = ValS - DivS
                     DC = DC + 1
                 Loop Until DC > 9
@@ -219,6 +219,7 @@ Public Class HIRFgraphs
                     DC = DC + 1
                 Loop Until DC > 10
         End Select
+        g.Dispose()
         Exit Sub
     End Sub
 End Class
