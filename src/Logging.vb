@@ -4,7 +4,7 @@ Public Class Logging
     '  This is a work around to do the INITIALIZE and recapture the DIM.
     ' -------------------------------------------------------------------------
     Public Sub SetIcon()
-        InitializeComponent()
+        If Me.Controls.Count = 0 Then InitializeComponent()
         ' Takes the icon associated with the running executable instead of a file on disk.
         Me.Icon = System.Drawing.Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly.Location)
     End Sub
