@@ -170,6 +170,8 @@ Public Class Smith
         Dim p2 As System.Drawing.PointF = New System.Drawing.PointF(CType(Int((P2re + 1) * PolaPosX) + off, Single), CType(Int(-(P2im - 1) * PolaPosY) + off, Single))
 
         g.DrawLine(myPen, p1, p2)
+        myPen.Dispose()
+        g.Dispose()
 
     End Sub
 
