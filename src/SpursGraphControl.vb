@@ -106,7 +106,10 @@ Public Class SpursGraphControl
         MyGraphics.DrawString("MHz", drawFont, drawBrushBlue, New Point(Xmin - 25, Ypos - 7))
 
         ' Print title
-        MyGraphics.DrawString("RF, LO and IF graphical configurator", New Font("Arial", 7), New SolidBrush(Color.Black), New Point(5, 5))
+        Using TitleFont As New Font("Arial", 7)
+            MyGraphics.DrawString("RF, LO and IF graphical configurator", TitleFont, drawBrushBlack, New Point(5, 5))
+        End Using
+        MyGraphics.Dispose()
 
     End Sub
 
@@ -118,6 +121,7 @@ Public Class SpursGraphControl
 
         Dim MyGraphics As Graphics = P.CreateGraphics()
         MyGraphics.DrawLine(RFPen, New Point(Xpmin, (Ypos - 40)), New Point(Xpmax, (Ypos - 40)))
+        MyGraphics.Dispose()
 
     End Sub
 
@@ -129,6 +133,7 @@ Public Class SpursGraphControl
 
         Dim MyGraphics As Graphics = P.CreateGraphics()
         MyGraphics.DrawLine(LOPen, New Point(Xpmin, (Ypos - 20)), New Point(Xpmax, (Ypos - 20)))
+        MyGraphics.Dispose()
 
     End Sub
 
@@ -140,12 +145,12 @@ Public Class SpursGraphControl
 
         Dim MyGraphics As Graphics = P.CreateGraphics()
         MyGraphics.DrawLine(MirrorPen, New Point(Xpmin, (Ypos - 60)), New Point(Xpmax, (Ypos - 60)))
+        MyGraphics.Dispose()
 
     End Sub
 
     Function GetIF(ByRef P As PictureBox, ByVal Xpixel As Integer, ByVal Resolution As Double,
                    ByVal Ypos As Integer, ByVal Fstart As Integer) As Integer
-        Dim Myg As Graphics = P.CreateGraphics()
         ' Inverse of the band mapping: pixel minus the 25 pixel margin, times MHz per pixel, plus
         ' Fstart, truncated to whole MHz.
         Dim F As Integer = (Xpixel - 25) * Resolution + Fstart
@@ -181,6 +186,7 @@ Public Class SpursGraphControl
         MyGraphics.DrawLine(FuchsiaPen, Pbmin, Pbmax)
         MyGraphics.DrawLine(FuchsiaPen, Pbmax, PC2)
         MyGraphics.DrawLine(FuchsiaPen, PC2, Pmax)
+        MyGraphics.Dispose()
 
     End Sub
 
@@ -198,9 +204,6 @@ Public Class SpursGraphControl
         Dim printIF7 As Pen = New System.Drawing.Pen(Brushes.LightBlue, GlobalsMixerSpurs.SpectralWidth)
         Dim printIF8 As Pen = New System.Drawing.Pen(Brushes.LightCyan, GlobalsMixerSpurs.SpectralWidth)
         Dim printIF9 As Pen = New System.Drawing.Pen(Brushes.LightSalmon, GlobalsMixerSpurs.SpectralWidth)
-        Dim printLO As Pen = New System.Drawing.Pen(Brushes.LightSalmon, GlobalsMixerSpurs.SpectralWidth)
-        Dim printLO2 As Pen = New System.Drawing.Pen(Brushes.LightSalmon, GlobalsMixerSpurs.SpectralWidth)
-        Dim printLO3 As Pen = New System.Drawing.Pen(Brushes.LightSalmon, GlobalsMixerSpurs.SpectralWidth)
 
         Dim MyGraphics As Graphics = P.CreateGraphics()
         Dim Resolution = (Xmax - Xmin) / (Fmax - Fmin)
@@ -264,6 +267,7 @@ Public Class SpursGraphControl
         printIF7.Dispose()
         printIF8.Dispose()
         printIF9.Dispose()
+        MyGraphics.Dispose()
         Return Render
     End Function
 
@@ -312,6 +316,7 @@ Public Class SpursGraphControl
         printLO.Dispose()
         printLO2.Dispose()
         printLO3.Dispose()
+        MyGraphics.Dispose()
     End Sub
 
 
@@ -342,11 +347,12 @@ Public Class SpursGraphControl
         Dim MyGraphics As Graphics = P.CreateGraphics()
         ' N of 0 or 1 draws the label grey; higher N draws it red and may beep.
         If N <= 1 Then
-            MyGraphics.DrawString("IF ERROR", New Font("Arial", 8), New SolidBrush(Color.DarkGray), New Point(3, 260))
+            MyGraphics.DrawString("IF ERROR", drawFont, Brushes.DarkGray, New Point(3, 260))
         Else
-            MyGraphics.DrawString("IF ERROR", New Font("Arial", 8), New SolidBrush(Color.Red), New Point(3, 260))
+            MyGraphics.DrawString("IF ERROR", drawFont, Brushes.Red, New Point(3, 260))
             If GlobalsMixerSpurs.IFErrorBeep = True Then Beep()
         End If
+        MyGraphics.Dispose()
 
     End Sub
 
