@@ -52,6 +52,7 @@ Public Class TEST
         Dim strURL As String = "https://toolsite.example/Contact/"
         Globals.WebURI = New Uri(strURL)
         WebSite.Show()
+        Me.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
     '---------------------------------------------------------------------------------
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -63,6 +64,7 @@ Public Class TEST
         Dim strURL As String = "https://toolsite.example/"
         Globals.WebURI = New Uri(strURL)
         WebSite.Show()
+        Me.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
     '---------------------------------------------------------------------------------
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
