@@ -136,7 +136,7 @@ Public Class TellUsWhatYouThink
 
     Private Sub TellUsWhatYouThink_Closing(sender As Object, e As EventArgs) Handles MyBase.Closing
         Try
-            My.Forms.WebBrowser_Feedback.Close()
+            If My.Forms.WebBrowser_Feedback.WindowState = FormWindowState.Minimized Then My.Forms.WebBrowser_Feedback.Close()
         Catch ex As Exception
 
         End Try
