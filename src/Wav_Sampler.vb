@@ -9,12 +9,16 @@ Public Class Wav_Sampler
     Dim SampleRate As Integer
     Dim allsamples As Single()
     Dim cap As New WasapiLoopbackCapture
+    Dim Recording As Boolean
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+
+        If Recording Then Exit Sub
 
         AddHandler cap.DataAvailable, AddressOf RecordedDataAvailable
 
         cap.StartRecording()
+        Recording = True
 
     End Sub
 
@@ -34,8 +38,9 @@ Public Class Wav_Sampler
     Sub NAudioDurationTest()
 
         Dim FileLength As String
-        Dim reader As New NAudio.Wave.WaveFileReader(FileName)
-        FileLength = reader.TotalTime.TotalSeconds.ToString
+        Using reader As New NAudio.Wave.WaveFileReader(FileName)
+            FileLength = reader.TotalTime.TotalSeconds.ToString
+        End Using
 
         ' Int drops the fraction, so 12.7 seconds shows as 12.
         Console.WriteLine("The file duration is " & Int(FileLength).ToString & " seconds")
@@ -118,6 +123,15 @@ Public Class Wav_Sampler
     Private Sub Wav_Sampler_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Icon = New Icon(IconFile)
+
+    End Sub
+
+    Private Sub Wav_Sampler_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+
+        RemoveHandler cap.DataAvailable, AddressOf RecordedDataAvailable
+        cap.StopRecording()
+        cap.Dispose()
+        Recording = False
 
     End Sub
 End Class
