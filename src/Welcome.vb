@@ -109,7 +109,7 @@ Public Class Welcome
                 msg = MessageBox.Show("The e-mail address is NOT valid.
 
 Please retry.", "Welcome user information", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                txt_email.Text = "Please re-enter your e-mail here"
+                txt_email.Text = ""
                 Exit Sub
             End If
             If PuntIndex > AtSignIndex Then   ' Punt moet altijd later komen dan de @ sign.
@@ -119,7 +119,7 @@ Please retry.", "Welcome user information", MessageBoxButtons.OK, MessageBoxIcon
             msg = MessageBox.Show("The e-mail address is NOT valid.
 
 Please retry.", "Welcome user information", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            txt_email.Text = "Please re-enter your e-mail here"
+            txt_email.Text = ""
         End If
 
 
@@ -127,6 +127,7 @@ Please retry.", "Welcome user information", MessageBoxButtons.OK, MessageBoxIcon
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
+        Clc_SWB_RFtoolbox.Close()
     End Sub
 
     Private Sub Label7_Click(sender As Object, e As EventArgs) Handles Label7.Click
