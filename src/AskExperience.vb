@@ -77,6 +77,7 @@ Public Class AskExperience
             FileClose(FileNumber)
 
         Catch ex As Exception
+            FileClose(FileNumber)
             TT.AddToEventLog("Form: " & Name & " Write to INI file error")
         End Try
 

@@ -620,6 +620,7 @@ Public Class Clc_FIRfilter_Design
 
             Btn_Calculate.PerformClick()
         Catch Ex As Exception
+            FileClose(FileNumber)
             Dim r1 As DialogResult = MessageBox.Show("Error in Open File procedure DSP filter design." & vbCrLf & Ex.Message, "",
                     MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -669,6 +670,7 @@ Public Class Clc_FIRfilter_Design
             End If
 
         Catch Ex As Exception
+            FileClose(FileNumber)
             Dim r1 As DialogResult = MessageBox.Show("Error in SaveToFile procedure DSP filter design.", "",
                     MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

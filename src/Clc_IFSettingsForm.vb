@@ -53,6 +53,7 @@ Public Class Clc_IFSettingsForm
                     FileClose(FileNumber)
 
                 Catch ex As Exception
+                    FileClose(FileNumber)
                 End Try
 
                 ' If the read above fails, these fields show whatever SetSpur already held.
@@ -132,6 +133,7 @@ Public Class Clc_IFSettingsForm
             FileClose(FileNumber)
 
         Catch ex As Exception
+            FileClose(FileNumber)
 
         End Try
         TT.MB("Settings saved")
