@@ -118,6 +118,7 @@ Public Class Bin_Calc
         Dim URLname As String = "https://toolsite.example/Contact/"
         WebURI = New Uri(URLname)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -128,6 +129,7 @@ Public Class Bin_Calc
         Dim URLname As String = "https://en.wikipedia.org/wiki/Binary-coded_decimal"
         WebURI = New Uri(URLname)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub OnTopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OnTopToolStripMenuItem.Click

@@ -59,6 +59,7 @@ Public Class Clc_3dBHybrid
         Dim Loc As String = "https://support.example/Contact/"
         WebURI = New Uri(Loc)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
         Cursor = Cursors.AppStarting
@@ -70,6 +71,7 @@ Public Class Clc_3dBHybrid
         Dim Loc As String = "https://en.wikipedia.org/wiki/Power_dividers_and_directional_couplers"
         WebURI = New Uri(Loc)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub cbo_FreqMult_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo_FreqMult.SelectedIndexChanged

@@ -70,5 +70,6 @@ Public Class Clc_AMtoPM
         Dim URL As String = "https://www.toolmaker.example/Contact/"
         WebURI = New Uri(URL)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 End Class

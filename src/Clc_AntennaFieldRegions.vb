@@ -8,6 +8,7 @@ Public Class Clc_AntennaFieldRegions
         Dim URL As String = "https://en.wikipedia.org/wiki/Near_and_far_field"
         WebURI = New Uri(URL)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click

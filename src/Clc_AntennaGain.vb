@@ -39,6 +39,7 @@ Public Class Clc_AntennaGain
         Dim Txt As String = "https://support.example/Contact/"
         WebURI = New Uri(Txt)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipadiaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipadiaToolStripMenuItem.Click
@@ -49,6 +50,7 @@ Public Class Clc_AntennaGain
         Dim Txt As String = "https://en.wikipedia.org/wiki/Gain_(antenna)"
         WebURI = New Uri(Txt)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub OnTopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OnTopToolStripMenuItem.Click

@@ -41,6 +41,7 @@ Public Class Clc_Antennas_AF_TAF
         WebURI = New Uri(myURL)
 
         My.Forms.WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -53,6 +54,7 @@ Public Class Clc_Antennas_AF_TAF
         myURL = "https://en.wikipedia.org/wiki/Antenna_factor"
         WebURI = New Uri(myURL)
         My.Forms.WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub OnTopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OnTopToolStripMenuItem.Click

@@ -133,6 +133,7 @@ Public Class Clc_AttenuationMatching
         Dim WebURL As String = "https://www.contact-host.example/Contact/"
         WebURI = New Uri(WebURL)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -143,6 +144,7 @@ Public Class Clc_AttenuationMatching
         Dim WebURL As String = "https://en.wikipedia.org/wiki/Attenuator_(electronics)"
         WebURI = New Uri(WebURL)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub ud_Zin_ValueChanged(sender As Object, e As EventArgs) Handles ud_Zin.ValueChanged

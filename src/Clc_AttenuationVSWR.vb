@@ -17,6 +17,7 @@ Public Class Clc_AttenuationVSWR
         str = "https://calc-site.example/Contact/"
         Globals.WebURI = New System.Uri(str)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 
@@ -100,6 +101,7 @@ Public Class Clc_AttenuationVSWR
         str = "https://en.wikipedia.org/wiki/Attenuator_(electronics)"
         Globals.WebURI = New System.Uri(str)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub ud_VSWR_ValueChanged(sender As Object, e As EventArgs) Handles ud_VSWR.ValueChanged

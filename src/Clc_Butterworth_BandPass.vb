@@ -42,5 +42,6 @@ Public Class Clc_Butterworth_BandPass
         WebSite.Location = screen.Bounds.Location + New Point(50, 50)
         WebURI = New Uri("https://feedback-portal.example/Contact/")
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 End Class

@@ -311,6 +311,7 @@ Private Sub FeedbackToolStripMenuItem_Click(ByVal sender As System.Object, ByVal
     uri = "https://www.calc-site.example/Contact/"
     WebURI = New Uri(uri)
     WebSite.Show()
+    Me.Cursor = Cursors.Default
 
 End Sub
 #End Region
@@ -327,6 +328,7 @@ Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) H
     uri = "https://en.wikipedia.org/wiki/RF_chain#Cumulative_noise_factor_%28Noise_Figure%29"
     WebURI = New Uri(uri)
     WebSite.Show()
+    Me.Cursor = Cursors.Default
 
 End Sub
 #End Region

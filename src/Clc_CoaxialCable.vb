@@ -42,6 +42,7 @@ Public Class Clc_CoaxialCable
         Link = "https://calculator.example/Contact/"
         WebURI = New Uri(Link)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -53,6 +54,7 @@ Public Class Clc_CoaxialCable
         Link = "https://en.wikipedia.org/wiki/Coaxial_cable"
         WebURI = New Uri(Link)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
 

@@ -287,6 +287,7 @@ Public Class Clc_Complex_Calculations
         webAddress = "https://vendor.example/Contact/"
         WebURI = New Uri(webAddress)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
     Private Sub HelpToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HelpToolStripMenuItem.Click
         screen = Screen.FromControl(Form.ActiveForm)

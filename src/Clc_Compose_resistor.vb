@@ -108,6 +108,7 @@ Public Class Clc_Compose_Resistor
         WebURI = New Uri(URL)
 
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 
@@ -124,6 +125,7 @@ Public Class Clc_Compose_Resistor
         WebURI = New Uri(URL)
 
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 

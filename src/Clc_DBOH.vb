@@ -117,6 +117,7 @@ Public Class Clc_DBOH
         url = "https://vendor.example/Contact/"
         WebURI = New Uri(url)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -128,6 +129,7 @@ Public Class Clc_DBOH
         url = "https://en.wikipedia.org/wiki/Binary-coded_decimal"
         WebURI = New Uri(url)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub OnTopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OnTopToolStripMenuItem.Click

@@ -60,6 +60,7 @@ Public Class Clc_EVM_SNR
         WebSite.Location = screen.Bounds.Location + New Point(50, 50)
         WebURI = New Uri("https://tools.example/Contact/")
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
 End Class

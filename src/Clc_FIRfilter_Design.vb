@@ -472,6 +472,7 @@ Public Class Clc_FIRfilter_Design
         Dim myurl As String = "https://rf-tools.example/Contact/"
         WebURI = New Uri(myurl)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 
@@ -550,6 +551,7 @@ Public Class Clc_FIRfilter_Design
         Dim myurl As String = "https://en.wikipedia.org/wiki/Finite_impulse_response"
         WebURI = New Uri(myurl)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub btn_CoefFiles_Click(sender As Object, e As EventArgs) Handles btn_CoefFiles.Click

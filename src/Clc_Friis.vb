@@ -71,6 +71,7 @@ Public Class Clc_Friis
         WebAddress = "https://radio-tools.example/Contact/"
         WebURI = New Uri(WebAddress)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -82,6 +83,7 @@ Public Class Clc_Friis
         WebAddress = "https://en.wikipedia.org/wiki/Free-space_path_loss"
         WebURI = New Uri(WebAddress)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
     ''' <summary>
     ''' Each input control recalculates on change, so Button1 only repeats the last result.
@@ -133,5 +135,6 @@ Public Class Clc_Friis
         WebAddress = "https://www.youtube.com/watch?v=hnTshtQmJ_c"
         WebURI = New Uri(WebAddress)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 End Class

@@ -218,6 +218,7 @@ Public Class Clc_IDF_Mechanical
         WebURI = New Uri(AddressAndPath)
 
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 

@@ -150,6 +150,7 @@ Public Class Clc_IFSettingsForm
         url = "https://www.vendor.example/Contact/"
         WebURI = New Uri(url)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click

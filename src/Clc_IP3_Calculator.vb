@@ -14,6 +14,7 @@ Public Class Clc_IP3_Calculator
         Dim MyURL As String = "https://feedback.example/Contact/"
         WebURI = New Uri(MyURL)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub IP3_Calculator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -70,6 +71,7 @@ Public Class Clc_IP3_Calculator
         Dim MyURL As String = "https://en.wikipedia.org/wiki/Third-order_intercept_point"
         WebURI = New Uri(MyURL)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     ''' <summary>

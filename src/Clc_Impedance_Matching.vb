@@ -159,6 +159,7 @@ Public Class Clc_Impedance_Matching
         Dim URL = "https://contact.example/Contact/"
         WebURI = New Uri(URL)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -169,6 +170,7 @@ Public Class Clc_Impedance_Matching
         Dim URL = "https://en.wikipedia.org/wiki/Impedance_matching#Filters"
         WebURI = New Uri(URL)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub OnTopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OnTopToolStripMenuItem.Click

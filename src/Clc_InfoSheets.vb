@@ -40,6 +40,7 @@ Public Class Clc_InfoSheets
         WebSite.Location = screen.Bounds.Location + New Point(50, 50)
         WebURI = New Uri("https://vendor.example/Contact/")
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click

@@ -70,6 +70,7 @@ Public Class Clc_Intermod_Calculator
         Dim url = "https://en.wikipedia.org/wiki/Third-order_intercept_point"
         WebURI = New Uri(url)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub ud_Plow_ValueChanged(sender As Object, e As EventArgs) Handles ud_Plow.ValueChanged

@@ -95,6 +95,7 @@ Public Class Clc_LC_reactance
         Dim turl As String = "https://en.wikipedia.org/wiki/Electrical_reactance"
         WebURI = New Uri(turl)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
@@ -139,6 +140,7 @@ Public Class Clc_LC_reactance
         Dim turl As String = "https://feedback-site.example/Contact/"
         WebURI = New Uri(turl)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub ud_Freq_ValueChanged(sender As Object, e As EventArgs) Handles ud_Freq.ValueChanged

@@ -132,6 +132,7 @@ Public Class Clc_MagLoop
         Dim myader As String = "https://contact.example/Contact/"
         WebURI = New Uri(myader)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -143,6 +144,7 @@ Public Class Clc_MagLoop
         Dim myader As String = "https://en.wikipedia.org/wiki/Loop_antenna"
         WebURI = New Uri(myader)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click

@@ -353,5 +353,6 @@ Public Class Clc_MixerSpurs
         WebSite.Location = screen.Bounds.Location + New Point(50, 50)
         WebURI = New Uri("https://www.vendor.example/Contact/")
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 End Class

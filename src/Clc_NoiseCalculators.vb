@@ -75,6 +75,7 @@ Public Class Clc_NoiseCalculators
         ' The address is stored in the shared WebURI before the page form is shown.
         WebURI = New System.Uri(WebsiteSelect)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 

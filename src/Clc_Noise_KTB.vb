@@ -52,6 +52,7 @@ Public Class Clc_Noise_KTB
         WebURI = New Uri(URLs)
 
         WebSite.Show()
+        Cursor = Cursors.Default
 
     End Sub
 
@@ -66,6 +67,7 @@ Public Class Clc_Noise_KTB
         WebURI = New Uri(URLs)
 
         WebSite.Show()
+        Cursor = Cursors.Default
 
     End Sub
 

@@ -158,6 +158,7 @@ Public Class Clc_PIM2400
         WebSite.Location = screen.Bounds.Location + New Point(50, 50)
         WebURI = New Uri("https://vendor-site.example/Contact/")
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
 End Class

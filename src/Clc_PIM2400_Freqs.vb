@@ -281,6 +281,7 @@ Partial Public Class Clc_PIM2400_Freqs
         WebSite.Location = screen.Bounds.Location + New Point(50, 50)
         WebURI = New Uri("https://vendor-site.example/Contact/")
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -290,6 +291,7 @@ Partial Public Class Clc_PIM2400_Freqs
         WebSite.Location = screen.Bounds.Location + New Point(50, 50)
         WebURI = New Uri("https://en.wikipedia.org/wiki/Intermodulation#Passive_intermodulation_(PIM)")
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
 End Class

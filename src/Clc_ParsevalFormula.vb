@@ -25,6 +25,7 @@ Public Class Clc_ParsevalFormula
         Dim url As String: url = "https://www.contact-site.example/Contact/"
         WebURI = New Uri(url)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -35,5 +36,6 @@ Public Class Clc_ParsevalFormula
         Dim url As String: url = "https://en.wikipedia.org/wiki/Parseval%27s_theorem"
         WebURI = New Uri(url)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 End Class

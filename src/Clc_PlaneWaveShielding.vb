@@ -162,6 +162,7 @@ Public Class Clc_PlaneWaveShielding
         Dim myString As String = "https://calc-vendor.example/Contact/"
         WebURI = New Uri(myString)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -172,6 +173,7 @@ Public Class Clc_PlaneWaveShielding
         Dim myString As String = "https://en.wikipedia.org/wiki/Faraday_cage"
         WebURI = New Uri(myString)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub OnTopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OnTopToolStripMenuItem.Click

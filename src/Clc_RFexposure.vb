@@ -64,6 +64,7 @@ Public Class Clc_RFexposure
         WebSite.Location = screen.Bounds.Location + New Point(50, 50)
         WebURI = New Uri("https://feedback.example/Contact/")
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
 End Class

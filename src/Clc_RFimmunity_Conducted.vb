@@ -181,6 +181,7 @@ Public Class Clc_RFimmunity_Conducted
         Dim webAddress As String = "https://www.vendor-site.example/Contact/"
         WebURI = New Uri(webAddress)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub radio_ManualEnter_CheckedChanged(sender As Object, e As EventArgs) Handles radio_ManualEnter.CheckedChanged

@@ -962,6 +962,7 @@ Public Class Clc_RFimmunity_Radiated
         Dim url = "https://feedback.example/Contact/"
         WebURI = New Uri(url)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub HelpToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HelpToolStripMenuItem.Click

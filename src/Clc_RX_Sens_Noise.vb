@@ -251,6 +251,7 @@ Public Class Clc_RX_Sens_Noise
         WebURI = New Uri(ink)
 
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 

@@ -67,6 +67,7 @@ Public Class Clc_RadarTargetVelocity
         WebURI = New Uri(WebURL)
 
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     '-----------------------------------------------------------
@@ -80,6 +81,7 @@ Public Class Clc_RadarTargetVelocity
         WebURI = New Uri(WebURL)
 
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     '------------------------------------------------------------

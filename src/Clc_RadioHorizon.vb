@@ -95,6 +95,7 @@ Public Class Clc_RadioHorizon
         Dim u As String = "https://feedback.example/Contact/"
         WebURI = New Uri(u)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -105,6 +106,7 @@ Public Class Clc_RadioHorizon
         Dim u As String = "https://en.wikipedia.org/wiki/Line-of-sight_propagation"
         WebURI = New Uri(u)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
 #End Region

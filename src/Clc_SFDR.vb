@@ -51,6 +51,7 @@ Public Class Clc_SFDR
         Dim Url As String = "https://calc-vendor.example/Contact/"
         WebURI = New Uri(Url)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -61,6 +62,7 @@ Public Class Clc_SFDR
         Dim Url As String = "https://en.wikipedia.org/wiki/Spurious-free_dynamic_range"
         WebURI = New Uri(Url)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()

@@ -73,6 +73,7 @@ Public Class Clc_SWB_AntennasAndPropagation
         Dim StatisticsURL As String = "https://tools.example/Contact/"
         WebURI = New Uri(StatisticsURL)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 

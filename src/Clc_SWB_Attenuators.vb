@@ -49,6 +49,7 @@ Public Class Clc_SWB_Attenuators
         Dim sURL As String = "https://vendor-site.example/Contact/"
         WebURI = New Uri(sURL)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub btn_AttImproveVSWR_Click(sender As Object, e As EventArgs) Handles btn_AttImproveVSWR.Click

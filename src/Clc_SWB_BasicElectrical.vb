@@ -27,6 +27,7 @@ Public Class Clc_SWB_BasicElectrical
         ' WebURI is assigned before Show.
         WebURI = New Uri(URL)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
         Cursor = Cursors.AppStarting
@@ -36,6 +37,7 @@ Public Class Clc_SWB_BasicElectrical
         Dim URL As String = "https://en.wikipedia.org/wiki/Resistor#Series_and_parallel_circuits"
         WebURI = New Uri(URL)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
     Private Sub btn_VIP_Click(sender As Object, e As EventArgs) Handles btn_VIP.Click
         screen = Screen.FromControl(Form.ActiveForm)

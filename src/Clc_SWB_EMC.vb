@@ -78,6 +78,7 @@ Public Class Clc_SWB_EMC
         WebSite.Location = screen.Bounds.Location + New Size(50, 50)
         WebURI = New System.Uri("https://feedback.example/Contact/")
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click

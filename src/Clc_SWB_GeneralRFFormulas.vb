@@ -86,6 +86,7 @@ Public Class Clc_SWB_GeneralRFFormulas
         Dim WebAdr As String = "https://en.wikipedia.org/wiki/Reflection_coefficient"
         WebURI = New Uri(WebAdr)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 
@@ -98,6 +99,7 @@ Public Class Clc_SWB_GeneralRFFormulas
         Dim WebAdr As String = "https://en.wikipedia.org/wiki/Electrical_reactance"
         WebURI = New Uri(WebAdr)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 
@@ -110,6 +112,7 @@ Public Class Clc_SWB_GeneralRFFormulas
         Dim WebAdr As String = "https://en.wikipedia.org/wiki/LC_circuit"
         WebURI = New Uri(WebAdr)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 
@@ -122,6 +125,7 @@ Public Class Clc_SWB_GeneralRFFormulas
         Dim WebAdr As String = "https://en.wikipedia.org/wiki/Noise_temperature"
         WebURI = New Uri(WebAdr)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 
@@ -134,6 +138,7 @@ Public Class Clc_SWB_GeneralRFFormulas
         Dim WebAdr As String = "https://en.wikipedia.org/wiki/Coaxial_cable"
         WebURI = New Uri(WebAdr)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 
@@ -146,6 +151,7 @@ Public Class Clc_SWB_GeneralRFFormulas
         Dim WebAdr As String = "https://en.wikipedia.org/wiki/Inductance"
         WebURI = New Uri(WebAdr)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 

@@ -68,6 +68,7 @@ Public Class Clc_SWB_RadarTools
         ' Set before Show so the URI is in place when WebSite opens.
         Globals.WebURI = New Uri(U)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     ''' <summary>

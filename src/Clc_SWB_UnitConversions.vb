@@ -36,6 +36,7 @@ Public Class Clc_SWB_UnitConversions
         WebSite.Location = screen.Bounds.Location + New Point(50, 50)
         WebURI = New Uri("https://vendor-site.example/Contact/")
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub OnTopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OnTopToolStripMenuItem.Click

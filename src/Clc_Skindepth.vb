@@ -229,6 +229,7 @@ Public Class Clc_Skindepth
         WebURI = New Uri(myUri)
 
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -242,6 +243,7 @@ Public Class Clc_Skindepth
         WebURI = New Uri(myUri)
 
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub OnTopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OnTopToolStripMenuItem.Click

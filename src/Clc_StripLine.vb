@@ -109,6 +109,7 @@ Public Class Clc_StripLine
         Dim U As String = "https://en.wikipedia.org/wiki/TEM_cell#Description"
         WebURI = New Uri(U)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub FeedbackToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FeedbackToolStripMenuItem.Click
@@ -121,6 +122,7 @@ Public Class Clc_StripLine
         Dim U As String = "https://feedback-portal.example/Contact/"
         WebURI = New Uri(U)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub OnTopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OnTopToolStripMenuItem.Click

@@ -20,6 +20,7 @@ Public Class Clc_TransmissionLines
         Dim str As String = "https://radiotools.example/Contact/"
         WebURI = New Uri(str)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub TransmissionLines_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -359,6 +360,7 @@ Public Class Clc_TransmissionLines
         Dim str As String = "https://en.wikipedia.org/wiki/Transmission_line"
         WebURI = New Uri(str)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
 

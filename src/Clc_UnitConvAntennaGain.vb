@@ -110,6 +110,7 @@ Public Class Clc_UnitConvAntennaGain
         Dim address = "https://contact.example/Contact/"
         WebURI = New Uri(address)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub ud_AntGaindB_ValueChanged(sender As Object, e As EventArgs) Handles ud_AntGaindB.ValueChanged

@@ -786,6 +786,7 @@ Public Class Clc_UnitConvPower
         WebURI = New Uri(InboxURL)
 
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub HelpToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HelpToolStripMenuItem.Click

@@ -70,6 +70,7 @@ Public Class Clc_VSWR_Reflection
         URL = "https://en.wikipedia.org/wiki/Standing_wave_ratio"
         WebURI = New Uri(URL)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub FeedbackToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FeedbackToolStripMenuItem.Click
@@ -81,6 +82,7 @@ Public Class Clc_VSWR_Reflection
         URL = "https://calcsite.example/Contact/"
         WebURI = New Uri(URL)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
 End Class

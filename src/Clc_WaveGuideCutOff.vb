@@ -45,6 +45,7 @@ Public Class Clc_WaveGuideCutOff
         Dim URI As String = "https://www.product-site.example/Contact/"
         WebURI = New System.Uri(URI)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
         Me.Cursor = Cursors.AppStarting
@@ -54,6 +55,7 @@ Public Class Clc_WaveGuideCutOff
         Dim URI As String = "https://en.wikipedia.org/wiki/Cutoff_frequency#Waveguides"
         WebURI = New System.Uri(URI)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
     Private Sub ud_W_ValueChanged(sender As Object, e As EventArgs) Handles ud_W.ValueChanged
         Calculate()

@@ -81,6 +81,7 @@ Public Class Clc_seeHIRFdata
         URL = "https://www.vendor-site.example/Contact/"
         WebURI = New Uri(URL)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs)
@@ -92,6 +93,7 @@ Public Class Clc_seeHIRFdata
         URL = "https://www.vendor-site.example/"
         WebURI = New Uri(URL)
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click

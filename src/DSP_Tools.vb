@@ -36,6 +36,7 @@ Public Class DSP_Tools
         WebSite.Location = screen.Bounds.Location + New Point(50, 50)
         WebURI = New Uri("https://feedback-portal.example/Contact/")
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub txt_DSP_Click(sender As System.Object, e As System.EventArgs) Handles txt_FIRdesign.Click
@@ -65,6 +66,7 @@ Public Class DSP_Tools
 
         WebURI = New Uri(WebSiteName)
         WebSite.Show()
+        Me.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
 
     Private Sub btn_DigitalFormats_Click(sender As System.Object, e As System.EventArgs) Handles btn_DigitalFormats.Click

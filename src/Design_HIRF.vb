@@ -343,6 +343,7 @@ Public Class Design_HIRF
         Dim WUri As String = "https://www.product-site.example/Contact/"
         WebURI = New Uri(WUri)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -353,6 +354,7 @@ Public Class Design_HIRF
         Dim WUri As String = "https://en.wikipedia.org/wiki/High-intensity_radiated_field"
         WebURI = New Uri(WUri)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click

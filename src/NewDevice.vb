@@ -51,6 +51,7 @@ Public Class NewDevice
         WebURI = New Uri(uri)
 
         Call WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -63,6 +64,7 @@ Public Class NewDevice
         WebURI = New Uri(uri)
 
         Call WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click

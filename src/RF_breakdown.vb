@@ -58,6 +58,7 @@ Public Class RF_breakdown
         ' WebURI is set before Show so the address is in place when the window appears.
         WebURI = New Uri(Dummy_URL)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub WikipediaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WikipediaToolStripMenuItem.Click
@@ -70,6 +71,7 @@ Public Class RF_breakdown
 
         WebURI = New Uri(Dummy_URL)
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click

@@ -42,6 +42,7 @@ Public Class RI_2023
         Globals.WebURI = New Uri(TargetStr)
 
         WebSite.Show()
+        Me.Cursor = Cursors.Default
     End Sub
 
 End Class

@@ -51,6 +51,7 @@ Public Class ReportGen
         WebURI = New Uri(uriString)
 
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 
@@ -66,6 +67,7 @@ Public Class ReportGen
 
 
         WebSite.Show()
+        Me.Cursor = Cursors.Default
 
 
     End Sub

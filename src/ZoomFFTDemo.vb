@@ -108,5 +108,6 @@ Public Class ZoomFFTDemo
         WebSite.Location = screen.Bounds.Location + New Point(50, 50)
         WebURI = New Uri("https://feedback-portal.example/Contact/")
         WebSite.Show()
+        Cursor = Cursors.Default
     End Sub
 End Class
