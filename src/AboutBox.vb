@@ -9,7 +9,7 @@ Public NotInheritable Class AboutBox
 
     Private Sub AboutBox1_Load(sender As Object, e As EventArgs) Handles Me.Load
         ToolTip1.AutomaticDelay = 500       '--- Holds for .5 sec initial popup
-        ToolTip1.AutoPopDelay = 60000       '--- Holds popup for 60 sec duration
+        ToolTip1.AutoPopDelay = 32767       '--- Holds popup for 32.8 sec, the longest the native tooltip allows
         ToolTip1.ReshowDelay = 10           '--- Allows for almost instantaneous redisplay of popup
 
         Me.Icon = New Icon(Globals.IconFile)

@@ -22,7 +22,7 @@ Public Class AskExperience
         Me.ToolStripStatusLabel1.Text = " | " & String.Format("Version {0}" & VersionExtension, My.Application.Info.Version.ToString) & " | "
 
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
 
         Loaded = True

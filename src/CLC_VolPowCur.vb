@@ -24,7 +24,7 @@ Public Class Clc_VolPowCur
 
         With ToolTip1
             .AutomaticDelay = 500
-            .AutoPopDelay = 60000
+            .AutoPopDelay = 32767
             .ReshowDelay = 10
         End With
 

@@ -24,7 +24,7 @@ Public Class Clc_3dBHybrid
 
         ToolStripStatusLabel1.Text = " | " & String.Format("Version {0}" & VersionExtension, My.Application.Info.Version.ToString) & " | "
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000  'in msec
+        ToolTip1.AutoPopDelay = 32767  'in msec
         ToolTip1.ReshowDelay = 10
 
         Z0 = ud_Impedance.Value

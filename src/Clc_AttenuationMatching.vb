@@ -24,7 +24,7 @@ Public Class Clc_AttenuationMatching
         WebReply = TT.DataToElravo("[OF]", MyRandomNumber.ToString, Name, WebReplyMsg, InternetIsOn)
         ToolStripStatusLabel1.Text = " | " & String.Format("Version {0}" & VersionExtension, My.Application.Info.Version.ToString) & " | "
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
         ' Each assignment raises ValueChanged, which reruns Calculate. In the trial version these
         ' defaults remain fixed because the controls are disabled.

@@ -55,7 +55,7 @@ Public Class Clc_AttenuationVSWR
 
         'Help Tooltips
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
 
         ' Each assignment raises ValueChanged and runs Calculate. The explicit call below still

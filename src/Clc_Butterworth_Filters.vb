@@ -32,8 +32,8 @@ Public Class Clc_Butterworth_Filters
         WebReply = TT.DataToRodem("[OF]", MyRandomNumber.ToString, Me.Name, WebReplyMsg, InternetIsOn)
 
         ToolTip1.AutomaticDelay = 500
-        ' Tooltips stay up for 60 seconds.
-        ToolTip1.AutoPopDelay = 60000
+        ' Tooltips stay up for 32.8 seconds, the longest the native tooltip allows.
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
 
     End Sub

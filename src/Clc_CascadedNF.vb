@@ -72,9 +72,9 @@ Private Sub CascadedNF_Load(ByVal sender As System.Object, ByVal e As System.Eve
 
     ' Adjust the ToolTip timing values.
     ToolTip1.AutomaticDelay = 500
-    ' 60 s keeps the multi-line tooltip on cbo_Stages readable. The NumericUpDown inputs default
+    ' 32.8 s keeps the multi-line tooltip on cbo_Stages readable. The NumericUpDown inputs default
     ' to a maximum of 100.
-    ToolTip1.AutoPopDelay = 60000
+    ToolTip1.AutoPopDelay = 32767
     ToolTip1.ReshowDelay = 10
 
     ' Calculate and present the result

@@ -16,7 +16,7 @@ Public Class Clc_Cheb_Bandstop
         ToolStripStatusLabel1.Text = " | " & String.Format("Version {0}" & VersionExtension, My.Application.Info.Version.ToString) & " | "
         WebReply = TT.DataToRodem("[OF]", MyRandomNumber.ToString, Me.Name, WebReplyMsg, InternetIsOn)
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
         ' Selecting the unit runs the first calculation.
         cbo_Unit.Text = "MHz"

@@ -30,7 +30,7 @@ Public Class Clc_Chebyshev_Filters
         WebReply = TT.DataToRodem("[OF]", MyRandomNumber.ToString, Me.Name, WebReplyMsg, InternetIsOn)
 
         ToolTip1.AutomaticDelay = 500 ' default value
-        ToolTip1.AutoPopDelay = 60000 'default is 5000
+        ToolTip1.AutoPopDelay = 32767 'default is 5000
         ToolTip1.ReshowDelay = 10
     End Sub
 

@@ -11,7 +11,7 @@ Public Class Clc_CoaxialCable
         WebReply = TT.DataToRodem("[OF]", MyRandomNumber.ToString, Me.Name, WebReplyMsg, InternetIsOn)
         ToolStripStatusLabel1.Text = " | " & String.Format("Version {0}" & VersionExtension, My.Application.Info.Version.ToString) & " | "
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000    'Amount of time it stays visible 1 min 
+        ToolTip1.AutoPopDelay = 32767    'Amount of time it stays visible, 32.8 sec 
         ToolTip1.ReshowDelay = 10
         If ProVersion = False Then
             OnTopToolStripMenuItem.Enabled = False

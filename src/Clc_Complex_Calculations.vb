@@ -270,10 +270,10 @@ Public Class Clc_Complex_Calculations
         '------------------------------------------------------------------------------------
         WebReply = TT.DataToElravo("[OF]", MyRandomNumber.ToString, Me.Name, WebReplyMsg, InternetIsOn)
         ' Setting AutomaticDelay resets the other tooltip delays, so it must come before
-        ' AutoPopDelay and ReshowDelay or their values are lost. An AutoPopDelay of 60000 ms keeps
-        ' a tooltip up for one minute.
+        ' AutoPopDelay and ReshowDelay or their values are lost. An AutoPopDelay of 32767 ms keeps
+        ' a tooltip up for 32.8 s, the longest the native tooltip allows.
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
     End Sub
     Private Sub FeedbackToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FeedbackToolStripMenuItem.Click

@@ -27,7 +27,7 @@ Public Class Clc_Compose_Resistor
         ToolStripStatusLabel1.Text = " | " & String.Format("Version {0}" & VersionExtension, My.Application.Info.Version.ToString) & " | "
 
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
 
         ' Set last, after every control above has its value.

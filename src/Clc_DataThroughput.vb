@@ -28,7 +28,7 @@ Public Class Clc_DataThroughput
 
         'Auto Popup Delay
         ToolTip1.AutomaticDelay = 500    'ms
-        ToolTip1.AutoPopDelay = 60000   '60 seconds
+        ToolTip1.AutoPopDelay = 32767   '32.8 seconds, the longest the native tooltip allows
         ToolTip1.ReshowDelay = 10
 
         ' Setting the index raises cbo_BW_SelectedIndexChanged, which runs Calculate with the

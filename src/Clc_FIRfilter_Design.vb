@@ -74,7 +74,7 @@ Public Class Clc_FIRfilter_Design
 
         ' Activate a custom ToolTip component.
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000 'Time duration until tooltip disappears
+        ToolTip1.AutoPopDelay = 32767 'Time duration until tooltip disappears
         ToolTip1.ReshowDelay = 10 'Time span before tooltip will reappear
 
         Pic_LowPass.BorderStyle = BorderStyle.Fixed3D

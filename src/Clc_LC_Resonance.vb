@@ -27,7 +27,7 @@ Public Class Clc_LC_Resonance
         End If
 
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
         ' Each value and index set here fires a handler that recalculates. Until the frequency and
         ' length unit boxes have a selection, no Select Case matches and no output text is

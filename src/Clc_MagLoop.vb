@@ -61,7 +61,7 @@ Public Class Clc_MagLoop
 
         ToolStripStatusLabel1.Text = " | " & String.Format("Version {0}" & VersionExtension, My.Application.Info.Version.ToString) & " | "
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
 
         txt_LoopCircumFt.BackColor = Color.PaleGoldenrod

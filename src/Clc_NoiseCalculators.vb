@@ -35,10 +35,10 @@ Public Class Clc_NoiseCalculators
         Me.ToolStripStatusLabel1.Text = " | " + String.Format("Version {0}" + VersionExtension, My.Application.Info.Version.ToString) + " | "
 
         ' AutomaticDelay must come first, because setting it resets AutoPopDelay and ReshowDelay,
-        ' which the next lines then override. 60000 ms keeps the multi-line tooltips up for 60
-        ' seconds.
+        ' which the next lines then override. 32767 ms keeps the multi-line tooltips up for 32.8
+        ' seconds, the longest the native tooltip allows.
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
 
     End Sub

@@ -25,7 +25,7 @@ Public Class Clc_PCBL_Spiral
         Me.ToolStripStatusLabel1.Text = " | " & String.Format("Version {0}" & VersionExtension, My.Application.Info.Version.ToString) & " | "
 
         Me.ToolTip1.AutomaticDelay = 500
-        Me.ToolTip1.AutoPopDelay = 60000
+        Me.ToolTip1.AutoPopDelay = 32767
         Me.ToolTip1.ReshowDelay = 10
 
         ' This fires SelectedIndexChanged, which sets K1 and K2 before the Calculate call below.

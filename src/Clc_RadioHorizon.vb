@@ -22,7 +22,7 @@ Public Class Clc_RadioHorizon
         '------------------------------------------------------------------------------------
         'ToolTips
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000 '60 sek ' Standard: 5000 Millisekunden (5 sek.)
+        ToolTip1.AutoPopDelay = 32767 '32,8 sek ' Standard: 5000 Millisekunden (5 sek.)
         ToolTip1.ReshowDelay = 10
         '------------------------------------------------------------------------------------
         cbo_H1_unit.SelectedIndex = 0

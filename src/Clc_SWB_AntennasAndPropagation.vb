@@ -26,7 +26,7 @@ Public Class Clc_SWB_AntennasAndPropagation
         ' Set AutomaticDelay first. Assigning it resets AutoPopDelay, InitialDelay and
         ' ReshowDelay, so the two lines after it would be overwritten if moved above it.
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
     End Sub
 

@@ -58,9 +58,9 @@ Public Class Clc_SWB_EMC
         'Show values in tool tips  
         ToolTip1.AutomaticDelay = 500
         ' Setting AutomaticDelay also resets AutoPopDelay, InitialDelay and ReshowDelay, so these
-        ' two overrides must stay after it. A 60000 ms pop delay keeps the long multi-line tips up
-        ' for a minute.
-        ToolTip1.AutoPopDelay = 60000
+        ' two overrides must stay after it. A 32767 ms pop delay keeps the long multi-line tips up
+        ' for 32.8 s, the longest the native tooltip allows.
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
 
         ' These two buttons start hidden in the designer and appear only when SystemDebug is set.

@@ -21,9 +21,9 @@ Public Class Clc_SWB_Filters
         ToolStripStatusLabel1.Text = " | " + String.Format("Version {0}" + VersionExtension, My.Application.Info.Version.ToString) + " | "
         WebReply = CType(TT.DataToRodem("[OF]", MyRandomNumber.ToString, Me.Name, WebReplyMsg, InternetIsOn), String)
         ' Setting AutomaticDelay also resets AutoPopDelay and ReshowDelay, so both must be set
-        ' after it. The tooltip then stays up to 60 s.
+        ' after it. The tooltip then stays up to 32.8 s.
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
     End Sub
 

@@ -28,8 +28,8 @@ Public Class Clc_SWB_GeneralRFFormulas
         ' Setting AutomaticDelay also resets AutoPopDelay, InitialDelay and ReshowDelay, so it
         ' must come first or it would overwrite the two values below.
         Me.ToolTip1.AutomaticDelay = 500
-        ' 60000 ms keeps the multi-line tooltips up for a minute so they can be read in full.
-        Me.ToolTip1.AutoPopDelay = 60000
+        ' 32767 ms keeps the multi-line tooltips up for 32.8 s so they can be read in full.
+        Me.ToolTip1.AutoPopDelay = 32767
         Me.ToolTip1.ReshowDelay = 10
 
     End Sub

@@ -62,7 +62,7 @@ Partial Public Class Clc_SWB_RFtoolbox
         StartUpPrint("Today is " & ThisDay)
 
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
 
         StartUpPrint("Tool-tip delays set")

@@ -25,8 +25,8 @@ Public Class Clc_SWB_RadarTools
         '   ToolTip 
         ToolTip1.AutomaticDelay = 500
         ' AutoPopDelay and ReshowDelay must be set after AutomaticDelay, because setting
-        ' AutomaticDelay resets both. 60000 ms keeps the long multi-line tooltips up for 60 s.
-        ToolTip1.AutoPopDelay = 60000
+        ' AutomaticDelay resets both. 32767 ms keeps the long multi-line tooltips up for 32.8 s.
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
         '===============================================
 

@@ -43,8 +43,8 @@ Public Class Clc_TransmissionLines
             ToolStripStatusLabel2.Text = ""
         End If
         ToolTip1.AutomaticDelay = 500
-        ' At 60000 ms each spacing hint stays on screen for up to a minute.
-        ToolTip1.AutoPopDelay = 60000
+        ' At 32767 ms each spacing hint stays on screen for up to 32.8 s.
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
         WebReply = TT.DataToRodem("[OF]", MyRandomNumber.ToString(), Me.Name, WebReplyMsg, InternetIsOn)
         ToolStripStatusLabel1.Text = " | " & String.Format("Version {0}" + VersionExtension, My.Application.Info.Version.ToString) & " | "

@@ -29,7 +29,7 @@ Public Class Clc_UnitConvAntennaGain
 
         'Set tooltip
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
 
         RFPower = CInt(txt_Power.Text)

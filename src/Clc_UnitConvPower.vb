@@ -56,7 +56,7 @@ Public Class Clc_UnitConvPower
         ud_Impedance.Value = Impedance
 
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
         ' Opens the form 400,400 pixels in from the top-left of the first non-primary screen; with
         ' a single screen the default position is kept.

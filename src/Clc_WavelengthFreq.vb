@@ -53,7 +53,7 @@ Public Class Clc_WavelengthFreq
         End If
 
         ToolTip1.AutomaticDelay = 500 '0.5 sec..
-        ToolTip1.AutoPopDelay = 60000 '60 sec..
+        ToolTip1.AutoPopDelay = 32767 '32.8 sec..
         ToolTip1.ReshowDelay = 10 '0.01 sec..
 
         ' 19/oct/2022 copy to developer getstats

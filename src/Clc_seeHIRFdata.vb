@@ -18,7 +18,7 @@ Public Class Clc_seeHIRFdata
         ' placeholders.
         ToolStripStatusLabel1.Text = " | " + String.Format("Version {0}" + VersionExtension, My.Application.Info.Version.ToString) + " | "
         ToolTip1.AutomaticDelay = 500 'Time until tooltip given [ms]
-        ToolTip1.AutoPopDelay = 60000 'Display time of tooltips
+        ToolTip1.AutoPopDelay = 32767 'Display time of tooltips
         ToolTip1.ReshowDelay = 10 'Time between displaying different tooltips
         If SeeHIRFcw Then '------------------------------CW----------------------------------------------
             Dim DataTable As New DataTable

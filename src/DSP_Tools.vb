@@ -20,8 +20,8 @@ Public Class DSP_Tools
         ' AutomaticDelay must be set first, because setting it resets AutoPopDelay, ReshowDelay
         ' and InitialDelay.
         ToolTip1.AutomaticDelay = 500
-        ' Keeps the long tool tips visible for 60 seconds.
-        ToolTip1.AutoPopDelay = 60000
+        ' Keeps the long tool tips visible for 32.8 seconds.
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
     End Sub
 

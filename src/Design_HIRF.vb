@@ -127,7 +127,7 @@ Public Class Design_HIRF
         End If
         ToolStripStatusLabel1.Text = " | " + String.Format("Version {0}" & VersionExtension, My.Application.Info.Version.ToString) + " | "
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
         cbo_FreqScale.SelectedIndex = 1
         cbo_FieldScale.SelectedIndex = 1

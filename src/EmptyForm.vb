@@ -23,8 +23,8 @@ Public Class EmptyForm
 
     'Ver 1.3.4 - Set up tooltip timing
     ToolTip1.AutomaticDelay = 500     ' Default is 500
-    ' AutoPopDelay is in milliseconds, so 60000 keeps a tooltip visible for one minute.
-    ToolTip1.AutoPopDelay = 60000       ' Default is 5000
+    ' AutoPopDelay is in milliseconds, so 32767 keeps a tooltip visible for 32.8 s, the longest the native tooltip allows.
+    ToolTip1.AutoPopDelay = 32767       ' Default is 5000
     ToolTip1.ReshowDelay = 10         ' Default is 100
 
     Loaded = True

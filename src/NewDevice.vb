@@ -20,9 +20,9 @@ Public Class NewDevice
         Me.ToolStripStatusLabel1.Text = " | " + String.Format("Version {0}" + VersionExtension, My.Application.Info.Version.ToString) + " | "
 
         ' AutomaticDelay must be set first, because setting it resets AutoPopDelay and
-        ' ReshowDelay. AutoPopDelay 60000 keeps a tip up for a minute.
+        ' ReshowDelay. AutoPopDelay 32767 keeps a tip up for 32.8 s.
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
 
         Loaded = True

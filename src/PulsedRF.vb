@@ -10,7 +10,7 @@ Public Class PulsedRF
         pict_TopBar.BackColor = TopBarColor
         Me.Icon = New Icon(IconFile)
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
         ToolStripStatusLabel1.Text = " | " & String.Format("Version {0}" & VersionExtension,
             My.Application.Info.Version.ToString) & " | "

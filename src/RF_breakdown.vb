@@ -22,9 +22,9 @@ Public Class RF_breakdown
         ' in it would make String.Format throw.
         ToolStripStatusLabel1.Text = " | " & String.Format("Version {0}" & Globals.VersionExtension, My.Application.Info.Version.ToString) & " | "
 
-        ' Delays are in milliseconds: tips appear after 0.5 s and stay up to 60 s.
+        ' Delays are in milliseconds: tips appear after 0.5 s and stay up to 32.8 s.
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
         '
         Loaded = True

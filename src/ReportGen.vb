@@ -20,7 +20,7 @@ Public Class ReportGen
 
         With ToolTip1
             .AutomaticDelay = 500
-            .AutoPopDelay = 60000
+            .AutoPopDelay = 32767
             .ReshowDelay = 10
         End With
         Loaded = True

@@ -23,10 +23,10 @@ Public Class TEST
 
         ToolStripStatusLabel1.Text = " | " & String.Format("Version {0}" & Globals.VersionExtension, My.Application.Info.Version.ToString) & " | "
         ' Setting AutomaticDelay also resets AutoPopDelay, InitialDelay and ReshowDelay, so the
-        ' two lines below must come after it. Delays are in milliseconds, so 60000 keeps a tip up
-        ' 60 seconds.
+        ' two lines below must come after it. Delays are in milliseconds, so 32767 keeps a tip up
+        ' 32.8 seconds.
         ToolTip1.AutomaticDelay = 500
-        ToolTip1.AutoPopDelay = 60000
+        ToolTip1.AutoPopDelay = 32767
         ToolTip1.ReshowDelay = 10
         Loaded = True
     End Sub

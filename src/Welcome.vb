@@ -6,7 +6,7 @@ Public Class Welcome
     Private Sub Welcome_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ToolTip1.AutomaticDelay = 500 'Default = 500 ms
-        ToolTip1.AutoPopDelay = 60000 'Default = 5000 ms, now 1 minute
+        ToolTip1.AutoPopDelay = 32767 'Default = 5000 ms, now 32.8 s, the longest the native tooltip allows
         ToolTip1.ReshowDelay = 10
         pict_TopBar.BackColor = TopBarColor
         Icon = New Icon(IconFile)
