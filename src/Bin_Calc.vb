@@ -20,7 +20,7 @@ Public Class Bin_Calc
 
     Public Sub SetIcon()
         'Here we change the logo
-        InitializeComponent()
+        If Me.Controls.Count = 0 Then InitializeComponent()
         Me.Icon = System.Drawing.Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly.Location)
     End Sub
 

@@ -244,7 +244,7 @@ Public Class Clc_Complex_Calculations
     End Sub
 
     Public Sub SetIcon()
-        InitializeComponent()
+        If Me.Controls.Count = 0 Then InitializeComponent()
         ' Uses the icon associated with the running executable. The Load handler sets Me.Icon
         ' again from IconFile.
         Me.Icon = Drawing.Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly.Location)

@@ -6,7 +6,7 @@ Public Class Clc_ProgramMonitor
 
     Sub SetIcon()
         'Set the Icon of the form
-        Me.InitializeComponent()
+        If Me.Controls.Count = 0 Then Me.InitializeComponent()
         Me.Icon = System.Drawing.Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly.Location)
 
     End Sub

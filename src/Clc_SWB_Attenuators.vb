@@ -10,7 +10,7 @@ Public Class Clc_SWB_Attenuators
     End Sub
 
     Sub SetIcon()
-        InitializeComponent()
+        If Me.Controls.Count = 0 Then InitializeComponent()
         Icon = Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly.Location)
     End Sub
 

@@ -5,7 +5,7 @@ Public Class Clc_SWB_RadarTools
     End Sub
 
     Public Sub SetIcon()
-        Me.InitializeComponent()
+        If Me.Controls.Count = 0 Then Me.InitializeComponent()
         Me.Icon = System.Drawing.Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly.Location)
     End Sub
 

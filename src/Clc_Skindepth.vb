@@ -16,7 +16,7 @@ Public Class Clc_Skindepth
     End Sub
 
     Public Sub SetIcon()
-        InitializeComponent()
+        If Me.Controls.Count = 0 Then InitializeComponent()
         Icon = Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly().Location)
     End Sub
 

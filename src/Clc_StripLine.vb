@@ -23,7 +23,7 @@ Public Class Clc_StripLine
         Me.Close()
     End Sub
     Public Overloads Sub SetIcon()
-        Me.InitializeComponent()
+        If Me.Controls.Count = 0 Then Me.InitializeComponent()
         Me.Icon = Drawing.Icon.ExtractAssociatedIcon(Reflection.Assembly.GetExecutingAssembly().Location)
     End Sub
 

@@ -4,7 +4,7 @@ Public Class Clc_WaveGuideCutOff
         Me.Close()
     End Sub
     Public Sub SetIcon()
-        InitializeComponent()
+        If Me.Controls.Count = 0 Then InitializeComponent()
         Me.Icon = Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly.Location)
     End Sub
     Private Sub WaveGuideCutOff_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -143,7 +143,7 @@ Public Class Conversion3
         DwgUpdate()
     End Sub
     Public Sub SetIcon()
-        Me.InitializeComponent()
+        If Me.Controls.Count = 0 Then Me.InitializeComponent()
         Me.Icon = Drawing.Icon.ExtractAssociatedIcon(Reflection.Assembly.GetExecutingAssembly.Location)
     End Sub
     Private Sub Conversion2_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -142,7 +142,7 @@ Public Class Conversion4
         DwgUpdate()
     End Sub
     Public Sub SetIcon()
-        InitializeComponent()
+        If Me.Controls.Count = 0 Then InitializeComponent()
         Icon = System.Drawing.Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly.Location)
 
     End Sub

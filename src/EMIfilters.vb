@@ -14,7 +14,7 @@ Public Class EMIfilters
     Private PP_Zin As New ZedGraph.PointPairList
     Private PP_VSWR As New ZedGraph.PointPairList
     Sub SetIcon()
-        InitializeComponent()
+        If Me.Controls.Count = 0 Then InitializeComponent()
         'Icona della finestra
         Me.Icon = System.Drawing.Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly.Location)
     End Sub

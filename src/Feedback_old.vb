@@ -7,7 +7,7 @@ Public Class Feedback_old
 #End Region ' Init
 #Region "Form"
     Public Sub SetIcon()
-        InitializeComponent()
+        If Me.Controls.Count = 0 Then InitializeComponent()
         Me.Icon = System.Drawing.Icon.ExtractAssociatedIcon(Assembly.GetExecutingAssembly().Location)
     End Sub
 

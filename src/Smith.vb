@@ -17,7 +17,7 @@ Public Class Smith
 
     ' This subroutine must always be added to access calculation forms from ToolsWindow or FileWindow
     Public Sub SetIcon()
-        InitializeComponent()
+        If Me.Controls.Count = 0 Then InitializeComponent()
         ' Smith_Load later replaces this icon with Globals.IconFile.
         Me.Icon = System.Drawing.Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly.Location)
     End Sub

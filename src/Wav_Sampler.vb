@@ -116,7 +116,7 @@ Public Class Wav_Sampler
     Public Sub SetIcon()
 
         'Advanced Setup
-        Me.InitializeComponent()
+        If Me.Controls.Count = 0 Then Me.InitializeComponent()
         Me.Icon = Drawing.Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly.Location)
     End Sub
 
