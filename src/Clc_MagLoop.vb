@@ -402,8 +402,10 @@ Public Class Clc_MagLoop
         Dim graph As Graphics = pnl.CreateGraphics
         Dim bmSize As Size = Me.ClientSize
         BM = New Bitmap(bmSize.Width, bmSize.Height, graph)
+        graph.Dispose()
         graph = Graphics.FromImage(BM)
         graph.CopyFromScreen(Me.PointToScreen(pnl.Location), New Point(0, 0), bmSize)
+        graph.Dispose()
         BM.Save(myPNGdir & "/ScreenShot.bmp")
 
         ' The bitmap is disposed before its file is copied and deleted.
