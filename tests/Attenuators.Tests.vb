@@ -11,6 +11,9 @@ Public Class AttenuatorsTests
         ' 10 dB each way: 26.02 dB, a voltage ratio of 20, VSWR 21/19 = 1.11.
         F.ud_AttdB.Value = 10
         Assert.Equal("1.11", F.txt_ImprovedVSWR.Text)
+        ' A matched load stays matched.
+        F.ud_VSWR.Value = 1
+        Assert.Equal("1.00", F.txt_ImprovedVSWR.Text)
     End Sub
 
     <Fact>

@@ -117,6 +117,19 @@ Public Class EMCTests
             Application.DoEvents()
             Assert.Equal({11.53, 9.16}, Values(R.DGV, "E @P1dB"))
             Assert.Equal(2, R.ZG_P1dBlevel.GraphPane.CurveList(0).Points.Count)
+            ' Antennas given in V/m per watt, 10 V/m for 1 W at both points, keep that mode through a save and an open.
+            R.btn_Reset.PerformClick()
+            R.radio_FieldPerWatt.Checked = True
+            R.cbo_Testdistance.SelectedIndex = 0
+            Answering({"80", "1000", "100", "1", "2", "50", "47", "10", "1", "46", "10", "1"}, Sub() R.btn_Set.PerformClick())
+            Application.DoEvents()
+            Assert.Equal({281.84, 177.83}, Values(R.DGV, "E @P1dB"))
+            Setup = IO.Path.GetTempFileName() & ".rfi"
+            ChoosingFile(Setup, Sub() Opened(R).SaveToolStripMenuItem.PerformClick())
+            ChoosingFile(Setup, Sub() Opened(R).OpenToolStripMenuItem.PerformClick())
+            Application.DoEvents()
+            Assert.True(R.radio_FieldPerWatt.Checked)
+            Assert.Equal({281.84, 177.83}, Values(R.DGV, "E @P1dB"))
         Finally
             ProVersion = False
         End Try
@@ -151,6 +164,11 @@ Public Class EMCTests
         ClickOn(F.lb_FreqBands)
         Assert.Equal(10D, F.ud_GrphFstart.Value)
         Assert.Equal(100D, F.ud_GrphFstop.Value)
+        ' Another standard shows its own range.
+        F.cbo_Std.SelectedIndex = 2
+        Assert.Equal(100D, F.ud_GrphFstart.Value)
+        Assert.Equal(18000D, F.ud_GrphFstop.Value)
+        F.cbo_Std.SelectedIndex = 0
         ' The CW system data, as a loaded file leaves it, in its table (the menu opens after a load).
         HIRFcw = {New AmpAnt With {.FreqMHz = 100, .PNet = 50, .GdBiBoreSight = 10, .Beam_3dB = 60}}
         F.CWToolStripMenuItem.Enabled = True

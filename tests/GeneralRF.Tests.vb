@@ -147,11 +147,16 @@ Public Class GeneralRFTests
         F.radio_FixSens.Checked = True
         F.ud_RXsens.Value = -150
         Assert.True(F.lbl_Warning_NF.Visible)
+        ' The coldest Celsius step is -272, 1 K: the sensitivity stays a number.
+        F.radio_FixNF.Checked = True
+        Assert.Empty(MessageCaptions(Sub() ScrollTo(F.hs_Temp, F.hs_Temp.Minimum)))
+        Assert.Equal(-272, F.hs_Temp.Value)
     End Sub
 
     <Fact>
     Public Sub ShannonDataThroughput()
         Dim F = OpenBy(Of Clc_DataThroughput)(OpenBy(Of Clc_NoiseCalculators)(SWB.btn_KTB).btn_Mbps)
+        Assert.Equal("MHz", F.lbl_BW.Text)              ' the unit of the 10 it starts with
         F.cbo_BW.SelectedIndex = 2
         Assert.Equal("34.59", F.txt_Mbps.Text)
         ScrollTo(F.hs_SNR, 20)                          ' 10 MHz · log2(1 + 10^(20/10))

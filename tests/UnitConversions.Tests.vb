@@ -20,6 +20,12 @@ Public Class UnitConversionsTests
         F.txt_mW.Text = "1000"
         Assert.Equal("30", F.txt_dBm.Text)
         Assert.Equal("1", F.txt_W.Text)
+        ' -40 dBm is 0.1 uW, which shows as 0 mW; at 75 ohm it is still 2.74 mV, 68.75 dBuV.
+        ClickOn(F.txt_dBm)
+        F.txt_dBm.Text = "-40"
+        F.ud_Impedance.Value = 75
+        Assert.Equal("2.74", F.txt_mV.Text)
+        Assert.Equal("68.75", F.txt_dBuV.Text)
     End Sub
 
     <Fact>
