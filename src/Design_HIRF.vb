@@ -461,8 +461,8 @@ Public Class Design_HIRF
         ' An empty string equals Nothing in VB, so blank lines also return Nothing.
         If Line = Nothing Then Exit Function
         If FieldNr = 1 Then 'First position
-            ' Field 1 needs at least one comma. With none, InStr gives 0 and Mid is asked for
-            ' length -1, which raises an ArgumentException.
+            ' A line without a comma is field 1 as a whole.
+            If InStr(Line, ",") = 0 Then Return Line
             Dim tmp1 = Mid(Line, 1, InStr(Line, ",") - 1)
             ReadDataField = tmp1
             Exit Function
