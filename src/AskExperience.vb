@@ -202,22 +202,21 @@ Public Class AskExperience
     End Sub
 
     ''' <summary>
-    ''' Handles Click, not TextChanged. It clears the box on a click only while the user has not
-    ''' typed in it.
+    ''' Clears the box on a click only while the user has not typed in it.
     ''' </summary>
-    Private Sub txt_Website_TextChanged(sender As Object, e As EventArgs) Handles txt_Website.Click
+    Private Sub txt_Website_Click(sender As Object, e As EventArgs) Handles txt_Website.Click
         If Not txt_Website.Modified Then txt_Website.Text = ""
     End Sub
 
-    Private Sub txt_Install_TextChanged(sender As Object, e As EventArgs) Handles txt_Install.Click
+    Private Sub txt_Install_Click(sender As Object, e As EventArgs) Handles txt_Install.Click
         If Not txt_Install.Modified Then txt_Install.Text = ""
     End Sub
 
-    Private Sub text_CalcQual_TextChanged(sender As Object, e As EventArgs) Handles txt_CalcQual.Click
+    Private Sub txt_CalcQual_Click(sender As Object, e As EventArgs) Handles txt_CalcQual.Click
         If Not txt_CalcQual.Modified Then txt_CalcQual.Text = ""
     End Sub
 
-    Private Sub txt_PricePerf_TextChanged(sender As Object, e As EventArgs) Handles txt_PricePerf.Click
+    Private Sub txt_PricePerf_Click(sender As Object, e As EventArgs) Handles txt_PricePerf.Click
         If Not txt_PricePerf.Modified Then txt_PricePerf.Text = ""
     End Sub
 
@@ -225,11 +224,11 @@ Public Class AskExperience
     ''' Send is enabled only after one of the last two boxes is clicked, and those boxes appear only
     ''' after all four ratings are chosen.
     ''' </summary>
-    Private Sub txt_missCalc_TextChanged(sender As Object, e As EventArgs) Handles txt_missCalc.Click
+    Private Sub txt_missCalc_Click(sender As Object, e As EventArgs) Handles txt_missCalc.Click
         btn_SendFeedback.Enabled = True
     End Sub
 
-    Private Sub txt_WhatElse_TextChanged(sender As Object, e As EventArgs) Handles txt_WhatElse.Click
+    Private Sub txt_WhatElse_Click(sender As Object, e As EventArgs) Handles txt_WhatElse.Click
         btn_SendFeedback.Enabled = True
     End Sub
 End Class

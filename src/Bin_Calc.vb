@@ -76,11 +76,11 @@ Public Class Bin_Calc
     Private Function DecimalToOctal(n As Integer) As String
         Dim Octal As String = If(n < 0, "-", "")
         ' An Integer has at most 11 octal digits, so 100 slots are never filled.
-        Dim Rem_ainder As Double() = New Double(99) {}
+        Dim Remainders As Double() = New Double(99) {}
         Dim i As Integer = 0
 
         While n <> 0
-            Rem_ainder(i) = Math.Abs(n Mod 8)
+            Remainders(i) = Math.Abs(n Mod 8)
 
             n = n \ 8
             i = i + 1
@@ -91,7 +91,7 @@ Public Class Bin_Calc
         ' Remainders come out lowest digit first, so they are read back in reverse. Example: 64
         ' gives 0, 0, 1, shown as "100".
         For j As Integer = i - 1 To 0 Step -1
-            Octal = Octal & Rem_ainder(j)
+            Octal = Octal & Remainders(j)
         Next
 
         Return Octal

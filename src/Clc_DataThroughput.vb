@@ -4,7 +4,7 @@ Public Class Clc_DataThroughput
     Private SNR As Double
 
     'Define the Form Load,
-    Private Sub DataFolder_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Clc_DataThroughput_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'Support the Dark and White themes.
         Me.pict_TopBar.BackColor = Globals.TopBarColor

@@ -418,13 +418,13 @@ Public Class Clc_FIRfilter_Design
         M = CLng(CDbl(Me.Txt_M.Text))
     End Sub
 
-    Private Sub ud_Fa_TextChanged(sender As Object, e As EventArgs) Handles ud_Fa.ValueChanged
+    Private Sub ud_Fa_ValueChanged(sender As Object, e As EventArgs) Handles ud_Fa.ValueChanged
         If LoadedReady = False Then Exit Sub
         Fa = CLng(CDbl(ud_Fa.Value))
         Me.Btn_Calculate.PerformClick()
     End Sub
 
-    Private Sub ud_Fb_TextChanged(sender As Object, e As EventArgs) Handles ud_Fb.ValueChanged
+    Private Sub ud_Fb_ValueChanged(sender As Object, e As EventArgs) Handles ud_Fb.ValueChanged
         If LoadedReady = False Then Exit Sub
         Fb = CLng(CDbl(ud_Fb.Value))
         Me.Btn_Calculate.PerformClick()

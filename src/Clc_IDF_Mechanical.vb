@@ -193,13 +193,13 @@ Public Class Clc_IDF_Mechanical
     ''' <summary>
     ''' Mouse coordinates are in pixels and overwrite the unit and version labels.
     ''' </summary>
-    Private Sub Picture_TopView_Click(sender As Object, e As MouseEventArgs) Handles Picture_TopView.MouseMove
+    Private Sub Picture_TopView_MouseMove(sender As Object, e As MouseEventArgs) Handles Picture_TopView.MouseMove
         ToolStripStatusLabel1.Text = "X-coord: " + e.X.ToString
         ToolStripStatusLabel2.Text = "Y-coord: " + e.Y.ToString
 
     End Sub
 
-    Private Sub Picture_SideView_Click(sender As Object, e As MouseEventArgs) Handles Picture_SideView.MouseMove
+    Private Sub Picture_SideView_MouseMove(sender As Object, e As MouseEventArgs) Handles Picture_SideView.MouseMove
         ToolStripStatusLabel1.Text = "X-coord: " + e.X.ToString
         ToolStripStatusLabel2.Text = "Y-coord: " + e.Y.ToString
     End Sub

@@ -6,7 +6,7 @@ Public Class Clc_RadioHorizon
 
 #Region "FORM"
 
-    Private Sub DataFolder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Clc_RadioHorizon_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         pict_TopBar.BackColor = TopBarColor
         Me.Icon = New System.Drawing.Icon(IconFile)
         If ProVersion = False Then

@@ -199,7 +199,7 @@ Public Class Smith
     ''' <summary>
     ''' These are pixel coordinates inside pict_Smith, not Gamma values.
     ''' </summary>
-    Private Sub pict_Smith_Click(sender As Object, e As MouseEventArgs) Handles pict_Smith.MouseMove
+    Private Sub pict_Smith_MouseMove(sender As Object, e As MouseEventArgs) Handles pict_Smith.MouseMove
         txt_posX.Text = e.X.ToString
         txt_posY.Text = e.Y.ToString
     End Sub

@@ -10,7 +10,7 @@ Public Class WebSite
     'Dit is om de macro te vinden die aangeroepen moet worden na volledig laden van de html pagina
     Public Event NavigationCompleted As EventHandler(Of CoreWebView2NavigationCompletedEventArgs)
 
-    Private Sub WebBrowser_ProRequest_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub WebSite_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ' Without internet the warning is shown and the form closes before any page is set.
         If Not InternetIsOn Then
             Dim loadResult As Object = MessageBox.Show("Cannot load the webpage.", "No internet", MessageBoxButtons.OK, MessageBoxIcon.Warning)
