@@ -229,7 +229,7 @@ Public Class Clc_RFimmunity_Radiated
 
     Private Sub btn_Set_Click(sender As Object, e As EventArgs) Handles btn_Set.Click
         Dim ImmunPtr As Integer = 0
-        Dim InputString As String = "", Answer As String = "", TestString As String = "", TestDouble As String = ""
+        Dim InputString As String = "", Answer As String = "", TestString As String = ""
         Dim startFreq As Double = 0.0, endFreq As Double = 0.0, deltaFreq As Double = 0.0, cableLength As Double = 0.0, cableLen As Double = 0.0
         Dim CableLossStartFreq As Double = 0.0, CableLossEndFreq As Double = 0.0, CableLossSstepSize As Double = 0.0, ampFreq As Double = 0.0, ampP1dB_dBm As Double = 0.0
         Dim TMP_FreqIntervalldB As Double = 0.0, TMP_FreqIntervalldBcableLoss As Double = 0.0, TMP_FreqIntervalgain As Double = 0.0, TMP_FreqIntervalP1dBm As Double = 0.0, ampGain_V_m_per_W As Double = 0.0
@@ -324,9 +324,9 @@ Public Class Clc_RFimmunity_Radiated
             TestString = InputString
             Row("P1dB dBm") = Format(CDbl(InputString), "#.00")
             ampP1dB_dBm = CDbl(Row("P1dB dBm"))
-            TestDouble = ampP1dB_dBm.ToString
-            ' Compares the typed text, read with a point as decimal separator, with the value after a format-and-parse round trip; on a
-            ' mismatch End terminates the whole application, not only this form.
+            ' Compares the typed text, read with a point as decimal separator, with the value after a
+            ' format-and-parse round trip; on a mismatch End terminates the whole application, not
+            ' only this form.
             If Format(Val(TestString), "#.00") <> Format(ampP1dB_dBm, "#.00") Then
                 Answer = MessageBox.Show("The system uses a COMMA(,) as decimal-seperator. Please change this to a POINT(.)" & vbCrLf & vbCrLf & "A restart of the software is required! Please change the decimal seperator first!", "Error detected and input procedure aborted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End
@@ -782,85 +782,85 @@ Public Class Clc_RFimmunity_Radiated
                 Dim file As IO.StreamReader
                 file = IO.File.OpenText(Filename)
                 Try
-                '***** Fetch all data
-                Line = file.ReadLine
-                cbo_Testdistance.Text = Line
-                Line = file.ReadLine
-                cbo_FreqPoints.Text = Line
-                Line = file.ReadLine
-                Select Case Line
-                    Case "0"
-                        CalcWithNumGain = False
-                    Case "1"
-                        CalcWithNumGain = True
-                End Select
-                If CalcWithNumGain Then radio_NumGain.Checked = True Else radio_FieldPerWatt.Checked = True
-                Line = file.ReadLine
-                txt_StartFreq.Text = Line
-                Line = file.ReadLine
-                txt_StopFreq.Text = Line
-                Line = file.ReadLine
-                ' The first data line is read before the loop and seeds MinP1dBLevel, so the file
-                ' needs at least one data line after the five header lines.
-                Dim X As String() = Line.Split(","c)
-
-                '***** Store the first row of data
-                Row = Rad_ImmDataTable.NewRow
-                Row("ID") = Ptr
-                Row("Freq MHz") = X(0)
-                Row("SigGen dBm") = X(1)
-                Row("AmpGain dB") = X(2)
-
-                Row("P1dB dBm") = X(3)
-                MinP1dBLevel = CDbl(X(3))
-                Row("Cable Loss dB") = X(4)
-                Row("Ant Gain Type") = X(5)
-                Row("Ant Gain Value") = X(6)
-
-                Rad_ImmDataTable.Rows.Add(Row)
-                Ptr = Ptr + 1
-                Debug.Print(CStr(X.Length))
-                Debug.Print(Line)
-                Debug.Print(CStr(MinP1dBLevel))
-                Do Until Line Is Nothing
+                    '***** Fetch all data
                     Line = file.ReadLine
+                    cbo_Testdistance.Text = Line
+                    Line = file.ReadLine
+                    cbo_FreqPoints.Text = Line
+                    Line = file.ReadLine
+                    Select Case Line
+                        Case "0"
+                            CalcWithNumGain = False
+                        Case "1"
+                            CalcWithNumGain = True
+                    End Select
+                    If CalcWithNumGain Then radio_NumGain.Checked = True Else radio_FieldPerWatt.Checked = True
+                    Line = file.ReadLine
+                    txt_StartFreq.Text = Line
+                    Line = file.ReadLine
+                    txt_StopFreq.Text = Line
+                    Line = file.ReadLine
+                    ' The first data line is read before the loop and seeds MinP1dBLevel, so the file
+                    ' needs at least one data line after the five header lines.
+                    Dim X As String() = Line.Split(","c)
 
-                    ' In VB a string compared with Nothing is compared with the empty string, so
-                    ' blank lines are skipped as well as end of file.
-                    If Line <> Nothing Then
-                        Debug.Print(Line)
-                        X = Line.Split(","c)
-                        Row = Rad_ImmDataTable.NewRow
+                    '***** Store the first row of data
+                    Row = Rad_ImmDataTable.NewRow
+                    Row("ID") = Ptr
+                    Row("Freq MHz") = X(0)
+                    Row("SigGen dBm") = X(1)
+                    Row("AmpGain dB") = X(2)
 
-                        ' IDs are numbered from 0 in file order; ID 0 is the row the min/max
-                        ' searches seed from.
-                        Row("ID") = Ptr
+                    Row("P1dB dBm") = X(3)
+                    MinP1dBLevel = CDbl(X(3))
+                    Row("Cable Loss dB") = X(4)
+                    Row("Ant Gain Type") = X(5)
+                    Row("Ant Gain Value") = X(6)
 
-                        '***** File-format changed after version 2.0.0.15
-                        Row("Freq MHz") = X(0)
-                        Row("SigGen dBm") = X(1)
-                        Row("AmpGain dB") = X(2)
-                        Row("P1dB dBm") = X(3)
-                        If CDbl(X(3)) < MinP1dBLevel Then MinP1dBLevel = CDbl(X(3))
-                        Row("Cable Loss dB") = X(4)
-                        Row("Ant Gain Type") = X(5)
-                        Row("Ant Gain Value") = X(6)
-                        Rad_ImmDataTable.Rows.Add(Row)
-                        Ptr = Ptr + 1
+                    Rad_ImmDataTable.Rows.Add(Row)
+                    Ptr = Ptr + 1
+                    Debug.Print(CStr(X.Length))
+                    Debug.Print(Line)
+                    Debug.Print(CStr(MinP1dBLevel))
+                    Do Until Line Is Nothing
+                        Line = file.ReadLine
 
-                    End If
-                Loop
-                file.Close()
-                Debug.Print(("RIJEN " & Rad_ImmDataTable.rows.count))
-                Debug.Print(CStr(MinP1dBLevel))
-                DGV.DataSource = Rad_ImmDataTable
-                DGV.Refresh()
+                        ' In VB a string compared with Nothing is compared with the empty string, so
+                        ' blank lines are skipped as well as end of file.
+                        If Line <> Nothing Then
+                            Debug.Print(Line)
+                            X = Line.Split(","c)
+                            Row = Rad_ImmDataTable.NewRow
 
-                '***** Redo the table, recalculate E @ P1dB levels
-                RedoTable()
+                            ' IDs are numbered from 0 in file order; ID 0 is the row the min/max
+                            ' searches seed from.
+                            Row("ID") = Ptr
 
-                '**** We are loading a file. Enabled changed row detection again
-                LoadingFile = False
+                            '***** File-format changed after version 2.0.0.15
+                            Row("Freq MHz") = X(0)
+                            Row("SigGen dBm") = X(1)
+                            Row("AmpGain dB") = X(2)
+                            Row("P1dB dBm") = X(3)
+                            If CDbl(X(3)) < MinP1dBLevel Then MinP1dBLevel = CDbl(X(3))
+                            Row("Cable Loss dB") = X(4)
+                            Row("Ant Gain Type") = X(5)
+                            Row("Ant Gain Value") = X(6)
+                            Rad_ImmDataTable.Rows.Add(Row)
+                            Ptr = Ptr + 1
+
+                        End If
+                    Loop
+                    file.Close()
+                    Debug.Print(("RIJEN " & Rad_ImmDataTable.rows.count))
+                    Debug.Print(CStr(MinP1dBLevel))
+                    DGV.DataSource = Rad_ImmDataTable
+                    DGV.Refresh()
+
+                    '***** Redo the table, recalculate E @ P1dB levels
+                    RedoTable()
+
+                    '**** We are loading a file. Enabled changed row detection again
+                    LoadingFile = False
                 Catch ex As Exception
                     MessageBox.Show("Error in OpenToolStripMenuItem procedure", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally

@@ -154,16 +154,16 @@ Public Class Design_HIRF
         ReDim HIRFcw(L)
         cReader = My.Computer.FileSystem.OpenTextFileReader(F)
         Try
-        Do
-            Line = cReader.ReadLine() 'But do only if it is not marked by "M"
-            If Mid(Line, 1, 1) <> "M" Then
-                HIRFcw(LC).FreqMHz = CDbl(ReadDataField(Line, 1, 4))
-                HIRFcw(LC).PNet = CDbl(ReadDataField(Line, 2, 4)) 'HIRF Net input power to the antenna W
-                HIRFcw(LC).GdBiBoreSight = CDbl(ReadDataField(Line, 3, 4)) 'boresigsht gain dBi
-                HIRFcw(LC).Beam_3dB = CDbl(ReadDataField(Line, 4, 4)) 'Beam to 3dB
-                LC = LC + 1
-            End If
-        Loop Until Line Is Nothing
+            Do
+                Line = cReader.ReadLine() 'But do only if it is not marked by "M"
+                If Mid(Line, 1, 1) <> "M" Then
+                    HIRFcw(LC).FreqMHz = CDbl(ReadDataField(Line, 1, 4))
+                    HIRFcw(LC).PNet = CDbl(ReadDataField(Line, 2, 4)) 'HIRF Net input power to the antenna W
+                    HIRFcw(LC).GdBiBoreSight = CDbl(ReadDataField(Line, 3, 4)) 'boresigsht gain dBi
+                    HIRFcw(LC).Beam_3dB = CDbl(ReadDataField(Line, 4, 4)) 'Beam to 3dB
+                    LC = LC + 1
+                End If
+            Loop Until Line Is Nothing
         Finally
             cReader.Close()
         End Try
@@ -181,16 +181,16 @@ Public Class Design_HIRF
         ReDim HIRFpulsed(L)
         cReader = My.Computer.FileSystem.OpenTextFileReader(F)
         Try
-        Do
-            Line = cReader.ReadLine() 'But do only if it is not marked by "M"
-            If Mid(Line, 1, 1) <> "M" Then
-                HIRFpulsed(LC).FreqMHz = CDbl(ReadDataField(Line, 1, 4))
-                HIRFpulsed(LC).PNet = CDbl(ReadDataField(Line, 2, 4)) 'HIRF Net input power to the antenna W
-                HIRFpulsed(LC).GdBiBoreSight = CDbl(ReadDataField(Line, 3, 4)) 'boresigsht gain dBi
-                HIRFpulsed(LC).Beam_3dB = CDbl(ReadDataField(Line, 4, 4)) 'Beam to 3dB
-                LC = LC + 1
-            End If
-        Loop Until Line Is Nothing
+            Do
+                Line = cReader.ReadLine() 'But do only if it is not marked by "M"
+                If Mid(Line, 1, 1) <> "M" Then
+                    HIRFpulsed(LC).FreqMHz = CDbl(ReadDataField(Line, 1, 4))
+                    HIRFpulsed(LC).PNet = CDbl(ReadDataField(Line, 2, 4)) 'HIRF Net input power to the antenna W
+                    HIRFpulsed(LC).GdBiBoreSight = CDbl(ReadDataField(Line, 3, 4)) 'boresigsht gain dBi
+                    HIRFpulsed(LC).Beam_3dB = CDbl(ReadDataField(Line, 4, 4)) 'Beam to 3dB
+                    LC = LC + 1
+                End If
+            Loop Until Line Is Nothing
         Finally
             cReader.Close()
         End Try
@@ -508,21 +508,19 @@ Public Class Design_HIRF
         ZG_hirf.GraphPane.Title.Text = "RF Field analysis " & cbo_Std.Text
         ZG_hirf.Refresh()
         ReadFieldSpecFile(cbo_Std.Text, UCase(Mid(cbo_FieldType.Text, 1, 1)))
-        With ZG_hirf.GraphPane
-            ' The standard is chosen by the first two letters of the combo text, which must match
-            ' the cbo_Std items.
-            Select Case Mid(cbo_Std.Text, 1, 2)
-                Case "MI"
-                    ud_GrphFstart.Value = 0.01D
-                    ud_GrphFstop.Value = 50000
-                Case "SA"
-                    ud_GrphFstart.Value = 0.01D
-                    ud_GrphFstop.Value = 40000
-                Case "DO"
-                    ud_GrphFstart.Value = 100
-                    ud_GrphFstop.Value = 18000
-            End Select
-        End With
+        ' The standard is chosen by the first two letters of the combo text, which must match
+        ' the cbo_Std items.
+        Select Case Mid(cbo_Std.Text, 1, 2)
+            Case "MI"
+                ud_GrphFstart.Value = 0.01D
+                ud_GrphFstop.Value = 50000
+            Case "SA"
+                ud_GrphFstart.Value = 0.01D
+                ud_GrphFstop.Value = 40000
+            Case "DO"
+                ud_GrphFstart.Value = 100
+                ud_GrphFstop.Value = 18000
+        End Select
 
         UpDateGraph()
     End Sub

@@ -36,21 +36,21 @@ Public Class Feedback
 
             Using SmtpServer As New SmtpClient(), mail As New MailMessage()
 
-            SmtpServer.UseDefaultCredentials = False
-            SmtpServer.Credentials = New Net.NetworkCredential("feedback@mail.example", "<SMTP_PASSWORD>")
-            SmtpServer.Port = 587
-            ' On port 587 SmtpClient upgrades the plain connection with STARTTLS.
-            SmtpServer.EnableSsl = True
-            SmtpServer.Host = "smtp-mail.outlook.com"
+                SmtpServer.UseDefaultCredentials = False
+                SmtpServer.Credentials = New Net.NetworkCredential("feedback@mail.example", "<SMTP_PASSWORD>")
+                SmtpServer.Port = 587
+                ' On port 587 SmtpClient upgrades the plain connection with STARTTLS.
+                SmtpServer.EnableSsl = True
+                SmtpServer.Host = "smtp-mail.outlook.com"
 
-            mail.From = New MailAddress("feedback@mail.example")
-            mail.To.Add("feedback@mail.example")
-            mail.Subject = "Feedback from WinRFCalc user: " & FeedBackFromForm
-            mail.IsBodyHtml = False
-            ' Text drops the rich-text formatting, matching IsBodyHtml = False.
-            mail.Body = PreText & txt_RTB.Text
+                mail.From = New MailAddress("feedback@mail.example")
+                mail.To.Add("feedback@mail.example")
+                mail.Subject = "Feedback from WinRFCalc user: " & FeedBackFromForm
+                mail.IsBodyHtml = False
+                ' Text drops the rich-text formatting, matching IsBodyHtml = False.
+                mail.Body = PreText & txt_RTB.Text
 
-            SmtpServer.Send(mail)
+                SmtpServer.Send(mail)
             End Using
 
             Me.Close()
