@@ -93,7 +93,6 @@ Public Class Clc_PlaneWaveShielding
 
     Private Sub txt_frequency_TextChanged_1(sender As Object, e As EventArgs) Handles txt_frequency.TextChanged
         cbo_Material.Enabled = True
-        If txt_frequency.Text = "" Then Exit Sub
         If Not Double.TryParse(txt_frequency.Text, Frequency) Then Exit Sub
         CalculateSkin()
         ' CalculateSkin must run first, because Calculate reads the skin depth SkinD that
@@ -124,7 +123,6 @@ Public Class Clc_PlaneWaveShielding
         Dim t As Double = 0
         ' When no unit is picked, thickness stays 0, so absorption is 0 and only reflection
         ' counts.
-        If cbo_ThickNessUnits.Text <> "" AndAlso txt_Thickness.Text = "" Then Exit Sub
         If cbo_ThickNessUnits.Text <> "" AndAlso Not Double.TryParse(txt_Thickness.Text, t) Then Exit Sub
         Select Case cbo_ThickNessUnits.Text
             Case Is = "mil"

@@ -131,7 +131,6 @@ Public Class Wav_Sampler
         RemoveHandler cap.DataAvailable, AddressOf RecordedDataAvailable
         cap.StopRecording()
         cap.Dispose()
-        Recording = False
 
     End Sub
 End Class
