@@ -268,9 +268,9 @@ Public Class Clc_MagLoop
             Dim mCF As Double
             mCF = 1 / (4 * PI * PI * (FreqMHz * 1000000) ^ 2 * L)
             ' Farads times 1e12 gives pF, truncated by Int. The scroll bar only takes 1 to 1500,
-            ' and any other value makes the assignment throw. E.g. 14 MHz with 2.26 µH gives about
+            ' so a value beyond them stops at that end. E.g. 14 MHz with 2.26 µH gives about
             ' 57 pF.
-            HS_Cap.Value = Int(mCF * 1000000000000)
+            HS_Cap.Value = Math.Max(HS_Cap.Minimum, Math.Min(HS_Cap.Maximum, Int(mCF * 1000000000000)))
             lbl_PF.Text = HS_Cap.Value.ToString + " pF"
 
             Fres = 1 / (2 * Math.PI * Math.Sqrt(HS_Cap.Value * 0.000000000001 * L)) / 1000000
@@ -453,6 +453,9 @@ Public Class Clc_MagLoop
         If lbl_Cmax.Text <> "n.a." And lbl_Cmin.Text <> "n.a." Then
 
             Dim mCap As Double
+            ' The sweep tunes with the capacitor, as the slider does, so that each row is taken
+            ' at its own resonance and not at the highest frequency.
+            FreqMode = "CTUNE"
             ReportGen.RTB.SelectionFont = New Font("Calibri", 8, FontStyle.Regular)
             mCap = lbl_Cmin.Text
             HS_Cap.Value = Int(mCap)
@@ -465,7 +468,8 @@ Public Class Clc_MagLoop
 
             ' Perform a loop
             Do
-                HS_Cap.Value = Int(mCap)
+                ' The last step may pass the slider's 1500 pF end; the slider then stays there.
+                HS_Cap.Value = Math.Min(HS_Cap.Maximum, Int(mCap))
                 lbl_PF.Text = Int(mCap).ToString + " pF"
 
                 Fres = 1 / (2 * Math.PI * Math.Sqrt(mCap * 0.000000000001 * L)) / 1000000

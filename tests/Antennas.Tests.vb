@@ -81,6 +81,9 @@ Public Class AntennasTests
         ' An octagon holds 0.948 of the circle's area, so Rr is 0.948^2 of it.
         F.cbo_Shape.SelectedIndex = 1
         Assert.Equal("0.705", F.txt_RadRes.Text)
+        ' A 1 m loop at 3.5 MHz needs about 4000 pF; the slider stops at its 1500 pF end.
+        F.ud_HighFreq.Value = 3.5D : F.ud_LoopCircum.Value = 1
+        Assert.Equal(1500, F.HS_Cap.Value)
     End Sub
 
     <Fact>
@@ -100,6 +103,16 @@ Public Class AntennasTests
         Assert.Contains(Join({"44.0 pF", "6.0 M", "35.5 k", "7.5 A", "169.7", ""}, vbTab), Report)
         Assert.Contains(vbTab & "94.2 %" & vbTab, Report)
         Assert.Contains("151.9 pF", Report)
+        ' Set up and then moved to the highest-frequency mode, the rows are still each at their
+        ' own resonance; a sweep past the slider's 1500 pF end stops there.
+        ScrollTo(F.HS_Cap, 41) : F.btn_cMin.PerformClick()
+        ScrollTo(F.HS_Cap, 1500) : F.btn_Cmax.PerformClick()
+        F.ud_HighFreq.Value = 12
+        Opened(F).ReportToolStripMenuItem.PerformClick()
+        RTB.LoadFile(reportFileName)
+        ' At 41 pF the 6.25 m loop of 12 MHz (5.52 uH) resonates at 10.6 MHz, not at 12.
+        Assert.Contains(Join({"41.0 pF", "10.6 M", "31.0 k", "13.6 A", "340.6", ""}, vbTab), RTB.Text)
+        Assert.Contains("1533.6 pF", RTB.Text)
     End Sub
 
     <Fact>
