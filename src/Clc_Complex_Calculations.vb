@@ -12,16 +12,16 @@ Public Class Clc_Complex_Calculations
 
     Private TT As New TextTools
     ''' <summary>
-    ''' Each handler reloads the four inputs from the text boxes. The string-to-Double conversion
-    ''' follows the current culture and throws on empty or non-numeric text before anything is
-    ''' written, so the previous results stay on screen.
+    ''' Each handler reloads the four inputs from the text boxes. The conversion follows the
+    ''' current culture; empty or non-numeric text ends the handler before anything is written,
+    ''' so the previous results stay on screen.
     ''' </summary>
     Private Sub btn_Add_Click(sender As Object, e As EventArgs) Handles btn_Add.Click
         '  R = A + B
-        Ar = txt_RealA.Text
-        Br = txt_RealB.Text
-        Ai = txt_ImagA.Text
-        Bi = txt_ImagB.Text
+        If Not Double.TryParse(txt_RealA.Text, Ar) Then Exit Sub
+        If Not Double.TryParse(txt_RealB.Text, Br) Then Exit Sub
+        If Not Double.TryParse(txt_ImagA.Text, Ai) Then Exit Sub
+        If Not Double.TryParse(txt_ImagB.Text, Bi) Then Exit Sub
         '-------------------------------------------------------------
         '  Basic addition
         Rr = Ar + Br
@@ -69,10 +69,10 @@ Public Class Clc_Complex_Calculations
     End Sub
     Private Sub btn_Subtract_Click(sender As Object, e As EventArgs) Handles btn_Subtract.Click
         '  R = A - B
-        Ar = txt_RealA.Text
-        Br = txt_RealB.Text
-        Ai = txt_ImagA.Text
-        Bi = txt_ImagB.Text
+        If Not Double.TryParse(txt_RealA.Text, Ar) Then Exit Sub
+        If Not Double.TryParse(txt_RealB.Text, Br) Then Exit Sub
+        If Not Double.TryParse(txt_ImagA.Text, Ai) Then Exit Sub
+        If Not Double.TryParse(txt_ImagB.Text, Bi) Then Exit Sub
         '-------------------------------------------------------------
         '  Basic subtraction
         Rr = Ar - Br
@@ -84,6 +84,12 @@ Public Class Clc_Complex_Calculations
         txt_MagnA.Text = Format(Math.Sqrt(Ar ^ 2 + Ai ^ 2), "0.00")
         txt_MagnB.Text = Format(Math.Sqrt(Br ^ 2 + Bi ^ 2), "0.00")
         txt_MagnR.Text = Format(Math.Sqrt(Rr ^ 2 + Ri ^ 2), "0.00")
+        txt_MagnAexp.Text = txt_MagnA.Text
+        txt_MagnBexp.Text = txt_MagnB.Text
+        txt_MagnRexp.Text = txt_MagnR.Text
+        txt_PolarRealA.Text = txt_MagnA.Text
+        txt_PolarRealB.Text = txt_MagnB.Text
+        txt_PolarRealR.Text = txt_MagnR.Text
         '----------------------------------------------------------------
         '  Calculate angle for entry A
         txt_AngleA.Text = Format(Math.Atan2(Ai, Ar) * 180 / Math.PI, "0.00" & Chr(248))
@@ -121,10 +127,10 @@ Public Class Clc_Complex_Calculations
 
     Private Sub btn_Multiply_Click(sender As Object, e As EventArgs) Handles btn_Multiply.Click
         '  R = A x B
-        Ar = txt_RealA.Text
-        Br = txt_RealB.Text
-        Ai = txt_ImagA.Text
-        Bi = txt_ImagB.Text
+        If Not Double.TryParse(txt_RealA.Text, Ar) Then Exit Sub
+        If Not Double.TryParse(txt_RealB.Text, Br) Then Exit Sub
+        If Not Double.TryParse(txt_ImagA.Text, Ai) Then Exit Sub
+        If Not Double.TryParse(txt_ImagB.Text, Bi) Then Exit Sub
         '-------------------------------------------------------------
         '  Basic multiplication
         Rr = Ar * Br - Ai * Bi
@@ -137,6 +143,12 @@ Public Class Clc_Complex_Calculations
         txt_MagnA.Text = Format(Math.Sqrt(Ar ^ 2 + Ai ^ 2), "0.00")
         txt_MagnB.Text = Format(Math.Sqrt(Br ^ 2 + Bi ^ 2), "0.00")
         txt_MagnR.Text = Format(Math.Sqrt(Rr ^ 2 + Ri ^ 2), "0.00")
+        txt_MagnAexp.Text = txt_MagnA.Text
+        txt_MagnBexp.Text = txt_MagnB.Text
+        txt_MagnRexp.Text = txt_MagnR.Text
+        txt_PolarRealA.Text = txt_MagnA.Text
+        txt_PolarRealB.Text = txt_MagnB.Text
+        txt_PolarRealR.Text = txt_MagnR.Text
         '----------------------------------------------------------------
         '  Calculate angle for entry A
         txt_AngleA.Text = Format(Math.Atan2(Ai, Ar) * 180 / Math.PI, "0.00" & Chr(248))
@@ -166,10 +178,10 @@ Public Class Clc_Complex_Calculations
     ''' </summary>
     Private Sub btn_Divide_Click(sender As Object, e As EventArgs) Handles btn_Divide.Click
         '  R = A / B
-        Ar = txt_RealA.Text
-        Br = txt_RealB.Text
-        Ai = txt_ImagA.Text
-        Bi = txt_ImagB.Text
+        If Not Double.TryParse(txt_RealA.Text, Ar) Then Exit Sub
+        If Not Double.TryParse(txt_RealB.Text, Br) Then Exit Sub
+        If Not Double.TryParse(txt_ImagA.Text, Ai) Then Exit Sub
+        If Not Double.TryParse(txt_ImagB.Text, Bi) Then Exit Sub
         '-------------------------------------------------------------
         '  Basic division
         Rr = (Ar * Br + Ai * Bi) / (Br ^ 2 + Bi ^ 2)
@@ -181,6 +193,12 @@ Public Class Clc_Complex_Calculations
         txt_MagnA.Text = Format(Math.Sqrt(Ar ^ 2 + Ai ^ 2), "0.00")
         txt_MagnB.Text = Format(Math.Sqrt(Br ^ 2 + Bi ^ 2), "0.00")
         txt_MagnR.Text = Format(Math.Sqrt(Rr ^ 2 + Ri ^ 2), "0.00")
+        txt_MagnAexp.Text = txt_MagnA.Text
+        txt_MagnBexp.Text = txt_MagnB.Text
+        txt_MagnRexp.Text = txt_MagnR.Text
+        txt_PolarRealA.Text = txt_MagnA.Text
+        txt_PolarRealB.Text = txt_MagnB.Text
+        txt_PolarRealR.Text = txt_MagnR.Text
         '----------------------------------------------------------------
         '  Calculate angle for entry A
         txt_AngleA.Text = Format(Math.Atan2(Ai, Ar) * 180 / Math.PI, "0.00" & Chr(248))

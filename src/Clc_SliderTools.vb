@@ -33,8 +33,8 @@ Public Class Clc_SliderTools
         WebReply = TT.DataToRodem("[OF]", MyRandomNumber.ToString, Me.Name, WebReplyMsg, InternetIsOn)
 
         ' Setting SelectedIndex raises cbo_Power_SelectedIndexChanged right away. That resets the
-        ' slider range and runs the power and voltage calculations while Impedance is still 0, so
-        ' the calculations below must run again after Impedance is set.
+        ' slider range and runs the power, voltage and current calculations while Impedance is
+        ' still 0, so the calculations below must run again after Impedance is set.
         cbo_Power.SelectedIndex = 1
         hscrl_Power.Value = 100
         lbl_Level.Text = hscrl_Power.Value
@@ -194,7 +194,9 @@ Public Class Clc_SliderTools
     End Sub
 
     ''' <summary>
-    ''' Reads the uV and power boxes, so it must run after CalculatePower and CalculateVoltage.
+    ''' Current comes from I = sqrt(P / Z), with the same scale factors as the voltage. The uW
+    ''' case reads the uV box, so it must run after CalculateVoltage. At 100 mW and 50 ohm the mA
+    ''' box is sqrt(100 * 1000 / 50) = 44.7.
     ''' </summary>
     Private Sub CalculateCurrent()
 
@@ -206,46 +208,46 @@ Public Class Clc_SliderTools
                 ' Divides the displayed uV by Z. At 100 uW and 50 ohm, uV is sqrt(100 * 1000000 * 50)
                 ' = 70710.7, so uA is 70710.7 / 50 = 1414.2.
                 txt_uA.Text = Format(Val(txt_uV.Text) / Z, "0.0")
-                txt_mA.Text = Format(Me.hscrl_Power.Value / 1000, "0.0")
-                txt_A.Text = Format(Me.hscrl_Power.Value / 1000000, "0.0")
-                txt_dBuA.Text = Format(10 * Math.Log10(Val(txt_uW.Text)), "0.0")
-                txt_dBmA.Text = Format(10 * Math.Log10(Val(txt_mW.Text)), "0.0")
-                txt_dBA.Text = Format(10 * Math.Log10(Val(txt_W.Text)), "0.0")
+                txt_mA.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1 / Z), "0.0")
+                txt_A.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 0.000001 / Z), "0.0")
+                txt_dBuA.Text = Format(20 * Math.Log10(Val(txt_uA.Text)), "0.0")
+                txt_dBmA.Text = Format(20 * Math.Log10(Val(txt_mA.Text)), "0.0")
+                txt_dBA.Text = Format(20 * Math.Log10(Val(txt_mA.Text) / 1000), "0.0")
             Case 1
-                txt_uW.Text = Format(Me.hscrl_Power.Value * 1000, "0.0")
-                txt_mW.Text = Format(Me.hscrl_Power.Value, "0.0")
-                txt_W.Text = Format(Me.hscrl_Power.Value / 1000, "0.0")
-                txt_dBuW.Text = Format(10 * Math.Log10(Val(txt_uW.Text)), "0.0")
-                txt_dBmW.Text = Format(10 * Math.Log10(Val(txt_mW.Text)), "0.0")
-                txt_dBW.Text = Format(10 * Math.Log10(Val(txt_W.Text)), "0.0")
+                txt_uA.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1000000000.0 / Z), "0.0")
+                txt_mA.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1000.0 / Z), "0.0")
+                txt_A.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 0.001 / Z), "0.0")
+                txt_dBuA.Text = Format(20 * Math.Log10(Val(txt_uA.Text)), "0.0")
+                txt_dBmA.Text = Format(20 * Math.Log10(Val(txt_mA.Text)), "0.0")
+                txt_dBA.Text = Format(20 * Math.Log10(Val(txt_mA.Text) / 1000), "0.0")
             Case 2
-                txt_uW.Text = Format(Me.hscrl_Power.Value * 1000000, "0.0")
-                txt_mW.Text = Format(Me.hscrl_Power.Value * 1000, "0.0")
-                txt_W.Text = Format(Me.hscrl_Power.Value, "0.0")
-                txt_dBuW.Text = Format(10 * Math.Log10(Val(txt_uW.Text)), "0.0")
-                txt_dBmW.Text = Format(10 * Math.Log10(Val(txt_mW.Text)), "0.0")
-                txt_dBW.Text = Format(10 * Math.Log10(Val(txt_W.Text)), "0.0")
+                txt_uA.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1000000000000.0 / Z), "0.0")
+                txt_mA.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1000000.0 / Z), "0.0")
+                txt_A.Text = Format(Math.Sqrt(Me.hscrl_Power.Value * 1 / Z), "0.0")
+                txt_dBuA.Text = Format(20 * Math.Log10(Val(txt_uA.Text)), "0.0")
+                txt_dBmA.Text = Format(20 * Math.Log10(Val(txt_mA.Text)), "0.0")
+                txt_dBA.Text = Format(20 * Math.Log10(Val(txt_mA.Text) / 1000), "0.0")
             Case 3
-                txt_uW.Text = Format(10 ^ (Me.hscrl_Power.Value / 10), "0.0")
-                txt_mW.Text = Format((10 ^ (Me.hscrl_Power.Value / 10)) / 1000, "0.0")
-                txt_W.Text = Format((10 ^ (Me.hscrl_Power.Value / 10)) / 1000000, "0.0")
-                txt_dBuW.Text = Format((Me.hscrl_Power.Value), "0.0")
-                txt_dBmW.Text = Format(Me.hscrl_Power.Value - 30, "0.0")
-                txt_dBW.Text = Format(Me.hscrl_Power.Value - 60, "0.0")
+                txt_uA.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000000 / Z), "0.0")
+                txt_mA.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1 / Z), "0.0")
+                txt_A.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 0.000001 / Z), "0.0")
+                txt_dBuA.Text = Format(20 * Math.Log10(Val(txt_uA.Text)), "0.0")
+                txt_dBmA.Text = Format(20 * Math.Log10(Val(txt_mA.Text)), "0.0")
+                txt_dBA.Text = Format(20 * Math.Log10(Val(txt_mA.Text) / 1000), "0.0")
             Case 4
-                txt_uW.Text = Format((10 ^ (Me.hscrl_Power.Value / 10)) * 1000, "0.0")
-                txt_mW.Text = Format((10 ^ (Me.hscrl_Power.Value / 10)) * 1, "0.0")
-                txt_W.Text = Format((10 ^ (Me.hscrl_Power.Value / 10)) / 1000, "0.0")
-                txt_dBuW.Text = Format(Me.hscrl_Power.Value + 30, "0.0")
-                txt_dBmW.Text = Format(Me.hscrl_Power.Value, "0.0")
-                txt_dBW.Text = Format(Me.hscrl_Power.Value - 30, "0.0")
+                txt_uA.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000000000.0 / Z), "0.0")
+                txt_mA.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000 / Z), "0.0")
+                txt_A.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 0.001 / Z), "0.0")
+                txt_dBuA.Text = Format(20 * Math.Log10(Val(txt_uA.Text)), "0.0")
+                txt_dBmA.Text = Format(20 * Math.Log10(Val(txt_mA.Text)), "0.0")
+                txt_dBA.Text = Format(20 * Math.Log10(Val(txt_mA.Text) / 1000), "0.0")
             Case 5
-                txt_uW.Text = Format((10 ^ (Me.hscrl_Power.Value / 10)) * 1000000, "0.0")
-                txt_mW.Text = Format((10 ^ (Me.hscrl_Power.Value / 10)) * 1000, "0.0")
-                txt_W.Text = Format((10 ^ (Me.hscrl_Power.Value / 10)) / 1, "0.0")
-                txt_dBuW.Text = Format(Me.hscrl_Power.Value + 60, "0.0")
-                txt_dBmW.Text = Format(Me.hscrl_Power.Value + 30, "0.0")
-                txt_dBW.Text = Format(Me.hscrl_Power.Value, "0.0")
+                txt_uA.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000000000000.0 / Z), "0.0")
+                txt_mA.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1000000.0 / Z), "0.0")
+                txt_A.Text = Format(Math.Sqrt((10 ^ (Me.hscrl_Power.Value / 10)) * 1 / Z), "0.0")
+                txt_dBuA.Text = Format(20 * Math.Log10(Val(txt_uA.Text)), "0.0")
+                txt_dBmA.Text = Format(20 * Math.Log10(Val(txt_mA.Text)), "0.0")
+                txt_dBA.Text = Format(20 * Math.Log10(Val(txt_mA.Text) / 1000), "0.0")
         End Select
 
 
@@ -255,6 +257,7 @@ Public Class Clc_SliderTools
         lbl_Level.Text = hscrl_Power.Value
         CalculatePower()
         CalculateVoltage()
+        CalculateCurrent()
     End Sub
 
     Private Sub cbo_Power_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cbo_Power.SelectedIndexChanged
@@ -334,6 +337,7 @@ Public Class Clc_SliderTools
 
         Call CalculatePower()
         Call CalculateVoltage()
+        Call CalculateCurrent()
     End Sub
 
     ''' <summary>
@@ -353,6 +357,7 @@ Public Class Clc_SliderTools
         lbl_Impedance.Text = "Impedance = " & Me.cbo_Impedance.Text & " Ohm"
         Impedance = Me.cbo_Impedance.Text
         CalculateVoltage()
+        CalculateCurrent()
     End Sub
 
 
@@ -365,6 +370,7 @@ Public Class Clc_SliderTools
         lbl_Impedance.Text = "Impedance = " & hscrl_Impedance.Value.ToString & " Ohm"
         Impedance = hscrl_Impedance.Value
         CalculateVoltage()
+        CalculateCurrent()
     End Sub
 
 End Class

@@ -3,7 +3,8 @@ Public Class SingleCalculatorsTests
     Implements IDisposable
 
     <Fact>
-    Public Sub ComplexNumbersAdd()
+    Public Sub ComplexNumbersAddAndTheOtherOperations()
+        ProVersion = True
         Dim F = Opened(New Clc_Complex_Calculations)
         F.btn_Add.PerformClick()
         ' (14 + 5j) + (22 + 4j) = 36 + 9j.
@@ -25,6 +26,13 @@ Public Class SingleCalculatorsTests
         F.txt_RealA.Text = "-3" : F.txt_ImagA.Text = "4"
         F.btn_Add.PerformClick()
         Assert.Equal({"i2.21", "i-2.82"}, {F.txt_AngleAexp.Text, F.txt_AngleRexp.Text})
+        ' Subtract fills the exponential and polar magnitudes too: (-3 + 4j) - (0 - 5j) = -3 + 9j, 9.49.
+        F.btn_Subtract.PerformClick()
+        Assert.Equal({"9.49", "9.49"}, {F.txt_MagnRexp.Text, F.txt_PolarRealR.Text})
+        ' An empty entry leaves the results as they were.
+        F.txt_RealB.Text = ""
+        F.btn_Multiply.PerformClick()
+        Assert.Equal("9.49", F.txt_MagnR.Text)
     End Sub
 
     <Fact>
@@ -94,6 +102,16 @@ Public Class SingleCalculatorsTests
         F.cbo_Power.SelectedIndex = 2
         Assert.Equal("50.0", F.txt_dBmW.Text)
         Assert.Equal("86.6", F.txt_V.Text)
+        ' I = sqrt(P / Z), for every unit and after every change: 100 W at 75 ohm is 1154.7 mA,
+        ' 300 W is 2.0 A; 100 mW at 50 ohm is 44.7 mA, 93.0 dBuA; 0 dBm at 75 ohm is 3651.5 uA.
+        Assert.Equal("1154.7", F.txt_mA.Text)
+        ScrollTo(F.hscrl_Power, 300)
+        Assert.Equal("2.0", F.txt_A.Text)
+        Dim G = Opened(New Clc_SliderTools)
+        Assert.Equal({"44721.4", "44.7", "93.0", "-27.0"}, {G.txt_uA.Text, G.txt_mA.Text, G.txt_dBuA.Text, G.txt_dBA.Text})
+        G.cbo_Power.SelectedIndex = 4
+        G.cbo_Impedance.SelectedIndex = 1
+        Assert.Equal("3651.5", G.txt_uA.Text)
     End Sub
 
     <Fact>
@@ -125,6 +143,7 @@ Public Class SingleCalculatorsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ProVersion = False
         CloseAll()
     End Sub
 End Class
