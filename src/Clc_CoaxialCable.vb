@@ -25,9 +25,9 @@ Public Class Clc_CoaxialCable
         ' D is set before d's range is derived from it.
         hscrl_InnerDiam.Value = 10
         txt_InnerDia.Text = hscrl_InnerDiam.Value
-        ' The Double product is rounded into the Integer Maximum, so D = 10 gives 9.8, which
-        ' becomes 10.
-        hscrl_OuterDiam.Maximum = 0.98 * hscrl_InnerDiam.Value
+        ' Int truncates the Double product for the Integer Maximum, so D = 10 gives 9.8, which
+        ' becomes 9, and d stays below D (a rounded 0.98 * 24 would be 24).
+        hscrl_OuterDiam.Maximum = Int(0.98 * hscrl_InnerDiam.Value)
         txt_OuterDia.Text = hscrl_OuterDiam.Value
         Calculate_Coaxial()
 
@@ -123,13 +123,13 @@ Public Class Clc_CoaxialCable
         ' When D drops below d, d is pulled down to the new cap.
         If Val(hscrl_InnerDiam.Value) < Val(hscrl_OuterDiam.Value) Then
             txt_InnerDia.Text = hscrl_InnerDiam.Value
-            hscrl_OuterDiam.Maximum = 0.98 * hscrl_InnerDiam.Value
+            hscrl_OuterDiam.Maximum = Int(0.98 * hscrl_InnerDiam.Value)
             hscrl_OuterDiam.Value = hscrl_OuterDiam.Maximum
             txt_OuterDia.Text = hscrl_OuterDiam.Value
             Application.DoEvents()
         Else
             txt_InnerDia.Text = hscrl_InnerDiam.Value
-            hscrl_OuterDiam.Maximum = 0.98 * hscrl_InnerDiam.Value
+            hscrl_OuterDiam.Maximum = Int(0.98 * hscrl_InnerDiam.Value)
         End If
         Calculate_Coaxial()
 

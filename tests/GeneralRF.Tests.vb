@@ -84,6 +84,9 @@ Public Class GeneralRFTests
         Assert.Equal("72.16", F.txt_Z.Text)
         ScrollTo(F.hscrl_InnerDiam, 25)
         Assert.Equal({"25", "24", "2.45"}, {F.txt_InnerDia.Text, F.txt_OuterDia.Text, F.txt_Z.Text})
+        ' d stays below D where a rounded 0.98 D would equal it: D 20 pulls d down to 19.
+        ScrollTo(F.hscrl_InnerDiam, 20)
+        Assert.Equal({"19", "3.07"}, {F.txt_OuterDia.Text, F.txt_Z.Text})
         ' D 10, d 3 mm, er 2.3: 24.16·2.3/log(10/3) pF/m, 460.5·log(10/3) nH/m, 300/(√2.3·π·6.5) GHz
         ScrollTo(F.hscrl_InnerDiam, 10) : ScrollTo(F.hscrl_OuterDiam, 3) : ScrollTo(F.hscrl_Epsilon, 23)
         Assert.Equal({"106.27", "240.79", "9.69"}, {F.txt_Cap.Text, F.txt_Ind.Text, F.txt_COf.Text})
