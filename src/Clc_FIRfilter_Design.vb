@@ -596,6 +596,9 @@ Public Class Clc_FIRfilter_Design
                 FileGet(FileNumber, FIRset, 1)
                 FileClose(FileNumber)
 
+            Else
+                ' Cancel loads nothing, so the current design stays.
+                Exit Sub
             End If
 
             ' The type setter runs first because it resets Fa, Fb, M and the attenuation to its

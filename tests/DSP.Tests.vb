@@ -27,6 +27,9 @@ Public Class DSPTests
         ' An even count steps on to the odd one in the direction of the step
         F.ud_M.Value = 100
         Assert.Equal(99, F.List_Coef.Items.Count)
+        ' Cancelling the open-design dialog keeps the design on screen.
+        Cancelling(Sub() Opened(F).OpenDesignToolStripMenuItem.PerformClick())
+        Assert.Equal({"44100", "99"}, {F.cbo_fs.Text, F.List_Coef.Items.Count.ToString})
     End Sub
 
     <Fact>

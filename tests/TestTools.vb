@@ -100,6 +100,13 @@ Public Module TestTools
                        End Sub, Action)
     End Sub
 
+    ''' <summary>Runs the action, cancelling each dialog it shows, as a user does.</summary>
+    Public Sub Cancelling(Action As Action)
+        WhileAnswering(Sub(F)
+                           If F.Modal Then F.DialogResult = DialogResult.Cancel
+                       End Sub, Action)
+    End Sub
+
     ''' <summary>Moves the scroll bar as a user drags it: the value, then its Scroll event.</summary>
     Public Sub ScrollTo(Bar As ScrollBar, Value As Integer)
         Bar.Value = Value
