@@ -134,7 +134,8 @@ Public Class Clc_IFSettingsForm
 
         Catch ex As Exception
             FileClose(FileNumber)
-
+            MessageBox.Show("Error in saving the IF settings." & vbCrLf & ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
         TT.MB("Settings saved")
     End Sub

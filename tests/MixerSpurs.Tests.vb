@@ -73,6 +73,14 @@ Public Class MixerSpursTests
         Assert.Equal("20", S.Txt_IF1passbw.Text)
         Assert.Equal({"100", "10"}, {S.Txt_IF2cf.Text, S.Txt_IF2passbw.Text})
         Assert.True(S.Group_IF1.Enabled)
+        ' A settings folder that cannot be written is reported, not passed over.
+        Dim Saved = GlobalsMixerSpurs.MyWorkingDir
+        GlobalsMixerSpurs.MyWorkingDir = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N"))
+        Try
+            Assert.Single(MessageCaptions(Sub() S.Button1.PerformClick()))
+        Finally
+            GlobalsMixerSpurs.MyWorkingDir = Saved
+        End Try
     End Sub
 
     <Fact>
