@@ -57,9 +57,10 @@ Public Class Clc_IDF_Mechanical
         ' the control, so a later repaint erases them until Redraw is used.
         Picture_TopView.Refresh()
 
-        ' The side margin grows with the height-to-width ratio of the box: a 526-pixel picture
-        ' with Hbox 2 and Wbox 4 gives 526 * 0.5 / 2 = 131.5.
-        DrawBorderH = Picture_TopView.Width * (Hbox / Wbox) / 2
+        ' The side margin grows with the height-to-width ratio of the box, so that the case keeps
+        ' the box's proportions between the top and bottom margins, and some width however high
+        ' the box is: a 526 x 244 picture with Hbox 2 and Wbox 4 gives (526 - 144 * 2) / 2 = 119.
+        DrawBorderH = (Picture_TopView.Width - (Picture_TopView.Height - 2 * DrawBorderV) * Wbox / Hbox) / 2
 
         ' The minimum keeps room for the height dimension line and label, drawn 5 to 25 pixels
         ' left of the case.

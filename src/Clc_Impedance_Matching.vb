@@ -11,10 +11,16 @@ Public Class Clc_Impedance_Matching
 
     Private Sub btn_Calculate_Click(sender As Object, e As EventArgs) Handles btn_Calculate.Click
         Dim Qa As Double
+        ' CDbl below throws on an empty or non-numeric entry, so each entry is checked first.
+        For Each Entry In {txt_Freq, txt_RGa, txt_RLa, txt_RGb, txt_RLb, txt_RGc, txt_RLc, txt_RGd, txt_RLd}
+            If Not IsNumeric(Entry.Text) Then
+                DR = MessageBox.Show("Only numbers please", "Entry error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
+        Next
         ' Option Compare Text makes these matches case-insensitive. Any other text leaves Freq at
         ' its previous value, which is 0 before the first run.
         Select Case cbo_Range.Text
-            ' CDbl throws on an empty or non-numeric entry, and nothing here catches it.
             Case "kHz" : Freq = CDbl(txt_Freq.Text) * 1000
             Case "MHz" : Freq = CDbl(txt_Freq.Text) * 1000000
             Case "GHz" : Freq = CDbl(txt_Freq.Text) * 1000000000

@@ -123,6 +123,10 @@ Public Class FiltersTests
         Assert.Equal(-65.18, Graph.ZG_Filter.GraphPane.CurveList(0).Points(200).Y, 2)
         Dim Box = OpenBy(Of Clc_IDF_Mechanical)(F.btn_Mechanical)
         Assert.Equal("Inch", Box.ToolStripStatusLabel1.Text)
+        ' At 432 MHz the box, 6.114 x 7.830 in, is higher than wide; the case keeps a width in the drawing.
+        F.ud_F0.Value = 0.432D
+        Box.Button_Redraw.PerformClick()
+        Assert.True(Pixels_IntH > 0)
     End Sub
 
     <Fact>
@@ -149,6 +153,8 @@ Public Class FiltersTests
         Assert.Equal({"25.0", "20.0"}, {F.txt_XLc.Text, F.txt_XCc.Text})
         F.txt_RGa.Text = "60"
         Assert.Equal({"Ratio RG vs. RL in A)"}, MessageCaptions(Sub() F.btn_Calculate.PerformClick()))
+        F.txt_Freq.Text = ""
+        Assert.Equal({"Entry error"}, MessageCaptions(Sub() F.btn_Calculate.PerformClick()))
     End Sub
 
     <Fact>
