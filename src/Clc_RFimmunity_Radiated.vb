@@ -850,7 +850,6 @@ Public Class Clc_RFimmunity_Radiated
 
                         End If
                     Loop
-                    file.Close()
                     Debug.Print(("RIJEN " & Rad_ImmDataTable.rows.count))
                     Debug.Print(CStr(MinP1dBLevel))
                     DGV.DataSource = Rad_ImmDataTable
