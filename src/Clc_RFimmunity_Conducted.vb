@@ -612,18 +612,24 @@ Public Class Clc_RFimmunity_Conducted
     End Sub
 
     Private Sub CableLossFstartToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CableLossFstartToolStripMenuItem.Click
-        CabLossLow = CDbl(InputBox("Enter the cable loss per 100m length at " & txt_StartFreq.Text, "Edit cable loss", "", )) * CableLength / 100
+        Answer = InputBox("Enter the cable loss per 100m length at " & txt_StartFreq.Text, "Edit cable loss", "", )
+        If Answer = "" Then Exit Sub
+        CabLossLow = CDbl(Answer) * CableLength / 100
 
-        Dim rowView As DataRowView = DirectCast(DGV.Rows(5).DataBoundItem, DataRowView)
+        If Con_ImmDataTable.Rows.Count > 5 Then
+            Dim rowView As DataRowView = DirectCast(DGV.Rows(5).DataBoundItem, DataRowView)
 
-        rowView("Cable Loss dB") = "    "
-        DGV.NotifyCurrentCellDirty(True) ' ensure the changed data is persisted
-        DGV.Refresh()
+            rowView("Cable Loss dB") = DBNull.Value
+            DGV.NotifyCurrentCellDirty(True) ' ensure the changed data is persisted
+            DGV.Refresh()
+        End If
 
     End Sub
 
     Private Sub CableLossFstapToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CableLossFstapToolStripMenuItem.Click
-        CabLossHigh = CDbl(InputBox("Enter the cable loss per 100m length at " & mtxt_StopFreq.Text, "Edit cable loss", "", )) * CableLength / 100
+        Answer = InputBox("Enter the cable loss per 100m length at " & mtxt_StopFreq.Text, "Edit cable loss", "", )
+        If Answer = "" Then Exit Sub
+        CabLossHigh = CDbl(Answer) * CableLength / 100
 
     End Sub
 

@@ -13,7 +13,7 @@ Public Class Welcome
         MyRandomNumber = GetRandomNum()
         Me.Text = "Welcome new user. User ID = " & CStr(MyRandomNumber)
 
-        ' The main window stays disabled until OK re-enables it.
+        ' The main window stays disabled until OK or Exit re-enables it.
         Clc_SWB_RFtoolbox.Enabled = False
         Button1.Select()
     End Sub
@@ -127,6 +127,7 @@ Please retry.", "Welcome user information", MessageBoxButtons.OK, MessageBoxIcon
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
+        Clc_SWB_RFtoolbox.Enabled = True
         Clc_SWB_RFtoolbox.Close()
     End Sub
 

@@ -104,6 +104,17 @@ Public Class EMCTests
             Answering({"80", "400", "10", "10", "20", "50", "10", "10"}, Sub() C.btn_Set.PerformClick())
             Application.DoEvents()
             Assert.Equal({163.16, 205.4}, Values(C.DGV, "P1dB"))
+            ' Edit > Cable loss Fstart, answered or cancelled, and Fstop cancelled keep a table of two rows.
+            Answering({"20"}, Sub() C.CableLossFstartToolStripMenuItem.PerformClick())
+            Cancelling(Sub() C.CableLossFstartToolStripMenuItem.PerformClick())
+            Cancelling(Sub() C.CableLossFstapToolStripMenuItem.PerformClick())
+            Assert.Equal({163.16, 205.4}, Values(C.DGV, "P1dB"))
+            ' On ten rows it blanks the sixth row's cable loss, and only that.
+            C.cbo_FreqPoints.SelectedIndex = 2
+            Answering({"80", "400", "10", "10", "20", "50"}.Concat(Enumerable.Repeat("10", 10)).ToArray(), Sub() C.btn_Set.PerformClick())
+            Answering({"20"}, Sub() C.CableLossFstartToolStripMenuItem.PerformClick())
+            Assert.Equal(DBNull.Value, C.DGV.Rows(5).Cells("Cable Loss dB").Value)
+            Assert.Equal(9, C.DGV.Rows.Cast(Of DataGridViewRow).Count(Function(Row) Not Row.IsNewRow AndAlso Not IsDBNull(Row.Cells("Cable Loss dB").Value)))
             ' After Reset, choosing 3 m enables Set again: a third of the field at 1 m.
             R.btn_Reset.PerformClick()
             R.cbo_Testdistance.SelectedIndex = 1

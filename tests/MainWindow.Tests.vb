@@ -121,6 +121,19 @@ Public Class MainWindowTests
         Assert.Fail("The start-up went on past the start code")
     End Sub
 
+    ' Welcome disables the main window; its Exit closes that window too, so none is left unusable.
+    <Fact>
+    Public Sub WelcomesExitClosesTheMainWindowItDisabled()
+        If IO.File.Exists(RFTfileName) Then IO.File.Delete(RFTfileName)
+        Opened(New Starter)
+        Dim F = Application.OpenForms.OfType(Of Clc_SWB_RFtoolbox)().Single()
+        Assert.False(F.Enabled)
+        LeaveWelcome()
+        Application.OpenForms.OfType(Of Welcome)().Single().ExitToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Assert.False(F.Visible)
+    End Sub
+
     ' Welcome's OK without a trial closes the main window: the program, started by its own Main,
     ' must end with it, with no window of the start left open.
     <Fact>
