@@ -112,6 +112,9 @@ Public Class SingleCalculatorsTests
         G.cbo_Power.SelectedIndex = 4
         G.cbo_Impedance.SelectedIndex = 1
         Assert.Equal("3651.5", G.txt_uA.Text)
+        ' The impedance slider at 100 ohm: 0 dBm is 316227.8 uV and 3162.3 uA.
+        ScrollTo(G.hscrl_Impedance, 100)
+        Assert.Equal({"316227.8", "3162.3"}, {G.txt_uV.Text, G.txt_uA.Text})
     End Sub
 
     <Fact>
